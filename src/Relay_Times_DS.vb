@@ -1,0 +1,2 @@
+Partial Public Class Relay_Times_DS
+End Class

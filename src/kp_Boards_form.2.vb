@@ -1,0 +1,4 @@
+Partial Class kp_Boards_form
+    Inherits System.Windows.Forms.Form
+
+End Class

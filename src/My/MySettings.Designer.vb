@@ -47,8 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Relay_Times_db.mdb;J"& _ 
-            "et OLEDB:Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Relay_Times_db.mdb")>  _
         Public ReadOnly Property Relay_Times_dbConnectionString() As String
             Get
                 Return CType(Me("Relay_Times_dbConnectionString"),String)
@@ -58,8 +57,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\GarnoNorSettings.mdb;"& _ 
-            "Jet OLEDB:Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/GarnoNorSettings.mdb")>  _
         Public ReadOnly Property GarnoNorSettingsConnectionString() As String
             Get
                 Return CType(Me("GarnoNorSettingsConnectionString"),String)
@@ -69,8 +67,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\KP_Boards.mdb;Jet OLED"& _ 
-            "B:Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/KP_Boards.mdb")>  _
         Public ReadOnly Property KP_BoardsConnectionString() As String
             Get
                 Return CType(Me("KP_BoardsConnectionString"),String)
@@ -80,8 +77,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\keypad.mdb;Jet OLEDB:"& _ 
-            "Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/keypad.mdb")>  _
         Public ReadOnly Property keypadConnectionString() As String
             Get
                 Return CType(Me("keypadConnectionString"),String)
@@ -91,8 +87,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Relay_Times_db.mdb;J"& _ 
-            "et OLEDB:Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Relay_Times_db.mdb")>  _
         Public ReadOnly Property relaytimesConnectionString() As String
             Get
                 Return CType(Me("relaytimesConnectionString"),String)
@@ -102,8 +97,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\TZdb.mdb;Jet OLEDB:"& _ 
-            "Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/TZdb.mdb")>  _
         Public ReadOnly Property TZdbConnectionString() As String
             Get
                 Return CType(Me("TZdbConnectionString"),String)
@@ -113,8 +107,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\kplogdb.mdb;Jet OLEDB"& _ 
-            ":Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/kplogdb.mdb")>  _
         Public ReadOnly Property kplogdbConnectionString1() As String
             Get
                 Return CType(Me("kplogdbConnectionString1"),String)
@@ -124,8 +117,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\report.mdb;Persist S"& _ 
-            "ecurity Info=True;Jet OLEDB:Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/report.mdb")>  _
         Public ReadOnly Property reportConnectionString() As String
             Get
                 Return CType(Me("reportConnectionString"),String)
@@ -145,8 +137,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Sites.mdb;Jet OLEDB:"& _ 
-            "Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Sites.mdb")>  _
         Public ReadOnly Property SitesConnectionString() As String
             Get
                 Return CType(Me("SitesConnectionString"),String)
@@ -166,8 +157,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\RF_Keypads.mdb;Jet OL"& _ 
-            "EDB:Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/RF_Keypads.mdb")>  _
         Public ReadOnly Property RF_KeypadsConnectionString() As String
             Get
                 Return CType(Me("RF_KeypadsConnectionString"),String)
@@ -177,8 +167,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\SMS_Settings.mdb;Jet"& _ 
-            " OLEDB:Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/SMS_Settings.mdb")>  _
         Public ReadOnly Property SMS_SettingsConnectionString() As String
             Get
                 Return CType(Me("SMS_SettingsConnectionString"),String)
@@ -188,8 +177,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\SMS_Setting.mdb;Per"& _ 
-            "sist Security Info=True;Jet OLEDB:Database Password=<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/SMS_Setting.mdb")>  _
         Public ReadOnly Property SMS_SettingConnectionString() As String
             Get
                 Return CType(Me("SMS_SettingConnectionString"),String)

@@ -1,0 +1,40 @@
+Imports System.Diagnostics
+
+' Makes a site folder of database files from the shipped schema (src/db/*.sql, one file a database)
+' with Debian's sqlite3, as the start script does, and points |DataDirectory| at it.
+Public Module TestSite
+
+    Public ReadOnly Property SchemaDir As String
+        Get
+            Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db")
+        End Get
+    End Property
+
+    Public Function Create() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "garnonor-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        For Each sql As String In Directory.GetFiles(SchemaDir, "*.sql")
+            Dim psi As New ProcessStartInfo("sqlite3", Path.Combine(dir, Path.GetFileNameWithoutExtension(sql) & ".mdb"))
+            psi.UseShellExecute = False
+            psi.RedirectStandardInput = True
+            Using p As Process = Process.Start(psi)
+                p.StandardInput.Write(File.ReadAllText(sql))
+                p.StandardInput.Close()
+                p.WaitForExit()
+                If p.ExitCode <> 0 Then Throw New Exception("sqlite3 failed on " & sql)
+            End Using
+        Next
+        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+        Return dir
+    End Function
+
+    ' Runs SQL on one database file of the site, as another program would.
+    Public Sub Execute(dir As String, database As String, sql As String)
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(dir, database))
+            cn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+End Module

@@ -2201,6 +2201,21 @@ Namespace GarnoNorSettingsDataSetTableAdapters
                 Throw New Global.System.ApplicationException("TableAdapterManager contains no connection information. Set each TableAdapterMana"& _ 
                         "ger TableAdapter property to a valid TableAdapter instance.")
             End If
+            If ((Not (Me._settingsTableAdapter) Is Nothing)  _
+                        AndAlso (Me._settingsTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
+            If ((Not (Me._sysManTableAdapter) Is Nothing)  _
+                        AndAlso (Me._sysManTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
+            If ((Not (Me._controls_statusTableAdapter) Is Nothing)  _
+                        AndAlso (Me._controls_statusTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
             Dim workConnOpened As Boolean = false
             If ((workConnection.State And Global.System.Data.ConnectionState.Broken)  _
                         = Global.System.Data.ConnectionState.Broken) Then

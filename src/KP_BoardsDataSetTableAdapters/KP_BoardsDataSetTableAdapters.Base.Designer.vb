@@ -2650,6 +2650,26 @@ Namespace KP_BoardsDataSetTableAdapters
                 Throw New Global.System.ApplicationException("TableAdapterManager contains no connection information. Set each TableAdapterMana"& _ 
                         "ger TableAdapter property to a valid TableAdapter instance.")
             End If
+            If ((Not (Me._boardsTableAdapter) Is Nothing)  _
+                        AndAlso (Me._boardsTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
+            If ((Not (Me._countsTableAdapter) Is Nothing)  _
+                        AndAlso (Me._countsTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
+            If ((Not (Me._kPZonesTableAdapter) Is Nothing)  _
+                        AndAlso (Me._kPZonesTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
+            If ((Not (Me._relaysTableAdapter) Is Nothing)  _
+                        AndAlso (Me._relaysTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
             Dim workConnOpened As Boolean = false
             If ((workConnection.State And Global.System.Data.ConnectionState.Broken)  _
                         = Global.System.Data.ConnectionState.Broken) Then

@@ -777,6 +777,11 @@ Namespace Relay_Times_DSTableAdapters
                 Throw New Global.System.ApplicationException("TableAdapterManager contains no connection information. Set each TableAdapterMana"& _ 
                         "ger TableAdapter property to a valid TableAdapter instance.")
             End If
+            If ((Not (Me._relay_Times_TableTableAdapter) Is Nothing)  _
+                        AndAlso (Me._relay_Times_TableTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
             Dim workConnOpened As Boolean = false
             If ((workConnection.State And Global.System.Data.ConnectionState.Broken)  _
                         = Global.System.Data.ConnectionState.Broken) Then

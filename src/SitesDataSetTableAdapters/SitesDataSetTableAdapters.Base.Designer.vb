@@ -588,6 +588,16 @@ Namespace SitesDataSetTableAdapters
                 Throw New Global.System.ApplicationException("TableAdapterManager contains no connection information. Set each TableAdapterMana"& _ 
                         "ger TableAdapter property to a valid TableAdapter instance.")
             End If
+            If ((Not (Me._sitesTableAdapter) Is Nothing)  _
+                        AndAlso (Me._sitesTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
+            If ((Not (Me._currentSiteTableAdapter) Is Nothing)  _
+                        AndAlso (Me._currentSiteTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
             Dim workConnOpened As Boolean = false
             If ((workConnection.State And Global.System.Data.ConnectionState.Broken)  _
                         = Global.System.Data.ConnectionState.Broken) Then

@@ -1345,6 +1345,21 @@ Namespace TZ_DataSetTableAdapters
                 Throw New Global.System.ApplicationException("TableAdapterManager contains no connection information. Set each TableAdapterMana"& _ 
                         "ger TableAdapter property to a valid TableAdapter instance.")
             End If
+            If ((Not (Me._timezonesTableAdapter) Is Nothing)  _
+                        AndAlso (Me._timezonesTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
+            If ((Not (Me._holidaysTableAdapter) Is Nothing)  _
+                        AndAlso (Me._holidaysTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
+            If ((Not (Me._delay_updatesTableAdapter) Is Nothing)  _
+                        AndAlso (Me._delay_updatesTableAdapter.Connection.ConnectionString <> workConnection.ConnectionString)) Then
+                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
+                        "tring.")
+            End If
             Dim workConnOpened As Boolean = false
             If ((workConnection.State And Global.System.Data.ConnectionState.Broken)  _
                         = Global.System.Data.ConnectionState.Broken) Then

@@ -1,0 +1,66 @@
+CREATE TABLE `counts_history` (
+  `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
+  `ea` INTEGER,
+  `ei1` INTEGER,
+  `ei2` INTEGER,
+  `et1` INTEGER,
+  `xa` INTEGER,
+  `xi1` INTEGER,
+  `xi2` INTEGER,
+  `xt1` INTEGER,
+  `pea` INTEGER,
+  `pei1` INTEGER,
+  `pei2` INTEGER,
+  `pet1` INTEGER,
+  `pxa` INTEGER,
+  `pxi1` INTEGER,
+  `pxi2` INTEGER,
+  `pxt1` INTEGER,
+  `total` INTEGER,
+  `last_reset` DATETIME,
+  `saved_time` TEXT
+);
+CREATE TABLE `counts_history_report` (
+  `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
+  `ea` INTEGER,
+  `ei1` INTEGER,
+  `ei2` INTEGER,
+  `et1` INTEGER,
+  `xa` INTEGER,
+  `xi1` INTEGER,
+  `xi2` INTEGER,
+  `xt1` INTEGER,
+  `total` INTEGER,
+  `access_name` TEXT,
+  `input1_name` TEXT,
+  `input2_name` TEXT,
+  `saved_time` TEXT,
+  `last_reset` DATETIME
+);
+CREATE TABLE `lane_counts` (
+  `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
+  `Board_name` TEXT,
+  `EntryExit` TEXT,
+  `Access` INTEGER,
+  `Input1` INTEGER,
+  `Input2` INTEGER,
+  `Total` INTEGER
+);
+CREATE TABLE `total_counts` (
+  `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
+  `ea` INTEGER,
+  `ei1` INTEGER,
+  `ei2` INTEGER,
+  `et1` INTEGER,
+  `xa` INTEGER,
+  `xi1` INTEGER,
+  `xi2` INTEGER,
+  `xt1` INTEGER,
+  `total` INTEGER,
+  `access_name` TEXT,
+  `input1_name` TEXT,
+  `input2_name` TEXT,
+  `lot_max` INTEGER,
+  `reset_time` DATETIME,
+  `last_reset` DATETIME
+);

@@ -545,7 +545,7 @@ Partial Class Accounts
         '
         'Billing_cycle_on_firstCheckBox
         '
-        Me.Billing_cycle_on_firstCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AccountBindingSource, "billing_cycle_on_first", True))
+        Me.Billing_cycle_on_firstCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AccountBindingSource, "billing_cycle_on_first", True))
         Me.Billing_cycle_on_firstCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Billing_cycle_on_firstCheckBox.Location = New System.Drawing.Point(473, 47)
         Me.Billing_cycle_on_firstCheckBox.Name = "Billing_cycle_on_firstCheckBox"

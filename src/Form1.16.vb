@@ -25,7 +25,7 @@ Partial Public Class Form1
                 Dim intimevalue As UInt16 = Val(invalue_time)
                 ' Timer is seconds since midnight, so this is the minutes left today. At 23:00,
                 ' 82800 / 60 = 1380, leaving 60 minutes.
-                Dim minlefttoday As Double = CLng(Timer) / 60
+                Dim minlefttoday As Double = CLng(DateAndTime.Timer) / 60
                 minlefttoday = 1440 - minlefttoday
                 If intimevalue > minlefttoday Then
                     ' A request past midnight is cut to 5 minutes before it, so the expiry stays

@@ -1742,109 +1742,109 @@ VALOUT:
                     ' here get no signal.
                     Select Case mangment_interface_company
                         Case "SiteLink"
-                            If System.IO.File.Exists(interface_dir + "\update.xml") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.xml", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.xml")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.xml"), Now)
                             End If
                         Case "Storage Commander"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "Space Control"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "LifeOS"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "DOMICO"
-                            If System.IO.File.Exists(interface_dir + "\DMUCI") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\DMUCI", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\DMUCI")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\DMUCI"), Now)
                             End If
                         Case "Self Storage Manager"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
 
                         Case "SyraSoft"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "SyraSoft Cloud"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "RALRIRO"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "Yardi Genesis2"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "Yardi Store"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "Yardi Breeze"
-                            If System.IO.File.Exists(interface_dir + "\update.txt") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.txt", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.txt")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.txt"), Now)
                             End If
                         Case "WinSen"
-                            If System.IO.File.Exists(interface_dir + "\update.txt") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.txt", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.txt")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.txt"), Now)
                             End If
                         Case "Easy Storage Solutions"
-                            If System.IO.File.Exists(interface_dir + "\update.txt") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.txt", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.txt")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.txt"), Now)
                             End If
                         Case "StorEDGE"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "Stor Master"
-                            If System.IO.File.Exists(interface_dir + "\PTI.DAT") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\PTI.DAT", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\PTI.DAT")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\PTI.DAT"), Now)
                             End If
                         Case "TRACKUM"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "WebSelfStorage"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "Slave Site"
-                            If System.IO.File.Exists(interface_dir + "\update.ralriro") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.ralriro", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.ralriro")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.ralriro"), Now)
                             End If
                         Case "Easy Storage QS"
-                            If System.IO.File.Exists(interface_dir + "\QSLink.FIL") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\QSLink.FIL", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\QSLink.FIL")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\QSLink.FIL"), Now)
                             End If
                         Case "QuikStor Express"
-                            If System.IO.File.Exists(interface_dir + "\QSLink.FIL") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\QSLink.FIL", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\QSLink.FIL")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\QSLink.FIL"), Now)
                             End If
                         Case "Sitelink Desktop"
-                            If System.IO.File.Exists(interface_dir + "\QSLink.FIL") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\QSLink.FIL", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\QSLink.FIL")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\QSLink.FIL"), Now)
                             End If
                         Case "QuikStor Cloud"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "SWAMP"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "Hummingbird"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
                         Case "Storage360"
-                            If System.IO.File.Exists(interface_dir + "\update.dta") Then
-                                System.IO.File.SetLastWriteTime(interface_dir + "\update.dta", Now)
+                            If System.IO.File.Exists(MachinePath(interface_dir + "\update.dta")) Then
+                                System.IO.File.SetLastWriteTime(MachinePath(interface_dir + "\update.dta"), Now)
                             End If
 
                     End Select

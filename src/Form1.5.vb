@@ -784,6 +784,8 @@ JumpTempTZ:
             FileWatcher.NotifyFilter = (NotifyFilters.Attributes Or NotifyFilters.Size Or NotifyFilters.LastWrite Or NotifyFilters.LastAccess Or NotifyFilters.CreationTime)
             AddHandler FileWatcher.Changed, AddressOf FileWatcher_Changed
             AddHandler FileWatcher.Created, AddressOf FileWatcher_Changed
+            ' Stopped here, so each case below starts the watcher on its own file, not the designer's.
+            FileWatcher.EnableRaisingEvents = False
             sitelink = 1
             accounts_btn.Enabled = False
             accounts_btn.Visible = False
@@ -802,7 +804,7 @@ JumpTempTZ:
             Select Case mangment_interface_company
                 Case "SiteLink"
                     FileWatcher.Filter = "update.xml"
-                    If File.Exists(interface_dir & "\update.xml") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.xml")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     api_sitelink = Me.GarnoNorSettingsDataSet.Settings.Rows(0).Item("api_mode")
@@ -825,28 +827,28 @@ JumpTempTZ:
                     setup_Dialog1.API_BTN.Visible = True
                 Case "Storage Commander"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Storage Commander Interface")
                 Case "Space Control"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Space Control Interface")
                 Case "LifeOS"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "LifeOS Interface")
                 Case "DOMICO"
                     FileWatcher.Filter = "DMUCI"
-                    If File.Exists(interface_dir & "\DMUCI") Then
+                    If File.Exists(MachinePath(interface_dir & "\DMUCI")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
@@ -858,148 +860,148 @@ JumpTempTZ:
                     msglog("", "", "", "", "", "", "GarnoNor", "QuickBooks Interface")
                 Case "Self Storage Manager"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "SS Manager Interface")
                 Case "Yardi Genesis2"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Yardi G2 Interface")
                 Case "Yardi Store"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Yardi Store Interface")
                 Case "Yardi Breeze"
                     FileWatcher.Filter = "update.txt"
-                    If File.Exists(interface_dir & "\update.txt") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.txt")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Yardi Breeze Interface")
                 Case "WinSen"
                     FileWatcher.Filter = "update.txt"
-                    If File.Exists(interface_dir & "\update.txt") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.txt")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "WinSen Interface")
                 Case "Easy Storage Solutions"
                     FileWatcher.Filter = "update.txt"
-                    If File.Exists(interface_dir & "\update.txt") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.txt")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Easy Storage Interface")
                 Case "StorEDGE"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "StorEdge Interface")
                 Case "Stor Master"
-                    FileWatcher.Path = "c:\" & ChrW(160) & "PTI"
+                    FileWatcher.Path = MachinePath("c:\" & ChrW(160) & "PTI")
                     FileWatcher.Filter = "PTI.DAT"
-                    If File.Exists(interface_dir & "\PTI.DAT") Then
+                    If File.Exists(MachinePath(interface_dir & "\PTI.DAT")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Stor Master Interface")
                 Case "TRACKUM"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "TRACKUM Interface")
                 Case "SyraSoft"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "SyraSoft Interface")
                 Case "SyraSoft Cloud"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "SyraSoft Cloud Interface")
                 Case "RALRIRO"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "RALRIRO Interface")
                 Case "WebSelfStorage"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "WebSS Interface")
                 Case "Slave Site"
                     FileWatcher.Filter = "update.ralriro"
-                    If File.Exists(interface_dir & "\update.ralriro") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.ralriro")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Slave Site Interface")
                 Case "Easy Storage QS"
                     FileWatcher.Filter = "QSLink.FIL"
-                    If File.Exists(interface_dir & "\QSLink.FIL") Then
+                    If File.Exists(MachinePath(interface_dir & "\QSLink.FIL")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "ESS QS Interface")
                 Case "QuikStor Express"
                     FileWatcher.Filter = "QSLink.FIL"
-                    If File.Exists(interface_dir & "\QSLink.FIL") Then
+                    If File.Exists(MachinePath(interface_dir & "\QSLink.FIL")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "QuickStor Interface")
                 Case "Sitelink Desktop"
                     FileWatcher.Filter = "QSLink.FIL"
-                    If File.Exists(interface_dir & "\QSLink.FIL") Then
+                    If File.Exists(MachinePath(interface_dir & "\QSLink.FIL")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Sitelink Dsktp Interface")
                 Case "QuikStor Cloud"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "QuikStor Interface")
                 Case "SWAMP"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "SWAMP Interface")
                 Case "Hummingbird"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True
                     msglog("", "", "", "", "", "", "GarnoNor", "Hummingbird Interface")
                 Case "Storage360"
                     FileWatcher.Filter = "update.dta"
-                    If File.Exists(interface_dir & "\update.dta") Then
+                    If File.Exists(MachinePath(interface_dir & "\update.dta")) Then
                         FileWatcher_Changed(Me, Nothing)
                     End If
                     FileWatcher.EnableRaisingEvents = True

@@ -66,6 +66,6 @@ Partial Public Class Form1
     End Sub
     Private Sub Relay_btn_Click(sender As Object, e As EventArgs)
         ' Modal, so this form waits until the relay dialog closes.
-        Relay_Form.ShowDialog()
+        RelayControls.ShowDialog()
     End Sub
 End Class

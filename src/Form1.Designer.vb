@@ -1299,7 +1299,7 @@ Partial Class Form1
         'CB_Vip
         '
         Me.CB_Vip.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.CB_Vip.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Codes_BS, "VIP", True))
+        Me.CB_Vip.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Codes_BS, "VIP", True))
         Me.CB_Vip.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CB_Vip.Location = New System.Drawing.Point(19, 26)
         Me.CB_Vip.Margin = New System.Windows.Forms.Padding(4)
@@ -1326,7 +1326,7 @@ Partial Class Form1
         'Custom_msg_chkbox
         '
         Me.Custom_msg_chkbox.BackColor = System.Drawing.Color.LightGray
-        Me.Custom_msg_chkbox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Codes_BS, "custom_msg", True))
+        Me.Custom_msg_chkbox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Codes_BS, "custom_msg", True))
         Me.Custom_msg_chkbox.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Custom_msg_chkbox.Location = New System.Drawing.Point(19, 19)
         Me.Custom_msg_chkbox.Margin = New System.Windows.Forms.Padding(4)
@@ -1995,7 +1995,7 @@ Partial Class Form1
         Me.FileWatcher.EnableRaisingEvents = True
         Me.FileWatcher.Filter = "update.xml"
         Me.FileWatcher.NotifyFilter = System.IO.NotifyFilters.LastWrite
-        Me.FileWatcher.Path = "C:\KPCgate"
+        Me.FileWatcher.Path = MachinePath("C:\KPCgate")
         Me.FileWatcher.SynchronizingObject = Me
         '
         'Button1
@@ -2035,7 +2035,7 @@ Partial Class Form1
         'Codice_enabled_CB
         '
         Me.Codice_enabled_CB.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Codice_enabled_CB.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Codes_BS, "Codice_enabled", True))
+        Me.Codice_enabled_CB.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Codes_BS, "Codice_enabled", True))
         Me.Codice_enabled_CB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Codice_enabled_CB.Location = New System.Drawing.Point(-2, 43)
         Me.Codice_enabled_CB.Name = "Codice_enabled_CB"
@@ -2485,7 +2485,7 @@ Partial Class Form1
         'TrackCB
         '
         Me.TrackCB.BackColor = System.Drawing.Color.LightGray
-        Me.TrackCB.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Codes_BS, "track", True))
+        Me.TrackCB.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Codes_BS, "track", True))
         Me.TrackCB.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TrackCB.Location = New System.Drawing.Point(48, 19)
         Me.TrackCB.Name = "TrackCB"

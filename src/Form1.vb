@@ -253,7 +253,7 @@ Partial Public Class Form1
     ''' Handlers run on whichever thread raises this event. If it is raised from a background
     ''' receive loop, handlers must go through Invoke before touching any control on the form.
     ''' </summary>
-    Public Event udp_message_received As udp_message_receivedEventHandler
+    Public Event udp_message_received()
     ''' <summary>
     ''' {0} is the server, {1} the user ID, {2} the password and {3} the database, filled in with
     ''' String.Format. The values go in exactly as given, so a semicolon in any of them ends that

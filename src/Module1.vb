@@ -286,4 +286,15 @@ Module Module1
 
     Public interface_dir As String = ""
     Public data_Path As String = ""
+    ''' <summary>
+    ''' The program's fixed Windows paths (C:\garnonor, c:\kpcgate\update.xml, ...) on this machine. On
+    ''' Windows a path is returned as it is. Elsewhere the drive is the folder in the setting DriveC,
+    ''' \ becomes the path separator and the rest is taken in lower case, as Windows ignores case.
+    ''' </summary>
+    Public Function MachinePath(ByVal windowsPath As String) As String
+        If Path.DirectorySeparatorChar = "\"c OrElse windowsPath Like "[A-Za-z]:*" = False Then Return windowsPath
+        Dim drive As String = My.Settings.DriveC
+        If drive = "" Then drive = Path.Combine(My.Application.Info.DirectoryPath, "C")
+        Return drive & windowsPath.Substring(2).Replace("\"c, "/"c).ToLowerInvariant()
+    End Function
 End Module

@@ -92,7 +92,7 @@ Partial Class PB_Config
         'Master_PB_ControlCheckBox
         '
         Me.Master_PB_ControlCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Master_PB_ControlCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SysManBindingSource, "master_PB_Control", true))
+        Me.Master_PB_ControlCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysManBindingSource, "master_PB_Control", true))
         Me.Master_PB_ControlCheckBox.Font = new System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Master_PB_ControlCheckBox.Location = new System.Drawing.Point(8, 14)
         Me.Master_PB_ControlCheckBox.Margin = new System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -106,7 +106,7 @@ Partial Class PB_Config
         'Auto_PB_Resynk_ControlCheckBox
         '
         Me.Auto_PB_Resynk_ControlCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Auto_PB_Resynk_ControlCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SysManBindingSource, "Auto_PB_Resynk_Control", true))
+        Me.Auto_PB_Resynk_ControlCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysManBindingSource, "Auto_PB_Resynk_Control", true))
         Me.Auto_PB_Resynk_ControlCheckBox.Font = new System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Auto_PB_Resynk_ControlCheckBox.Location = new System.Drawing.Point(8, 50)
         Me.Auto_PB_Resynk_ControlCheckBox.Margin = new System.Windows.Forms.Padding(4, 4, 4, 4)

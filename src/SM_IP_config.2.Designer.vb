@@ -752,7 +752,7 @@ Partial Class SM_IP_config
         'SysManTableAdapter
         Me.SysManTableAdapter.ClearBeforeFill = True
         'Cellular_data_saverCheckBox
-        Me.Cellular_data_saverCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SettingsBindingSource, "cellular_data_saver", True))
+        Me.Cellular_data_saverCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SettingsBindingSource, "cellular_data_saver", True))
         Me.Cellular_data_saverCheckBox.Location = New System.Drawing.Point(139, 166)
         Me.Cellular_data_saverCheckBox.Name = "Cellular_data_saverCheckBox"
         Me.Cellular_data_saverCheckBox.Size = New System.Drawing.Size(21, 24)
@@ -767,7 +767,7 @@ Partial Class SM_IP_config
         Me.Tibbo_macTextBox.TabIndex = 178
         'Use_DDNS_CB
         Me.Use_DDNS_CB.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Use_DDNS_CB.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SettingsBindingSource, "lan_wan", True))
+        Me.Use_DDNS_CB.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SettingsBindingSource, "lan_wan", True))
         Me.Use_DDNS_CB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Use_DDNS_CB.Location = New System.Drawing.Point(12, 84)
         Me.Use_DDNS_CB.Name = "Use_DDNS_CB"
@@ -1003,7 +1003,7 @@ Partial Class SM_IP_config
         Me.PictureBox1.TabStop = False
         'Is_remote_sysmanCheckBox
         Me.Is_remote_sysmanCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Is_remote_sysmanCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SettingsBindingSource, "Is_remote_sysman", True))
+        Me.Is_remote_sysmanCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SettingsBindingSource, "Is_remote_sysman", True))
         Me.Is_remote_sysmanCheckBox.Location = New System.Drawing.Point(555, 44)
         Me.Is_remote_sysmanCheckBox.Name = "Is_remote_sysmanCheckBox"
         Me.Is_remote_sysmanCheckBox.Size = New System.Drawing.Size(26, 24)

@@ -77,7 +77,7 @@ Partial Public Class SM_IP_config
         IP_addr_test.Text = ""
         ' The PC address is the first address resolved for this host name. It later serves as the
         ' ping target.
-        PC_IPTextBox.Text = Net.Dns.Resolve(Net.Dns.GetHostName).AddressList(0).ToString
+        PC_IPTextBox.Text = System.Net.Dns.Resolve(System.Net.Dns.GetHostName).AddressList(0).ToString
         ' A mode other than TCP, UDP or P2P leaves the radio buttons and groups as the designer
         ' set them.
         Select Case Module1.IP_Protocol_Mode
@@ -307,7 +307,7 @@ nextarp:
         Try
             ' The trailing dot makes the name fully qualified, so no DNS suffix is appended. Only
             ' the first returned address is used.
-            IP_list = Net.Dns.GetHostEntry("SYSMAN_NET.").AddressList
+            IP_list = System.Net.Dns.GetHostEntry("SYSMAN_NET.").AddressList
             IP_addr_test.Text = IP_list(0).ToString()
         Catch ex As System.Net.Sockets.SocketException
             MessageBox.Show(ex.Message & ". Host name is 'SYSMAN_NET'." & vbCrLf & "DHCP may not be enabled on your router." & vbCrLf & "OR" & vbCrLf & "The SYSMAN obtained its IP-address manually, without using DHCP." & vbCrLf & "Another reason may be because the router has released this IP-address/Host name." & vbCrLf & "You can reset the SYSMAN's IP-address with the 'IP' button on the SYSMAN.")

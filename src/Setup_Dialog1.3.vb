@@ -122,7 +122,7 @@ Partial Public Class setup_Dialog1
                     Case "Stor Master"
                         ' ChrW(160) is a no-break space, so the folder name must hold that
                         ' character, not an ordinary space.
-                        Form1.FileWatcher.Path = "C:\" + ChrW(160) + "PTI"
+                        Form1.FileWatcher.Path = MachinePath("C:\" + ChrW(160) + "PTI")
                         Form1.FileWatcher.Filter = "PTI.DAT"
                         Form1.FileWatcher.EnableRaisingEvents = True
                     Case "TRACKUM"
@@ -250,20 +250,20 @@ Partial Public Class setup_Dialog1
             commTimer.Dispose()
             comm_poll_Timer.Dispose()
 
-            xip1 = Val(Left(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 3)).ToString
+            xip1 = Val(Microsoft.VisualBasic.Left(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 3)).ToString
             xip2 = Val(Mid(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 5, 3)).ToString
             xip3 = Val(Mid(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 9, 3)).ToString
-            xip4 = Val(Right(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 3)).ToString
+            xip4 = Val(Microsoft.VisualBasic.Right(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 3)).ToString
 
             ' ip_polling_mode is only ever set True here, never cleared.
             If Me.GarnoNorSettingsDataSet.SysMan.Rows(0)("sysman_port") = "IP Mode" Then
                 ip_polling_mode = True
             End If
 
-            xip1 = Val(Left(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 3)).ToString
+            xip1 = Val(Microsoft.VisualBasic.Left(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 3)).ToString
             xip2 = Val(Mid(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 5, 3)).ToString
             xip3 = Val(Mid(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 9, 3)).ToString
-            xip4 = Val(Right(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 3)).ToString
+            xip4 = Val(Microsoft.VisualBasic.Right(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip"), 3)).ToString
 
             sysman_IP = Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_ip")
             sysman_ipPORT = Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_port")

@@ -268,7 +268,7 @@ Partial Class Sites
         '
         'UsemultisitesCheckBox
         '
-        Me.UsemultisitesCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CurrentSiteBindingSource, "usemultisites", True))
+        Me.UsemultisitesCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CurrentSiteBindingSource, "usemultisites", True))
         Me.UsemultisitesCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UsemultisitesCheckBox.Location = New System.Drawing.Point(563, 2)
         Me.UsemultisitesCheckBox.Name = "UsemultisitesCheckBox"

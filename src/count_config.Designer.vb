@@ -189,7 +189,7 @@ Partial Class count_config
         'CheckBox3
         '
         Me.CheckBox3.AutoSize = True
-        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CountsBindingSource, "in2Add", True))
+        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CountsBindingSource, "in2Add", True))
         Me.CheckBox3.Location = New System.Drawing.Point(228, 106)
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(15, 14)
@@ -204,7 +204,7 @@ Partial Class count_config
         'CheckBox2
         '
         Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CountsBindingSource, "in1Add", True))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CountsBindingSource, "in1Add", True))
         Me.CheckBox2.Location = New System.Drawing.Point(228, 79)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(15, 14)
@@ -214,7 +214,7 @@ Partial Class count_config
         'CheckBox1
         '
         Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CountsBindingSource, "accessAdd", True))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CountsBindingSource, "accessAdd", True))
         Me.CheckBox1.Location = New System.Drawing.Point(228, 53)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(15, 14)
@@ -465,7 +465,7 @@ Partial Class count_config
         'Count_hidtory_ck
         '
         Me.Count_hidtory_ck.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Count_hidtory_ck.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.CountsBindingSource, "count_history", True))
+        Me.Count_hidtory_ck.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.CountsBindingSource, "count_history", True))
         Me.Count_hidtory_ck.Location = New System.Drawing.Point(15, 100)
         Me.Count_hidtory_ck.Name = "Count_hidtory_ck"
         Me.Count_hidtory_ck.Size = New System.Drawing.Size(121, 24)

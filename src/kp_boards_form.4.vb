@@ -1,7 +1,7 @@
 Partial Public Class kp_Boards_form
     Inherits System.Windows.Forms.Form
 
-    Private Sub kp_Boards_form_Load(sender As Object, e As EventArgs)
+    Private Sub kp_Boards_form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         KPZonesTableAdapter.Fill(Me.KP_BoardsDataSet.KPZones)
         BoardsTableAdapter1.Fill(Me.KP_BoardsDataSet.Boards)
         ' Settings must have at least one row. SysType picks which buttons and grid columns apply:

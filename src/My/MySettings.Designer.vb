@@ -183,5 +183,19 @@ Namespace My
                 Return CType(Me("SMS_SettingConnectionString"),String)
             End Get
         End Property
+        
+        'On a machine that is not Windows: the folder that stands for drive C:, which holds the
+        'program's fixed folders (C:\garnonor, C:\KPCgate, ...). Empty: the folder C beside the program.
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property DriveC() As String
+            Get
+                Return CType(Me("DriveC"),String)
+            End Get
+            Set
+                Me("DriveC") = value
+            End Set
+        End Property
     End Class
 End Namespace

@@ -10,8 +10,9 @@ CREATE TABLE `CurrentSite` (
   `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
   `CurrentSitePath` TEXT,
   `Currentsitecode` TEXT,
-  `usemultisites` BOOLEAN,
+  `usemultisites` BOOLEAN DEFAULT 0,
   `CurrentSiteName` TEXT,
   `currentport` TEXT,
   `currentinterfacedir` TEXT
 );
+INSERT INTO `CurrentSite` (`CurrentSitePath`, `Currentsitecode`, `usemultisites`, `CurrentSiteName`, `currentport`, `currentinterfacedir`) VALUES ('c:\garnonor', '000', 0, 'Current Site', '1', 'C:\KPCgate');

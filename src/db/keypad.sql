@@ -10,12 +10,12 @@ CREATE TABLE `codes` (
   `Start` TEXT,
   `maxcnt` INTEGER,
   `currentcnt` INTEGER,
-  `VIP` BOOLEAN,
+  `VIP` BOOLEAN DEFAULT 0,
   `Nontenant` TEXT,
   `Account` TEXT,
-  `custom_msg` BOOLEAN,
-  `track` BOOLEAN,
-  `Codice_enabled` BOOLEAN
+  `custom_msg` BOOLEAN DEFAULT 0,
+  `track` BOOLEAN DEFAULT 0,
+  `Codice_enabled` BOOLEAN DEFAULT 0
 );
 CREATE TABLE `changes` (
   `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -31,7 +31,7 @@ CREATE TABLE `changes` (
   `start` TEXT,
   `maxcnt` INTEGER,
   `currentcnt` INTEGER,
-  `VIP` BOOLEAN,
+  `VIP` BOOLEAN DEFAULT 0,
   `Nontenant` TEXT
 );
 CREATE TABLE `Account` (
@@ -49,7 +49,7 @@ CREATE TABLE `Account` (
   `monthly_fee` TEXT,
   `balance` TEXT,
   `start_date` DATETIME,
-  `billing_cycle_on_first` BOOLEAN,
+  `billing_cycle_on_first` BOOLEAN DEFAULT 0,
   `Grace_days` INTEGER,
   `late_fee` TEXT,
   `master_unit` TEXT
@@ -71,7 +71,7 @@ CREATE TABLE `OnSite` (
   `Count` INTEGER,
   `UserName` TEXT,
   `Unit` TEXT,
-  `VIP` BOOLEAN
+  `VIP` BOOLEAN DEFAULT 0
 );
 CREATE TABLE `TempTZ` (
   `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -85,7 +85,7 @@ CREATE TABLE `TempTZ` (
   `Start` TEXT,
   `maxcnt` INTEGER,
   `currentcnt` INTEGER,
-  `VIP` BOOLEAN,
+  `VIP` BOOLEAN DEFAULT 0,
   `TZtemp` TEXT,
   `expireTZ` DATETIME
 );

@@ -91,9 +91,10 @@ Public Class LocalDatabaseTests
     ' WHERE clause bound in the wrong order finds no row and throws.
     <Theory, MemberData(NameOf(Databases))>
     Public Sub Adapters_save_and_read_back_every_column(dsType As Type, database As String, tables As String())
-        TestSite.Create()
+        Dim dir As String = TestSite.Create()
         Dim ds As DataSet = Activator.CreateInstance(dsType)
         For Each table As DataTable In TablesOf(ds, tables)
+            TestSite.Execute(dir, database, "DELETE FROM [" & table.TableName & "]")
             Dim ta As Object = NewAdapter(ds, table)
             Assert.Equal(0, ta.Fill(table))
             Dim row As DataRow = table.NewRow()
@@ -126,10 +127,11 @@ Public Class LocalDatabaseTests
 
     <Theory, MemberData(NameOf(Databases))>
     Public Sub UpdateAll_saves_the_changes_of_every_table(dsType As Type, database As String, tables As String())
-        TestSite.Create()
+        Dim dir As String = TestSite.Create()
         Dim ds As DataSet = Activator.CreateInstance(dsType)
         Dim tam As Object = NewManager(ds, tables)
         For Each table As DataTable In TablesOf(ds, tables)
+            TestSite.Execute(dir, database, "DELETE FROM [" & table.TableName & "]")
             Dim row As DataRow = table.NewRow()
             SetAll(row, 0)
             table.Rows.Add(row)
@@ -160,7 +162,6 @@ Public Class LocalDatabaseTests
     <Fact>
     Public Sub UpdateAll_rolls_back_every_table_when_one_row_conflicts()
         Dim dir As String = TestSite.Create()
-        TestSite.Execute(dir, "KP_Boards.mdb", "INSERT INTO counts (lotmax) VALUES (100)")
         Dim ds As New GarnoNor.KP_BoardsDataSet()
         Dim tam As Object = NewManager(ds)
         tam.countsTableAdapter.Fill(ds.counts)
@@ -170,7 +171,7 @@ Public Class LocalDatabaseTests
         ds.Boards.Rows.Add(board)
         ds.counts.Rows(0)("lotmax") = 120
         Assert.Throws(Of DBConcurrencyException)(Sub() tam.UpdateAll(ds))
-        Assert.Equal(0, tam.BoardsTableAdapter.Fill(ds.Boards))
+        Assert.Equal(1, tam.BoardsTableAdapter.Fill(ds.Boards)) ' the new site's board only
         Assert.True(ds.HasChanges())
         tam.countsTableAdapter.Fill(ds.counts)
         Assert.Equal(150, ds.counts.Rows(0)("lotmax"))

@@ -25,6 +25,10 @@ Public Module TestSite
             End Using
         Next
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+        ' The folder that stands for drive C: (C:\garnonor, C:\KPCgate) on this machine.
+        Directory.CreateDirectory(Path.Combine(dir, "C", "garnonor"))
+        Directory.CreateDirectory(Path.Combine(dir, "C", "kpcgate"))
+        GarnoNor.My.MySettings.Default.DriveC = Path.Combine(dir, "C")
         Return dir
     End Function
 

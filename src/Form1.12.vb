@@ -432,7 +432,7 @@ break:
                                 ' under the tenant-tracking setting. Other codes notify only when
                                 ' all events are sent. The other statuses repeat this pattern.
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         send_msg_chk_d = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Access Granted " + kptime
                                         send_notification(Now, entryexit, send_msg_chk_d)
@@ -620,7 +620,7 @@ update_count:
                                 '*************Play a file for the tenant tracking*****************
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         msg = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Vacant Unit " + kptime
                                         send_notification(Now, entryexit, msg)
@@ -660,7 +660,7 @@ update_count:
 
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         send_msg_chk_d = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Payment Due, Access " + kptime
                                         send_notification(Now, entryexit, send_msg_chk_d)
@@ -680,7 +680,7 @@ update_count:
                                 testcode = "Locked Out"
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         msg = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Locked Out " + kptime
                                         send_notification(Now, entryexit, msg)
@@ -717,7 +717,7 @@ update_count:
                                 testcode = "Auto Expired"
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         msg = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Auto Expired " + kptime
                                         send_notification(Now, entryexit, msg)
@@ -777,7 +777,7 @@ update_count:
                                 testcode = "Area Violation"
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         msg = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Area Violation " + kptime
                                         send_notification(Now, entryexit, msg)
@@ -814,7 +814,7 @@ update_count:
                                 testcode = "Time Violation"
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         msg = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Time Violation " + kptime
                                         send_notification(Now, entryexit, msg)
@@ -1046,7 +1046,7 @@ stat_ok1:
 
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         send_msg_chk_d = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Latch Code " + kptime
                                         send_notification(Now, entryexit, send_msg_chk_d)
@@ -1064,7 +1064,7 @@ stat_ok1:
 
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         send_msg_chk_d = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Not Active " + kptime
                                         send_notification(Now, entryexit, send_msg_chk_d)
@@ -1346,7 +1346,7 @@ stat_ok1:
 
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         send_msg_chk_d = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Not Armed " + kptime
                                         send_notification(Now, entryexit, send_msg_chk_d)
@@ -1375,7 +1375,7 @@ stat_ok1:
 
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         send_msg_chk_d = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " PassBack, Denied " + kptime
                                         send_notification(Now, entryexit, send_msg_chk_d)
@@ -1416,7 +1416,7 @@ stat_ok1:
 
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         send_msg_chk_d = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " PassBack, Access " + kptime
                                         send_notification(Now, entryexit, send_msg_chk_d)
@@ -1481,7 +1481,7 @@ stat_ok1:
 
                                 kpcsearch = "code = '" + LTrim(code) + "' and track = 'true'"
                                 If KeypadDataSet.codes.Select(kpcsearch).Length > 0 Then
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                     If send_tenant_tracking Or All_events_send Then
                                         send_msg_chk_d = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(user_name) + " Payment Due, Denied " + kptime
                                         send_notification(Now, entryexit, send_msg_chk_d)

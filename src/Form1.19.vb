@@ -259,7 +259,7 @@ Partial Public Class Form1
                                 ' cases call Play without a local Try, so there the exception
                                 ' reaches the outer Catch and nothing after it in that event runs.
                                 Try
-                                    My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                    My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 Catch ex As Exception
                                     STAT_lab2 = "Missing Tracking Audio File"
                                 End Try
@@ -433,7 +433,7 @@ EXIT1:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Vacant Unit " + use_time
 
@@ -470,7 +470,7 @@ EXIT1:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Payment Due, Access " + use_time
 
@@ -491,7 +491,7 @@ EXIT1:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Locked Out " + use_time
 
@@ -528,7 +528,7 @@ EXIT1:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Auto Expired " + use_time
 
@@ -585,7 +585,7 @@ EXIT1:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Area Violation " + use_time
 
@@ -621,7 +621,7 @@ EXIT1:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Time Violation " + use_time
 
@@ -826,7 +826,7 @@ VALOUT:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Latch Code " + use_time
 
@@ -845,7 +845,7 @@ VALOUT:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Not Active " + use_time
 
@@ -1191,7 +1191,7 @@ VALOUT:
                             access_message = "Not Armed"
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Not Armed " + use_time
 
@@ -1215,7 +1215,7 @@ VALOUT:
                             access_message = "PassBack, Denied"
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " PassBack, Denied " + use_time
 
@@ -1251,7 +1251,7 @@ VALOUT:
                             access_message = "PassBack, Access"
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " PassBack, Access " + use_time
 
@@ -1317,7 +1317,7 @@ VALOUT:
 
                             'checks codes for tracking
                             If KeypadDataSet.codes.Select("code = '" & LTrim(code) & "' and track = 'true'").Length > 0 Then
-                                My.Computer.Audio.Play("C:\garnonor\Ring10.wav", AudioPlayMode.Background)
+                                My.Computer.Audio.Play(MachinePath("C:\garnonor\Ring10.wav"), AudioPlayMode.Background)
                                 If send_tenant_tracking = True Or all_events_send = True Then
                                     Dim subject As String = "Tenant Tracking : Unit: " + Trim(unit) + " Name: " + Trim(name) + " Payment Due, Denied " + use_time
 

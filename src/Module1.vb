@@ -288,13 +288,19 @@ Module Module1
     Public data_Path As String = ""
     ''' <summary>
     ''' The program's fixed Windows paths (C:\garnonor, c:\kpcgate\update.xml, ...) on this machine. On
-    ''' Windows a path is returned as it is. Elsewhere the drive is the folder in the setting DriveC,
-    ''' \ becomes the path separator and the rest is taken in lower case, as Windows ignores case.
+    ''' Windows a path is returned as it is. Elsewhere the drive is the folder in the setting DriveC (by
+    ''' default the folder C beside the program), \ separates the names, and, as Windows ignores the
+    ''' case of names, each name takes the case of a file or folder of that name that is there.
     ''' </summary>
     Public Function MachinePath(ByVal windowsPath As String) As String
         If Path.DirectorySeparatorChar = "\"c OrElse windowsPath Like "[A-Za-z]:*" = False Then Return windowsPath
-        Dim drive As String = My.Settings.DriveC
-        If drive = "" Then drive = Path.Combine(My.Application.Info.DirectoryPath, "C")
-        Return drive & windowsPath.Substring(2).Replace("\"c, "/"c).ToLowerInvariant()
+        Dim result As String = My.Settings.DriveC
+        If result = "" Then result = Path.Combine(My.Application.Info.DirectoryPath, "C")
+        For Each part As String In windowsPath.Substring(2).Split({"\"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim found As String = Nothing
+            If Directory.Exists(result) Then found = Directory.GetFileSystemEntries(result).FirstOrDefault(Function(f) String.Equals(Path.GetFileName(f), part, StringComparison.OrdinalIgnoreCase))
+            result = If(found, Path.Combine(result, part))
+        Next
+        Return result
     End Function
 End Module

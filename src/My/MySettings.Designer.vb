@@ -147,7 +147,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("https://api.callcenter.example/CCWs_3.5/CallCenterWs.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/CCWs_3.5/CallCenterWs.asmx")>  _
         Public ReadOnly Property GarnoNor_net_syderio_api_CallCenterWs() As String
             Get
                 Return CType(Me("GarnoNor_net_syderio_api_CallCenterWs"),String)

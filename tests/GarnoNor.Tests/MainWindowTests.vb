@@ -15,7 +15,7 @@ Public Class MainWindowTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        GarnoNor.My.MyProject.Forms.Form1.Dispose()
+        TestSite.CloseMainWindow()
     End Sub
 
     <Fact>

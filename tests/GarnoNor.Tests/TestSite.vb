@@ -4,11 +4,10 @@ Imports System.Diagnostics
 ' with Debian's sqlite3, as the start script does, and points |DataDirectory| at it.
 Public Module TestSite
 
-    Public ReadOnly Property SchemaDir As String
-        Get
-            Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db")
-        End Get
-    End Property
+    ' The folder of the tests and of the program's files (the runner's own folder may differ).
+    Public ReadOnly Property AppDir As String = Path.GetDirectoryName(GetType(TestSite).Assembly.Location)
+
+    Public ReadOnly Property SchemaDir As String = Path.Combine(AppDir, "db")
 
     Public Function Create() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "garnonor-test-" & Guid.NewGuid().ToString("N"))
@@ -28,6 +27,7 @@ Public Module TestSite
         ' The folder that stands for drive C: (C:\garnonor, C:\KPCgate) on this machine.
         Directory.CreateDirectory(Path.Combine(dir, "C", "garnonor"))
         Directory.CreateDirectory(Path.Combine(dir, "C", "kpcgate"))
+        File.Copy(Path.Combine(AppDir, "Resources", "Ring10.wav"), Path.Combine(dir, "C", "garnonor", "Ring10.wav"))
         GarnoNor.My.MySettings.Default.DriveC = Path.Combine(dir, "C")
         Return dir
     End Function
@@ -40,5 +40,12 @@ Public Module TestSite
                 cmd.ExecuteNonQuery()
             End Using
         End Using
+    End Sub
+
+    ' Closes the main window as the program's Exit does: the tray icon goes first, then the window.
+    Public Sub CloseMainWindow()
+        Dim form As GarnoNor.Form1 = GarnoNor.My.MyProject.Forms.Form1
+        form.NotifyIcon.Visible = False
+        form.Dispose()
     End Sub
 End Module

@@ -23,7 +23,7 @@ Partial Public Class Form1
         ' Manual override jumps past the change check, so the same command is resent on every
         ' call, without a log entry.
         If full_manual_stat = 1 Then
-            If full_sign_stat = True Then
+            If full_sign_stat = 1 Then
                 GoTo full_sign_on
             ElseIf full_sign_stat = False Then
                 GoTo full_sign_off
@@ -38,7 +38,7 @@ Partial Public Class Form1
                 msg_flg2 = 0
                 msglog("", "", "", "", "", "", "GarnoNor", "Full Sign 'On'")
 full_sign_on:
-                full_sign_stat = True
+                full_sign_stat = 1
                 counts.sign_status_cb.ForeColor = Color.Red
                 KP_BoardsDataSet.counts.Rows(0)("full_sign_stat") = full_sign_stat
                 ' Slots with no board row keep 255.
@@ -62,7 +62,7 @@ full_sign_on:
                 comm_poll_TimerEventProcessor(Me, Nothing)
             End If
         ElseIf (KP_BoardsDataSet.counts.Rows(0)("total1") <= KP_BoardsDataSet.counts.Rows(0)("fulloff")) Then
-            If full_sign_stat = True Then
+            If full_sign_stat = 1 Then
                 STAT_lab2 = "SYS-MAN On-Line"
                 msg_flg2 = 0
                 msglog("", "", "", "", "", "", "GarnoNor", "Full Sign 'Off'")

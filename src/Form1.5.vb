@@ -857,6 +857,7 @@ JumpTempTZ:
                     ' This case is driven by QuickBooksTimer, not the file watcher, so no filter
                     ' is set.
                     QuickBooksTimer.Enabled = True
+                    quickbooks_btn.Visible = True
                     msglog("", "", "", "", "", "", "GarnoNor", "QuickBooks Interface")
                 Case "Self Storage Manager"
                     FileWatcher.Filter = "update.dta"

@@ -73,7 +73,14 @@ Partial Public Class Form1
         ' An empty export is taken as one not yet written, not as every tenant moving out.
         If recs.Count = 0 Then Exit Sub
         import_written = written
+        ImportRecords(recs)
+    End Sub
 
+    ''' <summary>
+    ''' Brings the tenant records of one read of the management software (the export file, or
+    ''' QuickBooks) into codes as FileWatcher_Changed tells, and saves codes and the changes queue.
+    ''' </summary>
+    Private Sub ImportRecords(ByVal recs As List(Of String()))
         Dim s As DataRow = GarnoNorSettingsDataSet.Settings.Rows(0)
 
         ' The import owns the tenant codes only. TEMP, DELQ and VISIT codes, the company unit's
@@ -139,8 +146,8 @@ Partial Public Class Form1
                 row = KeypadDataSet.codes.NewRow
                 row("TZ") = s("DefaultTimeZone")
                 row("AccessZone") = s("DefaultAccessZone")
-                row("Expire") = Format(s("DefaulrExpire"), "MM/dd/yy")
-                row("Start") = Format(s("DefaultStart"), "MM/dd/yy")
+                If Not IsDBNull(s("DefaulrExpire")) Then row("Expire") = Format(s("DefaulrExpire"), "MM/dd/yy")
+                If Not IsDBNull(s("DefaultStart")) Then row("Start") = Format(s("DefaultStart"), "MM/dd/yy")
                 row("maxcnt") = 999
                 row("currentcnt") = 1
                 row("VIP") = False
@@ -211,8 +218,11 @@ Partial Public Class Form1
     Private Sub ImportApply(ByVal r As DataRow, ByVal f() As String)
         Dim added As Boolean = r.RowState = DataRowState.Detached
         Dim old_code As String = r("code").ToString
+        ' A record of nine fields (QuickBooks) also gives the account, start and expire.
+        Dim more As Boolean = f.Length > 6
         If Not added And old_code = f(1) And r("name").ToString = f(2) And r("status").ToString = f(3) _
-            And (f(4) = "" Or r("TZ").ToString = f(4)) And (f(5) = "" Or r("AccessZone").ToString = f(5)) Then Exit Sub
+            And (f(4) = "" Or r("TZ").ToString = f(4)) And (f(5) = "" Or r("AccessZone").ToString = f(5)) _
+            And (Not more OrElse (r("Account").ToString = f(6) And r("Start").ToString = f(7) And r("Expire").ToString = f(8))) Then Exit Sub
         If Not added And old_code <> f(1) Then
             ImportQueue(r, "0")
             ImportDropTempTZ(old_code)
@@ -223,6 +233,11 @@ Partial Public Class Form1
         r("status") = f(3)
         If f(4) <> "" Then r("TZ") = f(4)
         If f(5) <> "" Then r("AccessZone") = f(5)
+        If more Then
+            r("Account") = f(6)
+            r("Start") = f(7)
+            r("Expire") = f(8)
+        End If
         If added Then
             KeypadDataSet.codes.Rows.Add(r)
             ImportLog(f(0), f(2), f(1), "Added Record")

@@ -50,10 +50,10 @@ Partial Public Class Form1
             ' A connection string that uses |DataDirectory| resolves against this path, so it has
             ' to be set before the table adapters below are filled. Sites and currentsite were
             ' filled before it.
-            AppDomain.CurrentDomain.SetData("DataDirectory", Me.SitesDataSet.currentsite.Rows(0).Item("currentsitepath").ToString)
+            AppDomain.CurrentDomain.SetData("DataDirectory", MachinePath(Me.SitesDataSet.currentsite.Rows(0).Item("currentsitepath").ToString))
             interface_dir = Me.SitesDataSet.currentsite.Rows(0).Item("currentinterfacedir")
             data_Path = Path.GetFullPath(Me.SitesDataSet.currentsite.Rows(0).Item("currentsitepath").ToString)
-            FileWatcher.Path = interface_dir
+            FileWatcher.Path = MachinePath(interface_dir)
             CommandLine = Command()
             If CommandLine <> "" Then
                 CurrentSiteNameComboBox.Visible = False
@@ -88,10 +88,10 @@ Partial Public Class Form1
                             Case Else
                                 sqlQueryTimer.Interval = 5000
                         End Select
-                        AppDomain.CurrentDomain.SetData("DataDirectory", Me.SitesDataSet.Sites.Rows(j).Item("site_path").ToString)
+                        AppDomain.CurrentDomain.SetData("DataDirectory", MachinePath(Me.SitesDataSet.Sites.Rows(j).Item("site_path").ToString))
                         interface_dir = Me.SitesDataSet.Sites.Rows(j).Item("site_interfacedir").ToString
                         data_Path = Path.GetFullPath(Me.SitesDataSet.Sites.Rows(j).Item("site_path").ToString)
-                        FileWatcher.Path = interface_dir
+                        FileWatcher.Path = MachinePath(interface_dir)
                         Me.Text = Me.Text + "       " + Me.SitesDataSet.Sites.Rows(j).Item("site_name").ToString
                         ContextMenuStripNotifyIcon.Items(0).Text = "KP-Control"
                         NotifyIcon.Text = "KP-Control: " + Me.SitesDataSet.Sites.Rows(j).Item("site_name").ToString
@@ -108,10 +108,10 @@ Partial Public Class Form1
             ' interface directory fails to open it. Any exception here, including a missing
             ' directory, is treated as "already running" and ends the process with exit code 0.
             Try
-                If File.Exists(interface_dir & "\isrunning.ralriro") Then
-                    isrunning_ptr = File.Open(interface_dir & "\isrunning.ralriro", FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                If File.Exists(MachinePath(interface_dir & "\isrunning.ralriro")) Then
+                    isrunning_ptr = File.Open(MachinePath(interface_dir & "\isrunning.ralriro"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
                 Else
-                    isrunning_ptr = File.Open(interface_dir & "\isrunning.ralriro", FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
+                    isrunning_ptr = File.Open(MachinePath(interface_dir & "\isrunning.ralriro"), FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
                 End If
             Catch ex As Exception
                 Me.Visible = False

@@ -23,7 +23,7 @@ Public Class Sites
             ' The previous DataDirectory is kept in datadir and restored in Button1_Click when no
             ' restart is needed.
             datadir = AppDomain.CurrentDomain.GetData("DataDirectory")
-            AppDomain.CurrentDomain.SetData("DataDirectory", "C:\garnonor")
+            AppDomain.CurrentDomain.SetData("DataDirectory", MachinePath("C:\garnonor"))
             Me.SitesTableAdapter.Fill(Me.SitesDataSet.Sites)
             Me.CurrentSiteTableAdapter.Fill(Me.SitesDataSet.CurrentSite)
 
@@ -77,18 +77,18 @@ Public Class Sites
 
                     ' Creating the backup subfolder also creates Site_path itself, so the copies
                     ' below have a target folder.
-                    System.IO.Directory.CreateDirectory(Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path") & "\garnonor Backup")
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles("c:\garnonor\db_files", FileIO.SearchOption.SearchTopLevelOnly, "*.mdb")
+                    System.IO.Directory.CreateDirectory(MachinePath(Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path") & "\garnonor Backup"))
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(MachinePath("c:\garnonor\db_files"), FileIO.SearchOption.SearchTopLevelOnly, "*.mdb")
                         ' CopyFile does not overwrite. An existing file throws, which lands in the
                         ' duplicate-site message, and any remaining files are not copied.
-                        My.Computer.FileSystem.CopyFile(foundFile, Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path").ToString + "\" + System.IO.Path.GetFileName(foundFile))
+                        My.Computer.FileSystem.CopyFile(foundFile, MachinePath(Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path").ToString + "\") + System.IO.Path.GetFileName(foundFile))
                     Next
                     ' KPCgate must exist before the .bat files are copied into it.
-                    My.Computer.FileSystem.CreateDirectory("C:\GarnoNor\Sites\" + Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("site_code").ToString + "\KPCgate")
+                    My.Computer.FileSystem.CreateDirectory(MachinePath("C:\GarnoNor\Sites\" + Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("site_code").ToString + "\KPCgate"))
 
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles("c:\garnonor\db_files", FileIO.SearchOption.SearchTopLevelOnly, "*.bat")
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(MachinePath("c:\garnonor\db_files"), FileIO.SearchOption.SearchTopLevelOnly, "*.bat")
 
-                        My.Computer.FileSystem.CopyFile(foundFile, Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path").ToString + "\KPCgate\" + System.IO.Path.GetFileName(foundFile))
+                        My.Computer.FileSystem.CopyFile(foundFile, MachinePath(Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path").ToString + "\KPCgate\") + System.IO.Path.GetFileName(foundFile))
 
                     Next
 
@@ -104,16 +104,16 @@ Public Class Sites
                     Dim oldpath As String = Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path")
                     Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path") = "C:\GarnoNor\Sites\" + Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("site_code").ToString
                     Try
-                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(oldpath, FileIO.SearchOption.SearchTopLevelOnly, "*.mdb")
-                            My.Computer.FileSystem.CopyFile(foundFile, Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path").ToString + "\" + System.IO.Path.GetFileName(foundFile))
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(MachinePath(oldpath), FileIO.SearchOption.SearchTopLevelOnly, "*.mdb")
+                            My.Computer.FileSystem.CopyFile(foundFile, MachinePath(Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path").ToString + "\") + System.IO.Path.GetFileName(foundFile))
                         Next
-                        My.Computer.FileSystem.CreateDirectory("C:\GarnoNor\Sites\" + Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("site_code").ToString + "\KPCgate")
-                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(oldpath + "\kpcgate", FileIO.SearchOption.SearchTopLevelOnly, "*.bat")
-                            My.Computer.FileSystem.CopyFile(foundFile, Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path").ToString + "\KPCgate\" + System.IO.Path.GetFileName(foundFile))
+                        My.Computer.FileSystem.CreateDirectory(MachinePath("C:\GarnoNor\Sites\" + Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("site_code").ToString + "\KPCgate"))
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(MachinePath(oldpath + "\kpcgate"), FileIO.SearchOption.SearchTopLevelOnly, "*.bat")
+                            My.Computer.FileSystem.CopyFile(foundFile, MachinePath(Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path").ToString + "\KPCgate\") + System.IO.Path.GetFileName(foundFile))
                         Next
 
                         'additional files in dat_files folder are not copied: comm enabled file, log_print.dat file
-                        My.Computer.FileSystem.DeleteDirectory(oldpath, FileIO.DeleteDirectoryOption.DeleteAllContents)
+                        My.Computer.FileSystem.DeleteDirectory(MachinePath(oldpath), FileIO.DeleteDirectoryOption.DeleteAllContents)
                     Catch ex As Exception
                         MsgBox("Renaming Site error.")
                     End Try
@@ -261,7 +261,7 @@ Public Class Sites
                     Form1.SitesTableAdapter.Fill(Form1.SitesDataSet.Sites)
 
                     ' DataDirectory points at the new current site's folder before the exit.
-                    AppDomain.CurrentDomain.SetData("DataDirectory", Me.SitesDataSet.CurrentSite.Rows(0)("currentsitepath").ToString())
+                    AppDomain.CurrentDomain.SetData("DataDirectory", MachinePath(Me.SitesDataSet.CurrentSite.Rows(0)("currentsitepath").ToString()))
                     Form1.CurrentSiteNameComboBox.Text = SitesDataSet.CurrentSite.Rows(0)("currentsitename")
 
                     comm_poll_Timer.Enabled = False

@@ -301,6 +301,7 @@ Module Module1
             If Directory.Exists(result) Then found = Directory.GetFileSystemEntries(result).FirstOrDefault(Function(f) String.Equals(Path.GetFileName(f), part, StringComparison.OrdinalIgnoreCase))
             result = If(found, Path.Combine(result, part))
         Next
+        If windowsPath.EndsWith("\") Then result &= Path.DirectorySeparatorChar
         Return result
     End Function
 End Module

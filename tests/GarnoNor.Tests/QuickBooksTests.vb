@@ -10,7 +10,7 @@ Public Class QuickBooksTests
 
     Public Sub New()
         TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET ManagementSoftware = 'QuickBooks'")
-        TestSite.Execute(dir, "QuickBooks.db", File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "QuickBooks", "Customer.sql")))
+        TestSite.Execute(dir, "QuickBooks.db", File.ReadAllText(Path.Combine(TestSite.AppDir, "QuickBooks", "Customer.sql")))
         DataSource(Path.Combine(dir, "QuickBooks.db"))
     End Sub
 
@@ -22,7 +22,7 @@ Public Class QuickBooksTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        GarnoNor.My.MyProject.Forms.Form1.Dispose()
+        TestSite.CloseMainWindow()
     End Sub
 
     ' A customer: unit, gate code (job description), name, active, total balance, grace days,

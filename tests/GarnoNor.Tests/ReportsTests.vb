@@ -32,7 +32,7 @@ Public Class ReportsTests
         guard.Dispose()
         MyProject.Forms.count_history.Dispose()
         MyProject.Forms.counts.Dispose()
-        MyProject.Forms.Form1.Dispose()
+        TestSite.CloseMainWindow()
         Assert.Empty(boxes)
     End Sub
 

@@ -14,7 +14,7 @@ Public Class SitesTests
     Private WithEvents messageCloser As New Timer With {.Interval = 50}
 
     Public Sub New()
-        Run("rmdir C/garnonor && ln -s .. C/garnonor && mkdir db_files && for f in *.mdb; do [ $f = Sites.mdb ] || cp $f db_files; done")
+        Run("mkdir db_files && for f in *.mdb; do [ $f = Sites.mdb ] || cp $f db_files; done")
         TestSite.Execute(dir, "Sites.mdb", "UPDATE CurrentSite SET usemultisites = 1")
         Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Path.Combine(dir, "desktop"))
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(dir, "config"))
@@ -26,7 +26,7 @@ Public Class SitesTests
         Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Nothing)
         GarnoNor.My.MyProject.Forms.Sites = Nothing
-        GarnoNor.My.MyProject.Forms.Form1.Dispose()
+        TestSite.CloseMainWindow()
         GarnoNor.isrunning_ptr?.Close()
     End Sub
 
@@ -39,8 +39,8 @@ Public Class SitesTests
                       End Sub)
         For Each code As String In {"001", "002"}
             Assert.Equal(Directory.GetFiles(Path.Combine(dir, "db_files")).Select(AddressOf Path.GetFileName).OrderBy(Function(f) f),
-                         Directory.GetFiles(Path.Combine(dir, "sites", code)).Select(AddressOf Path.GetFileName).OrderBy(Function(f) f))
-            Assert.True(Directory.Exists(Path.Combine(dir, "sites", code, "kpcgate")))
+                         Directory.GetFiles(Path.Combine(dir, "Sites", code)).Select(AddressOf Path.GetFileName).OrderBy(Function(f) f))
+            Assert.True(Directory.Exists(Path.Combine(dir, "Sites", code, "KPCgate")))
         Next
         Assert.Equal({"001", "002"}, SiteCodes())
         Dim exec As String = "Exec=mono """ & Path.Combine(dir, "C", "garnonor", "garnonor.exe") & """ 002"
@@ -56,7 +56,7 @@ Public Class SitesTests
                           Click(sites.SitesDataGridView, 4, 1)
                       End Sub)
         ' The program in the test's folder, which stands for C:\garnonor, as the start script lays it out.
-        Run("cd '" & AppDomain.CurrentDomain.BaseDirectory & "' && cp *.dll '" & dir & "' && cp GarnoNor.exe '" & dir & "/garnonor.exe' && cp GarnoNor.exe.config '" & dir & "/garnonor.exe.config'")
+        Run("cd '" & TestSite.AppDir & "' && cp *.dll '" & dir & "' && cp GarnoNor.exe '" & dir & "/garnonor.exe' && cp GarnoNor.exe.config '" & dir & "/garnonor.exe.config'")
         Dim exec As String = File.ReadAllLines(Path.Combine(dir, "desktop", "South - 002.desktop")).Single(Function(l) l.StartsWith("Exec=")).Substring(5)
         Using program As Process = Process.Start(New ProcessStartInfo("sh") With {.UseShellExecute = False, .RedirectStandardInput = True})
             program.StandardInput.WriteLine("exec " & exec & " >/dev/null 2>&1")
@@ -84,9 +84,9 @@ Public Class SitesTests
                           sites.SitesBindingNavigatorSaveItem.PerformClick()
                       End Sub)
         Assert.Equal({"005"}, SiteCodes())
-        Assert.False(Directory.Exists(Path.Combine(dir, "sites", "001")))
+        Assert.False(Directory.Exists(Path.Combine(dir, "Sites", "001")))
         Assert.Equal("Pat", Scalar("005", "keypad.mdb", "SELECT name FROM codes WHERE code = '1234'"))
-        Assert.True(Directory.Exists(Path.Combine(dir, "sites", "005", "kpcgate")))
+        Assert.True(Directory.Exists(Path.Combine(dir, "Sites", "005", "KPCgate")))
     End Sub
 
     <Fact>
@@ -118,7 +118,7 @@ Public Class SitesTests
     End Function
 
     Private Function Scalar(code As String, database As String, sql As String) As Object
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(dir, "sites", code, database))
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(dir, "Sites", code, database))
             cn.Open()
             Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cn)
                 Return cmd.ExecuteScalar()
@@ -128,7 +128,7 @@ Public Class SitesTests
 
     ' A gate code saved on the site, as the main window saves it on that site.
     Private Sub SaveCode(code As String)
-        TestSite.Execute(Path.Combine(dir, "sites", code), "keypad.mdb", "INSERT INTO codes (unit, code, name, status, VIP) VALUES ('  A101', '1234', 'Pat', 'Valid', 0)")
+        TestSite.Execute(Path.Combine(dir, "Sites", code), "keypad.mdb", "INSERT INTO codes (unit, code, name, status, VIP) VALUES ('  A101', '1234', 'Pat', 'Valid', 0)")
     End Sub
 
     Private Function SiteCodes() As String()

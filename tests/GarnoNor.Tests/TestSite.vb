@@ -24,10 +24,13 @@ Public Module TestSite
             End Using
         Next
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
-        ' The folder that stands for drive C: (C:\garnonor, C:\KPCgate) on this machine.
-        Directory.CreateDirectory(Path.Combine(dir, "C", "garnonor"))
+        ' The folder that stands for drive C: on this machine, laid out as the start script lays out
+        ' the program's: C:\garnonor is the site's folder, C:\KPCgate the interface folder.
         Directory.CreateDirectory(Path.Combine(dir, "C", "kpcgate"))
-        File.Copy(Path.Combine(AppDir, "Resources", "Ring10.wav"), Path.Combine(dir, "C", "garnonor", "Ring10.wav"))
+        Using ln As Process = Process.Start("ln", "-s .. """ & Path.Combine(dir, "C", "garnonor") & """")
+            ln.WaitForExit()
+        End Using
+        File.Copy(Path.Combine(AppDir, "Resources", "Ring10.wav"), Path.Combine(dir, "Ring10.wav"))
         GarnoNor.My.MySettings.Default.DriveC = Path.Combine(dir, "C")
         Return dir
     End Function
@@ -43,9 +46,20 @@ Public Module TestSite
     End Sub
 
     ' Closes the main window as the program's Exit does: the tray icon goes first, then the window.
+    ' The link to SYS-MAN and the timers of Module1 end with the program's process; here they are
+    ' made anew for the next test's window.
     Public Sub CloseMainWindow()
         Dim form As GarnoNor.Form1 = GarnoNor.My.MyProject.Forms.Form1
         form.NotifyIcon.Visible = False
         form.Dispose()
+        GarnoNor.Module1.comm_poll_Timer.Dispose()
+        GarnoNor.Module1.comm_poll_Timer = New Timers.Timer()
+        GarnoNor.Module1.commTimer.Dispose()
+        GarnoNor.Module1.commTimer = New Timers.Timer()
+        If GarnoNor.Module1.Client IsNot Nothing Then
+            GarnoNor.Module1.Client.Client.Close()
+            GarnoNor.Module1.Client = Nothing
+        End If
+        If GarnoNor.Module1.comm.IsOpen Then GarnoNor.Module1.comm.Close()
     End Sub
 End Module

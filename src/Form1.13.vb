@@ -107,13 +107,17 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Only a row with a non-empty code overwrites prv_code, prv_Name and prv_unit. Landing on a
-    ''' blank new row keeps the last values that had a code.
+    ''' blank new row keeps the last values that had a code. The row is read, not the bound boxes,
+    ''' which Mono fills only after this event.
     ''' </summary>
     Private Sub Codes_BS_PositionChanged(sender As Object, e As EventArgs) Handles Codes_BS.PositionChanged
-        If TB_code.Text <> "" Then
-            prv_code = TB_code.Text
-            prv_Name = TB_name.Text
-            prv_unit = unit_TB.Text
+        ' Position is -1 while the list is being filled.
+        If Codes_BS.Position < 0 Then Exit Sub
+        Dim r As DataRowView = Codes_BS.Current
+        If r("code").ToString <> "" Then
+            prv_code = r("code").ToString
+            prv_Name = r("name").ToString
+            prv_unit = r("unit").ToString
         End If
     End Sub
 
@@ -596,12 +600,12 @@ Partial Public Class Form1
                 start_search.Visible = True
                 ' The date pickers start at today but unticked, so date terms stay out of the
                 ' filter until the user ticks them.
-                start_search.Text = Today
+                start_search.Value = Today
                 start_search.Checked = False
                 acct_ck.Checked = False
                 TB_expire.Visible = False
                 end_search.Visible = True
-                end_search.Text = Today
+                end_search.Value = Today
                 end_search.Checked = False
                 DateTimePicker2.Visible = False
                 DateTimePicker1.Visible = False

@@ -854,7 +854,9 @@ Partial Public Class Form1
             delete_flg = False
 
             ' The codes table is written here for every path, after the changes queue, so the grid
-            ' edits from any branch are stored together.
+            ' edits from any branch are stored together. ValidateChildren first writes the boxes'
+            ' values to the record, as .NET's EndEdit does and Mono's does not.
+            Me.ValidateChildren()
             Codes_BS.EndEdit()
 
             CodesTableAdapter.Update(KeypadDataSet.codes)

@@ -63,7 +63,7 @@ Partial Public Class Form1
                     If IP_Protocol_Mode = "TCP" Then
                         Client.Client.Close()
                         Client.Client.Dispose()
-                        Client.CommThread.Abort()
+                        Client.IsListening = False
                         ip_connected = False
                         Client = Nothing
                         Server = Nothing

@@ -4,8 +4,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Poll tick. Sends the pending command_byte to SYS-MAN, or, when it is &amp;HC0, the next
     ''' queued change (&amp;HF4) or a plain poll. Download requests (&amp;HC2, &amp;HE9, &amp;HE7),
-    ''' the clock (&amp;HD6) and single relay commands (&amp;HD8, &amp;HD9) go out once and put
-    ''' &amp;HC0 back; every other command stays until the receive handler's answer changes it.
+    ''' the ends of the download phases (&amp;HC6, &amp;HDA, &amp;HF0, &amp;HCA), the clock (&amp;HD6)
+    ''' and single relay commands (&amp;HD8, &amp;HD9) go out once and put &amp;HC0 back; every other
+    ''' command stays until the receive handler's answer changes it.
     ''' </summary>
     Public Sub comm_poll_TimerEventProcessor(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs)
         ' inprogress keeps a slow send (a TCP connect, a CTS wait) from overlapping the next tick.
@@ -84,6 +85,13 @@ Partial Public Class Form1
                     sysman_send(command_byte, New Byte() {Val(r_board), Val(r_relay)})
                     command_byte = &HC0
                     r_cmd_pending = 0
+                Case &HC6, &HDA, &HF0, &HCA
+                    ' The end of a download phase goes out once: at dl_speed the next tick can come
+                    ' before the answer, which would then be handled again for every copy sent. The
+                    ' answer queues what follows; the download watchdog covers a lost one.
+                    Dim c As Byte = command_byte
+                    command_byte = &HC0
+                    sysman_send(c, New Byte() {})
                 Case &HCE
                     ' Board n's byte sits at frame byte 4 + n, where the &HCD answer carries its
                     ' state: boards 1 to 32, then the two SYS-MAN relays.

@@ -1,0 +1,221 @@
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+Imports GarnoNor
+
+' The link to SYS-MAN end to end: the main window started as My.Application starts it, on a new
+' site, whose settings reach SYS-MAN over TCP at 127.0.0.1, where the SYS-MAN stand-in
+' (stubs/SysMan, built beside the tests) runs. The site's SYS-MAN port is set to a free one, so
+' that no other program on this machine (on the new site's 16670) reaches this stand-in.
+Public Class SysManTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = TestSite.Create()
+    Private ReadOnly said As New List(Of String)
+    Private ReadOnly port As Integer = FreePort()
+    Private standin As Process
+    Private form As Form1
+
+    Private Shared Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+    End Function
+
+    Public Sub New()
+        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET Sysman_Port = '" & port & "'")
+        ' Each test is a new start of the program: the link's shared timers and state as a new
+        ' process has them (earlier main windows in this process left their handlers on the timers).
+        comm_poll_Timer = New Timers.Timer
+        commTimer = New Timers.Timer
+        Client = Nothing
+        ip_connected = False
+        online = False
+        downloading = False
+        inprogress = False
+        command_byte = 0
+        DL_mode = 0
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        comm_poll_Timer.Enabled = False
+        commTimer.Enabled = False
+        If Client IsNot Nothing Then
+            Client.IsListening = False
+            Client.Client.Close()
+        End If
+        StopStandIn()
+        If form IsNot Nothing Then
+            form.NotifyIcon.Dispose()
+            form.downloading_Timer.Enabled = False
+            form.Dispose()
+        End If
+    End Sub
+
+    Private Sub StartStandIn()
+        SyncLock said
+            said.Clear()
+        End SyncLock
+        ' The stand-in is built beside the tests (ProjectReference in GarnoNor.Tests.vbproj).
+        Dim psi As New ProcessStartInfo("mono", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SysMan.exe") & " tcp 127.0.0.1 " & port)
+        psi.UseShellExecute = False
+        psi.RedirectStandardInput = True
+        psi.RedirectStandardOutput = True
+        standin = Process.Start(psi)
+        AddHandler standin.OutputDataReceived, Sub(s, e)
+                                                   SyncLock said
+                                                       If e.Data IsNot Nothing Then said.Add(e.Data)
+                                                   End SyncLock
+                                               End Sub
+        standin.BeginOutputReadLine()
+        StandInSaid("listening")
+    End Sub
+
+    Private Sub StopStandIn()
+        If standin Is Nothing OrElse standin.HasExited Then Exit Sub
+        standin.Kill()
+        standin.WaitForExit()
+    End Sub
+
+    ' A line typed at the stand-in: a code entered at a keypad, an event.
+    Private Sub Keypad(ByVal line As String)
+        standin.StandardInput.WriteLine(line)
+        standin.StandardInput.Flush()
+    End Sub
+
+    ' The first line the stand-in printed that starts so, once it has printed it.
+    Private Function StandInSaid(ByVal start As String) As String
+        Dim line As String = Nothing
+        WaitFor(Function()
+                    SyncLock said
+                        line = said.FirstOrDefault(Function(l) l.StartsWith(start))
+                    End SyncLock
+                    Return line IsNot Nothing
+                End Function)
+        Return line
+    End Function
+
+    ' Lets the window run (timers, the link's posted work) until the condition holds.
+    Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 15)
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do Until condition() Or Now > until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+        Assert.True(condition())
+    End Sub
+
+    ' A control of a window by its name, as the user sees it.
+    Private Shared Function Item(ByVal window As Object, ByVal name As String) As Object
+        Return window.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(window)
+    End Function
+
+    ' Starts the main window and waits until it shows SYS-MAN on line. To keep the tests short,
+    ' the program's start delay (Comm_start_timer, 10 s), the off-line time (30 s or more with few
+    ' boards) and the poll interval (2.5 s) are shortened.
+    Private Sub StartProgram()
+        form = GarnoNor.My.MyProject.Forms.Form1
+        Item(form, "Comm_start_timer").Interval = 100
+        form.Show()
+        offline_time = 3000
+        poll_speed = 250
+        WaitFor(Function() form.StatusLabel2.Text = "SYS-MAN On-Line")
+    End Sub
+
+    Private Function LogRows(ByVal message As String) As DataRow()
+        Dim log As New kplogdbDataSet()
+        Call New kplogdbDataSetTableAdapters.logTableAdapter().Fill(log.log)
+        Return log.log.Select("message = '" & message & "'")
+    End Function
+
+    Private Function Logged(ByVal message As String) As Boolean
+        Return form.logDG.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) message.Equals(c.Value)))
+    End Function
+
+    <Fact>
+    Public Sub Goes_online_with_SYS_MAN_reachable()
+        StartStandIn()
+        StartProgram()
+        Assert.Equal("TCP 127.0.0.1", form.StatusLabel3.Text)
+        Assert.Single(LogRows("SYS-MAN On-Line"))
+    End Sub
+
+    <Fact>
+    Public Sub A_code_added_and_saved_on_the_main_window_is_held_by_SYS_MAN()
+        StartStandIn()
+        StartProgram()
+        Item(form, "BindingNavigatorAddNewItem").PerformClick()
+        Item(form, "unit_TB").Text = "A101"
+        Item(form, "TB_code").Text = "4321"
+        Item(form, "TB_name").Text = "Pat"
+        Item(form, "SaveToolStripButton").PerformClick()
+        StandInSaid("holds 4321 unit A101 name Pat")
+        WaitFor(Function() form.KeypadDataSet.changes.Rows.Count = 0)
+    End Sub
+
+    <Fact>
+    Public Sub A_code_entered_at_a_keypad_comes_back_as_an_access_event()
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, status, expire, VIP) VALUES ('A101', '1111', 'Pat', 'Current', '', 0), ('B202', '2222', 'Lee', 'Current', '01/01/20', 0)")
+        ' The codes go to SYS-MAN at the start, as the settings' Download_required asks.
+        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET Download_required = 1")
+        StartStandIn()
+        StartProgram()
+        StandInSaid("codes downloaded 2")
+        Keypad("code 1111")
+        Keypad("code 2222")
+        Keypad("code 9999")
+        WaitFor(Function() LogRows("Invalid Code").Length = 1 And Logged("Invalid Code"))
+        Assert.Equal("Pat", LogRows("Access Granted").Single()("name"))
+        Assert.Equal("Lee", LogRows("Auto Expired").Single()("name"))
+        Assert.Equal("9999", LogRows("Invalid Code").Single()("code"))
+        Assert.True(Logged("Access Granted") And Logged("Auto Expired"))
+        ' The end of the download went out once, so its answer was handled once.
+        Assert.Single(LogRows("Codes Downloaded 2"))
+    End Sub
+
+    <Fact>
+    Public Sub A_relay_command_from_RelayControls_reaches_SYS_MAN()
+        ' The SYS-MAN relay named, as the setup does.
+        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET sm_r1_name = 'Gate'")
+        StartStandIn()
+        StartProgram()
+        Item(form, "Controls_BTN").PerformClick()
+        Dim relays As RelayControls = GarnoNor.My.MyProject.Forms.RelayControls
+        Item(relays, "smr1_select").SelectedItem = "Open Once"
+        Item(relays, "Apply_BTN").PerformClick()
+        ' The last two bytes are the SYS-MAN relays: relay 1 Open Once (2), relay 2 no change (&HD).
+        Assert.EndsWith("-02-0D", StandInSaid("relay commands"))
+        relays.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Counts_move_on_input_events()
+        ' Counts on for the board, from zero as after a counts reset.
+        TestSite.Execute(dir, "KP_Boards.mdb", "UPDATE Boards SET Counts = 1")
+        TestSite.Execute(dir, "KP_Boards.mdb", "UPDATE counts SET total1 = 0, et1 = 0, ei1 = 0")
+        StartStandIn()
+        StartProgram()
+        ' Input 1 (an entry loop) twice at board 1, an entry board.
+        Keypad("event 24")
+        Keypad("event 24")
+        Dim counts As New KP_BoardsDataSet()
+        WaitFor(Function()
+                    Call New KP_BoardsDataSetTableAdapters.countsTableAdapter().Fill(counts.counts)
+                    Return counts.counts.Rows(0)("total1") = 2
+                End Function)
+        Assert.Equal(2, counts.counts.Rows(0)("ei1"))
+    End Sub
+
+    <Fact>
+    Public Sub Goes_offline_when_SYS_MAN_stops_and_online_when_it_returns()
+        StartStandIn()
+        StartProgram()
+        StopStandIn()
+        WaitFor(Function() form.StatusLabel2.Text = "SYS-MAN Off-Line")
+        Assert.False(online)
+        StartStandIn()
+        WaitFor(Function() form.StatusLabel2.Text = "SYS-MAN On-Line")
+        Assert.Equal(2, LogRows("SYS-MAN On-Line").Length)
+    End Sub
+End Class

@@ -17,9 +17,9 @@ Public Class SysManTests
     Private form As Form1
 
     Private Shared Function FreePort() As Integer
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Dim l As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
         l.Start()
-        FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        FreePort = CType(l.LocalEndpoint, System.Net.IPEndPoint).Port
         l.Stop()
     End Function
 
@@ -58,7 +58,7 @@ Public Class SysManTests
             said.Clear()
         End SyncLock
         ' The stand-in is built beside the tests (ProjectReference in GarnoNor.Tests.vbproj).
-        Dim psi As New ProcessStartInfo("mono", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SysMan.exe") & " tcp 127.0.0.1 " & port)
+        Dim psi As New ProcessStartInfo("mono", Path.Combine(TestSite.AppDir, "SysMan.exe") & " tcp 127.0.0.1 " & port)
         psi.UseShellExecute = False
         psi.RedirectStandardInput = True
         psi.RedirectStandardOutput = True

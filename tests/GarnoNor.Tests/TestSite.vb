@@ -57,6 +57,7 @@ Public Module TestSite
         GarnoNor.Module1.commTimer.Dispose()
         GarnoNor.Module1.commTimer = New Timers.Timer()
         If GarnoNor.Module1.Client IsNot Nothing Then
+            GarnoNor.Module1.Client.IsListening = False
             GarnoNor.Module1.Client.Client.Close()
             GarnoNor.Module1.Client = Nothing
         End If

@@ -1,5 +1,5 @@
 Imports System.IO
-Imports System.Data.OleDb
+Imports Mono.Data.Sqlite
 Imports MySql.Data
 Imports MySql.Data.MySqlClient
 Imports Microsoft.Reporting.WinForms
@@ -1800,16 +1800,16 @@ continueEdit:
                                 ' skipped.
                                 If (Me.GarnoNorSettingsDataSet.Settings.Rows(0)("codice_enable_all") = True) Then
                                     Try
-                                        Dim connectionString2 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\keypad.mdb;Jet OLEDB:Database Password = YOUR_DB_PASSWORD;"
-                                        ' Jet queries take positional ? placeholders. The name
+                                        Dim connectionString2 As String = My.Settings.keypadConnectionString
+                                        ' The queries take positional ? placeholders. The name
                                         ' passed to AddWithValue is only a label.
                                         Dim sqlQuery2 As String = "SELECT * FROM codes WHERE code = ?;"
                                         Dim sqlQuery3 As String = "UPDATE codes SET codice_enabled = ? WHERE code = ?"
-                                        Using myConnection2 As OleDbConnection = New OleDbConnection(connectionString2)
+                                        Using myConnection2 As SqliteConnection = New SqliteConnection(connectionString2)
                                             myConnection2.Open()
-                                            Using myCommand2 As OleDbCommand = New OleDbCommand(sqlQuery2, myConnection2)
+                                            Using myCommand2 As SqliteCommand = New SqliteCommand(sqlQuery2, myConnection2)
                                                 myCommand2.Parameters.AddWithValue("@Code", rCode)
-                                                Using myReader2 As OleDbDataReader = myCommand2.ExecuteReader()
+                                                Using myReader2 As SqliteDataReader = myCommand2.ExecuteReader()
                                                     'check to see if we have any rows and read in the values
                                                     If myReader2.HasRows Then
                                                         myReader2.Read() '/* This row will read the first Row found. */
@@ -1830,10 +1830,10 @@ continueEdit:
                                                         rUnit = ItemArray(myReader2.GetOrdinal("unit")).ToString
                                                         rName = ItemArray(myReader2.GetOrdinal("name")).ToString
 
-                                                        ' OleDb binds parameters by position, not by name.
+                                                        ' The ? marks bind parameters by position, not by name.
                                                         ' The values must be added in the order of the ?
                                                         ' marks: the flag first, then the code.
-                                                        Using updateNew2 As New OleDbCommand(sqlQuery3, myConnection2)
+                                                        Using updateNew2 As New SqliteCommand(sqlQuery3, myConnection2)
                                                             updateNew2.Parameters.AddWithValue("@Codice_enabled", True)
                                                             updateNew2.Parameters.AddWithValue("@Code", rCode)
                                                             updateNew2.ExecuteNonQuery()
@@ -2021,14 +2021,14 @@ continueprocess:
 
                         ' The board named by rGate is looked up in KP_Boards.mdb to decide
                         ' whether an exit check applies.
-                        Dim connectionString3 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\KP_Boards.mdb;Jet OLEDB:Database Password = YOUR_DB_PASSWORD;"
+                        Dim connectionString3 As String = My.Settings.KP_BoardsConnectionString
                         Dim sqlQuery As String = "SELECT * FROM Boards WHERE Board = ?;"
 
-                        Using myConnection4 As OleDbConnection = New OleDbConnection(connectionString3)
+                        Using myConnection4 As SqliteConnection = New SqliteConnection(connectionString3)
                             myConnection4.Open()
-                            Using myCommand As OleDbCommand = New OleDbCommand(sqlQuery, myConnection4)
+                            Using myCommand As SqliteCommand = New SqliteCommand(sqlQuery, myConnection4)
                                 myCommand.Parameters.AddWithValue("@Board", rGate)
-                                Using myReader As OleDbDataReader = myCommand.ExecuteReader()
+                                Using myReader As SqliteDataReader = myCommand.ExecuteReader()
                                     'check to see if we have any rows and read in the values
                                     If myReader.HasRows Then
                                         myReader.Read() '/* This row will read the first Row found. */
@@ -2046,7 +2046,7 @@ continueprocess:
                                             '// Check and see if the object is present in the database
                                             Try
 
-                                                Dim connectionString4 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\keypad.mdb;Jet OLEDB:Database Password = YOUR_DB_PASSWORD;"
+                                                Dim connectionString4 As String = My.Settings.keypadConnectionString
                                                 Dim rCodeLocal As String
                                                 ' Codes are left-padded with spaces to ten
                                                 ' characters before the OnSite lookup, so "1234"
@@ -2078,11 +2078,11 @@ continueprocess:
 
                                                 Dim sqlQuery2 As String = "SELECT * FROM OnSite WHERE code = ?;"
 
-                                                Using myConnection2 As OleDbConnection = New OleDbConnection(connectionString4)
+                                                Using myConnection2 As SqliteConnection = New SqliteConnection(connectionString4)
                                                     myConnection2.Open()
-                                                    Using myCommand2 As OleDbCommand = New OleDbCommand(sqlQuery2, myConnection2)
+                                                    Using myCommand2 As SqliteCommand = New SqliteCommand(sqlQuery2, myConnection2)
                                                         myCommand2.Parameters.AddWithValue("@Code", rCodeLocal)
-                                                        Using myReader2 As OleDbDataReader = myCommand2.ExecuteReader()
+                                                        Using myReader2 As SqliteDataReader = myCommand2.ExecuteReader()
                                                             'check to see if we have any rows and read in the values
                                                             If Not myReader2.HasRows Then
                                                                 msg_flg2 = 0

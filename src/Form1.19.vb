@@ -81,7 +81,7 @@ Partial Public Class Form1
                 ' below, while online is already true.
                 If IP_Protocol_Mode = "P2P" Then
                     Dim mysqlconn_p2p As String
-                    mysqlconn_p2p = "server=p2p-db.example; User ID=YOUR_USER_ID; password=YOUR_PASSWORD; database=codice; SslMode=none; Pooling=True; Min Pool Size=0; Max Pool Size=100;"
+                    mysqlconn_p2p = "server=" & My.Settings.P2PServer & "; User ID=YOUR_USER_ID; password=YOUR_PASSWORD; database=codice; SslMode=none; Pooling=True; Min Pool Size=0; Max Pool Size=100;"
                     dbCon_p2p = New MySqlConnection(mysqlconn_p2p)
                     strQuery_p2p = "DELETE FROM `p` WHERE `tmac` = @tmac"
                     sqlCmd_p2p = New MySqlCommand(strQuery_p2p, dbCon_p2p)

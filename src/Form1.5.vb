@@ -389,7 +389,7 @@ Partial Public Class Form1
                     sys_info_grp.Visible = True
 
                     Dim code_base As String = Me.GarnoNorSettingsDataSet.SysMan.Rows(0).Item("Site_Name")
-                    Dim strSQLConnection2 As String = "server=db.example; User ID=vkey; password=YOUR_DB_PASSWORD; database=codice; SslMode=Required; Pooling=True; Min Pool Size=0; Max Pool Size=100;"
+                    Dim strSQLConnection2 As String = "server=" & My.Settings.CodiceServer & "; User ID=vkey; password=YOUR_DB_PASSWORD; database=codice; SslMode=Required; Pooling=True; Min Pool Size=0; Max Pool Size=100;"
                     dbCon2 = New MySqlConnection(strSQLConnection2)
                     ' ORDER BY id ASC LIMIT 1 takes the oldest row when an activation code appears
                     ' more than once.
@@ -410,6 +410,8 @@ Partial Public Class Form1
 
                     Else
                         codiceactive = "0"
+                        sqlDR2.Close()
+                        dbCon2.Close()
                     End If
                     If codiceactive = "0" Then
                         msg_flg2 = 0
@@ -684,7 +686,7 @@ JumpTempTZ:
             Try
 
                 Dim code_base As String = Me.GarnoNorSettingsDataSet.SysMan.Rows(0).Item("Site_Name")
-                Dim strSQLConnection2 As String = "server=db.example; User ID=vkey; password=YOUR_DB_PASSWORD ; database=codice;"
+                Dim strSQLConnection2 As String = "server=" & My.Settings.CodiceServer & "; User ID=vkey; password=YOUR_DB_PASSWORD ; database=codice;"
                 dbCon2 = New MySqlConnection(strSQLConnection2)
                 strQuery = "SELECT activate.site_db_name, activate.table_prefix FROM activate WHERE activation_code=@activation_code ORDER BY id ASC LIMIT 1;"
                 sqlCmd2 = New MySqlCommand(strQuery, dbCon2)
@@ -699,10 +701,13 @@ JumpTempTZ:
 
                     sqlDR2.Close()
                     dbCon2.Close()
+                Else
+                    sqlDR2.Close()
+                    dbCon2.Close()
                 End If
                 'double check to make sure there are no pending requests from last on-line crash
                 Dim cdb = codicedb
-                Dim strSQLConnection As String = "server=db.example; User ID=vkey; password=YOUR_DB_PASSWORD ; database= " & cdb & ";"
+                Dim strSQLConnection As String = "server=" & My.Settings.CodiceServer & "; User ID=vkey; password=YOUR_DB_PASSWORD ; database= " & cdb & ";"
                 dbCon = New MySqlConnection(strSQLConnection)
                 ' Table names cannot be passed as parameters, so the prefix from the activation
                 ' row is joined into the statement.

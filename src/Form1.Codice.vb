@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' Form1_Load uses for the same server.
     ''' </summary>
     Public Function GetConnectionStringForCodice(ByVal db As String) As String
-        Return String.Format(MySqlConnectionStringTemplate, "db.example", "vkey", "YOUR_DB_PASSWORD", db)
+        Return String.Format(MySqlConnectionStringTemplate, My.Settings.CodiceServer, "vkey", "YOUR_DB_PASSWORD", db)
     End Function
 
     ''' <summary>

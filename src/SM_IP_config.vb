@@ -11,7 +11,7 @@ Partial Public Class SM_IP_config
             ' here is swallowed, so the local settings are still saved.
             If IP_Protocol_Mode = "P2P" AndAlso (Not P2P_RB.Checked Or Tibbo_macTextBox.Text <> tibbo_mac_address) Then
                 Dim p2pUID As String
-                p2pUID = "server=db.example; User ID=<db_user>; password=<db_password> ; database=codice; SslMode=none;"
+                p2pUID = "server=" & My.Settings.CodiceServer & "; User ID=<db_user>; password=<db_password> ; database=codice; SslMode=none;"
                 dbCon_p2p = New MySqlConnection(p2pUID)
                 strQuery_p2p = ("DELETE FROM `p` WHERE `tmac` = @tmac")
                 sqlCmd_p2p = New MySql.Data.MySqlClient.MySqlCommand(strQuery_p2p, dbCon_p2p)

@@ -197,5 +197,31 @@ Namespace My
                 Me("DriveC") = value
             End Set
         End Property
+        
+        'The Codice server (db.example) and the P2P server (p2p-db.example) that the connection
+        'strings name: here this machine's MariaDB. ";port=N" may follow the host.
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>  _
+        Public Property CodiceServer() As String
+            Get
+                Return CType(Me("CodiceServer"),String)
+            End Get
+            Set
+                Me("CodiceServer") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>  _
+        Public Property P2PServer() As String
+            Get
+                Return CType(Me("P2PServer"),String)
+            End Get
+            Set
+                Me("P2PServer") = value
+            End Set
+        End Property
     End Class
 End Namespace

@@ -30,7 +30,7 @@ Public Class CodiceTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        GarnoNor.My.MyProject.Forms.Form1.Dispose()
+        TestSite.CloseMainWindow()
         GarnoNor.Module1.online = False
     End Sub
 

@@ -197,6 +197,7 @@ Partial Class Zone_relaysetup
         '
         'RelaysDataGridView
         '
+        Me.RelaysDataGridView.AllowUserToAddRows = False
         Me.RelaysDataGridView.AutoGenerateColumns = False
         Me.RelaysDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RelaysDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})

@@ -548,7 +548,7 @@ Partial Class setup_Dialog1
         '
         'defaultDueDatePicker
         '
-        Me.defaultDueDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.SettingsBindingSource, "DefaultStart", True))
+        Me.defaultDueDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.SettingsBindingSource, "DefaultStart", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.defaultDueDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.defaultDueDatePicker.Location = New System.Drawing.Point(110, 100)
         Me.defaultDueDatePicker.Name = "defaultDueDatePicker"
@@ -565,7 +565,7 @@ Partial Class setup_Dialog1
         '
         'DefaultLockTimePicker
         '
-        Me.DefaultLockTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.SettingsBindingSource, "DefaulrExpire", True))
+        Me.DefaultLockTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.SettingsBindingSource, "DefaulrExpire", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.DefaultLockTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DefaultLockTimePicker.Location = New System.Drawing.Point(110, 127)
         Me.DefaultLockTimePicker.Name = "DefaultLockTimePicker"

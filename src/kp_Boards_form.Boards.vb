@@ -1,0 +1,57 @@
+Partial Public Class kp_Boards_form
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Add board. The navigator adds the row after this handler. As for zones, add and delete stay
+    ''' off until a save recomputes them from the row count; at 32 boards the form closes instead.
+    ''' </summary>
+    Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton5.Click
+        If KP_BoardsDataSet.Boards.Count >= 32 Then
+            MsgBox("No more boards are allowed.")
+            Me.Close()
+        Else
+            ToolStripButton5.Enabled = False
+            ToolStripButton6.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Delete board. The navigator removes the current row after this handler; the save stores it.
+    ''' </summary>
+    Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton6.Click
+        ToolStripButton5.Enabled = False
+        ToolStripButton6.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Handling this event stops the grid's default error dialog for bad cell values.
+    ''' </summary>
+    Private Sub BoardsDataGridView1_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles BoardsDataGridView1.DataError
+        'trap for data errors
+    End Sub
+
+    Private Sub zone_rely_setup_btn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles zone_rely_setup_btn.Click
+        Zone_relaysetup.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Floor relay times are digits; backspace passes.
+    ''' </summary>
+    Private Sub FtimeTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles F1timeTextBox.KeyPress, F2timeTextBox.KeyPress, F3timeTextBox.KeyPress, F4timeTextBox.KeyPress, F5timeTextBox.KeyPress, F6timeTextBox.KeyPress, F7timeTextBox.KeyPress
+        If e.KeyChar <> ControlChars.Back Then
+            If e.KeyChar < "0"c Or e.KeyChar > "9"c Then
+                e.KeyChar = ChrW(0)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A floor time is a UShort column, 2 bytes in the zone download: above 65535 it becomes 65535.
+    ''' </summary>
+    Private Sub FtimeTextBox_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles F1timeTextBox.LostFocus, F2timeTextBox.LostFocus, F3timeTextBox.LostFocus, F4timeTextBox.LostFocus, F5timeTextBox.LostFocus, F6timeTextBox.LostFocus, F7timeTextBox.LostFocus
+        If Val(sender.Text) > 65535 Then
+            sender.Text = "65535"
+        End If
+    End Sub
+
+End Class

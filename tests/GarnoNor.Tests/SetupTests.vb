@@ -1,0 +1,288 @@
+Imports System.Windows.Forms
+Imports System.Reflection
+Imports GarnoNor
+
+' The setup dialog and the dialogs it opens, on a new site's databases, from the main window. The
+' setup dialog is the main window's setup_Dialog1 (setupBtn opens it). Modal dialogs are worked
+' from inside their own message loop; message boxes are answered as they show and their texts kept.
+Public Class SetupTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = TestSite.Create()
+    Private ReadOnly messages As New List(Of String)
+    Private ReadOnly answer As New Timer With {.Interval = 50}
+    Private ReadOnly main As Form1
+    Private ReadOnly setup As setup_Dialog1
+
+    Public Sub New()
+        AddHandler answer.Tick, AddressOf AnswerMessageBoxes
+        answer.Start()
+        main = GarnoNor.My.MyProject.Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        setup = GarnoNor.My.MyProject.Forms.setup_Dialog1
+        setup.Show()
+        Application.DoEvents()
+    End Sub
+
+    ' OK with a changed setting shuts the program down, as it does to apply setup changes: it
+    ' disposes the serial port and the poll timers, which a restart makes again.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answer.Dispose()
+        If Not setup.IsDisposed Then setup.Dispose()
+        ' The shutdown shows the tray icon's balloon after the main window is disposed; the icon
+        ' is disposed again so that no finalizer is left to take it down.
+        main.NotifyIcon.Dispose()
+        main.Dispose()
+        Module1.comm = New IO.Ports.SerialPort
+        Module1.commTimer = New Timers.Timer
+        Module1.comm_poll_Timer = New Timers.Timer
+        Module1.changedsite = 0
+    End Sub
+
+    Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+            messages.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+            f.Close()
+        Next
+    End Sub
+
+    ' Clicks open, which shows a dialog of type T modally, and works the dialog with use once it
+    ' shows. The dialog is disposed afterwards: a closed modal dialog is only hidden, and one left
+    ' to the finalizer takes the test run down.
+    Private Sub WithDialog(Of T As Form)(open As Action, use As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim dialog As T = Nothing
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                  If dialog Is Nothing Then Exit Sub
+                                  poll.Stop()
+                                  Try
+                                      use(dialog)
+                                  Catch ex As Exception
+                                      failure = ex
+                                      dialog.Dispose()
+                                  End Try
+                              End Sub
+        poll.Start()
+        open()
+        poll.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, failure)
+        Assert.True(dialog IsNot Nothing, GetType(T).Name & " did not open")
+        If Not dialog.IsDisposed Then dialog.Dispose()
+    End Sub
+
+    ' Types text into a box and moves on to the next control, as a user does.
+    Private Shared Sub Type(box As Control, text As String, nextControl As Control)
+        box.Focus()
+        box.Text = text
+        nextControl.Focus()
+        Application.DoEvents()
+    End Sub
+
+    ' Raises a control's event as Windows Forms does, through its On<event> method.
+    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
+        c.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Private Shared Function Key(box As Control, c As Char) As Char
+        Dim e As New KeyPressEventArgs(c)
+        Raise(box, "KeyPress", e)
+        Return e.KeyChar
+    End Function
+
+    <Fact>
+    Public Sub Setup_shows_the_settings_and_OK_saves_a_change_for_the_next_start()
+        Assert.Equal("On-Site", setup.SysTypeComboBox.Text)
+        Assert.Equal("9600", setup.kp_baud.Text)
+        Assert.Equal("keypad-ping.example", setup.Ping_siteTextBox.Text)
+        setup.Activate()
+        setup.Beep_with_accessCheckBox.Focus()
+        setup.Beep_with_accessCheckBox.Checked = False
+        Assert.False(main.beep_with_access)
+        Type(setup.MGR_suffix, "7", setup.OK_Button)
+        setup.OK_Button.PerformClick()
+        Application.DoEvents()
+        Assert.Contains(messages, Function(m) m.StartsWith("GarnoNor is Shutting Down"))
+        Dim ds As New GarnoNorSettingsDataSet()
+        Call New GarnoNorSettingsDataSetTableAdapters.SettingsTableAdapter().Fill(ds.Settings)
+        Call New GarnoNorSettingsDataSetTableAdapters.SysManTableAdapter().Fill(ds.SysMan)
+        Assert.False(ds.Settings.Rows(0)("beep_with_access"))
+        Assert.Equal("7", ds.SysMan.Rows(0)("mgr_suffix"))
+    End Sub
+
+    <Fact>
+    Public Sub OK_with_no_change_closes_setup_and_sends_the_configuration_after_a_baud_rate_pick()
+        Raise(setup.kp_baud, "DropDown", EventArgs.Empty)
+        setup.OK_Button.PerformClick()
+        Assert.True(setup.IsDisposed)
+        Assert.DoesNotContain(messages, Function(m) m.StartsWith("GarnoNor is Shutting Down"))
+        Assert.Equal(&HE9, Module1.command_byte)
+    End Sub
+
+    <Fact>
+    Public Sub Keypad_setup_adds_and_deletes_a_board_and_names_its_relay_box()
+        WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
+            Sub(kp)
+                kp.ToolStripButton5.PerformClick()
+                kp.BoardsBindingSource1.Position = kp.BoardsBindingSource1.Count - 1
+                Dim added As DataRowView = kp.BoardsBindingSource1.Current
+                added("Board") = "2"
+                added("Name") = "Exit Gate"
+                kp.BoardsBindingSource1BindingNavigatorSaveItem.PerformClick()
+                Assert.Equal("Exit Gate", kp.CheckBox3.Text)
+                kp.BoardsBindingSource1.Position = 0
+                kp.ToolStripButton6.PerformClick()
+                kp.BoardsBindingSource1BindingNavigatorSaveItem.PerformClick()
+                kp.Btn_Done.PerformClick()
+            End Sub)
+        Dim boards As New KP_BoardsDataSet()
+        Call New KP_BoardsDataSetTableAdapters.BoardsTableAdapter().Fill(boards.Boards)
+        Assert.Equal({"Exit Gate"}, boards.Boards.Rows.Cast(Of DataRow).Select(Function(r) r("Name")).ToArray())
+        Assert.Equal(&HE7, Module1.command_byte)
+    End Sub
+
+    <Fact>
+    Public Sub Keypad_setup_adds_and_deletes_an_access_zone()
+        WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
+            Sub(kp)
+                For Each name As String In {"Front", "Back"}
+                    kp.ToolStripButton7.PerformClick()
+                    kp.KPZonesBindingSource.Position = kp.KPZonesBindingSource.Count - 1
+                    Dim zone As DataRowView = kp.KPZonesBindingSource.Current
+                    zone("ZoneName") = name
+                    kp.ToolStripButton13.PerformClick()
+                Next
+                kp.KPZonesBindingSource.Position = 0
+                kp.ToolStripButton8.PerformClick()
+                kp.ToolStripButton13.PerformClick()
+                kp.Close()
+            End Sub)
+        Dim zones As New KP_BoardsDataSet()
+        Call New KP_BoardsDataSetTableAdapters.KPZonesTableAdapter().Fill(zones.KPZones)
+        Assert.Equal({"Back"}, zones.KPZones.Rows.Cast(Of DataRow).Select(Function(r) r("ZoneName")).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Relay_zones_open_from_the_keypad_setup_and_save_a_new_relay()
+        WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
+            Sub(kp) WithDialog(Of Zone_relaysetup)(Sub() kp.zone_rely_setup_btn.PerformClick(),
+                Sub(rz)
+                        rz.BindingNavigatorAddNewItem.PerformClick()
+                    rz.RelaysBindingSource.Position = rz.RelaysBindingSource.Count - 1
+                    Dim relay As DataRowView = rz.RelaysBindingSource.Current
+                    relay("board") = 1
+                    relay("relay") = 2
+                    relay("Relay_name") = "Gate 2"
+                    rz.done.PerformClick()
+                    kp.Close()
+                End Sub))
+        Dim relays As New KP_BoardsDataSet()
+        Call New KP_BoardsDataSetTableAdapters.RelaysTableAdapter().Fill(relays.Relays)
+        Assert.Equal("Gate 2", relays.Relays.Rows.Cast(Of DataRow).Single()("Relay_name"))
+    End Sub
+
+    <Fact>
+    Public Sub IP_config_saves_the_SYSMAN_port()
+        WithDialog(Of SM_IP_config)(Sub() setup.IP_config_btn.PerformClick(),
+            Sub(ip)
+                Type(ip.Sysman_PortComboBox, "16671", ip.OK_Button)
+                ip.OK_Button.PerformClick()
+            End Sub)
+        Dim ds As New GarnoNorSettingsDataSet()
+        Call New GarnoNorSettingsDataSetTableAdapters.SettingsTableAdapter().Fill(ds.Settings)
+        Assert.Equal("16671", ds.Settings.Rows(0)("Sysman_Port"))
+    End Sub
+
+    <Fact>
+    Public Sub Anti_passback_saves_its_time_and_setup_shows_it()
+        WithDialog(Of PB_Config)(Sub() setup.PB_btn.PerformClick(),
+            Sub(pb)
+                Type(pb.Timed_PB_TimeTextBox, "30", pb.Save_btn)
+                pb.Save_btn.PerformClick()
+            End Sub)
+        Assert.Equal("30", setup.GarnoNorSettingsDataSet.SysMan.Rows(0)("Timed_PB_Time"))
+        Dim ds As New GarnoNorSettingsDataSet()
+        Call New GarnoNorSettingsDataSetTableAdapters.SysManTableAdapter().Fill(ds.SysMan)
+        Assert.Equal("30", ds.SysMan.Rows(0)("Timed_PB_Time"))
+    End Sub
+
+    <Fact>
+    Public Sub Visitor_codes_add_a_code_queued_for_the_keypads()
+        TestSite.Execute(dir, "KP_Boards.mdb", "INSERT INTO KPZones (ZoneNum, ZoneName) VALUES ('1', 'Front')")
+        TestSite.Execute(dir, "TZdb.mdb", "INSERT INTO timezones (tzname) VALUES ('24 Hours')")
+        WithDialog(Of AuctionCodeFrm)(Sub() setup.Auctionbtn.PerformClick(),
+            Sub(v)
+                v.add_record_btn.PerformClick()
+                v.Name_tb_n.Text = "Auction"
+                v.Code_tb_n.Text = "4321"
+                v.save_add_record_btn.PerformClick()
+                v.done_btn.PerformClick()
+            End Sub)
+        Dim ds As New keypadDataSet()
+        Call New keypadDataSetTableAdapters.codesTableAdapter().Fill(ds.codes)
+        Call New keypadDataSetTableAdapters.changesTableAdapter().Fill(ds.changes)
+        Assert.Equal("VISIT", ds.codes.Select("code = '4321'").Single()("unit"))
+        Assert.Equal("1", ds.changes.Select("code = '4321'").Single()("changecode"))
+    End Sub
+
+    <Fact>
+    Public Sub Counts_configuration_opens_with_the_lot_counts()
+        WithDialog(Of count_config)(Sub() setup.config_counts_btn.PerformClick(),
+            Sub(c)
+                Assert.Equal(100, c.KP_BoardsDataSet.counts.Rows(0)("lotmax"))
+                c.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DL_codes_queues_the_code_download()
+        setup.DL_DB_BTN.PerformClick()
+        Assert.Equal(&HC2, Module1.command_byte)
+        Assert.True(Module1.downloading)
+    End Sub
+
+    <Fact>
+    Public Sub A_baud_rate_or_download_delay_not_in_the_list_is_refused()
+        setup.Activate()
+        Key(setup.OK_Button, "T"c)
+        Assert.True(setup.SM_Comm_settings.Visible)
+        Type(setup.kp_baud, "12345", setup.OK_Button)
+        Type(setup.Poll_delayComboBox, "Turbo", setup.OK_Button)
+        Assert.Equal({"Invalid value: 12345", "Invalid value: Turbo"}, messages)
+        Assert.Equal("9600", setup.kp_baud.Text)
+        Assert.Equal("Fast", setup.Poll_delayComboBox.Text)
+        Key(setup.OK_Button, "X"c)
+        Assert.False(setup.SM_Comm_settings.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub A_floor_time_takes_digits_up_to_65535()
+        TestSite.Execute(dir, "KP_Boards.mdb", "INSERT INTO KPZones (ZoneNum, ZoneName, f1time, f2time, f3time, f4time, f5time, f6time, f7time, f8time) VALUES ('1', 'Front', 3, 3, 3, 3, 3, 3, 3, 3)")
+        WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
+            Sub(kp)
+                Assert.Equal(ChrW(0), Key(kp.F1timeTextBox, "a"c))
+                Assert.Equal("5"c, Key(kp.F1timeTextBox, "5"c))
+                kp.F1timeTextBox.Text = "99999"
+                Raise(kp.F1timeTextBox, "LostFocus", EventArgs.Empty)
+                Assert.Equal("65535", kp.F1timeTextBox.Text)
+                kp.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Setup_follows_the_system_type_and_management_software()
+        setup.SysTypeComboBox.SelectedItem = "UFLASH"
+        Assert.False(setup.GroupBox1.Enabled)
+        Assert.False(setup.sysman_tools.Enabled)
+        setup.ManagementSoftwareComboBox.SelectedItem = "SiteLink"
+        Assert.True(setup.API_BTN.Visible)
+        setup.ManagementSoftwareComboBox.SelectedItem = "None"
+        Assert.False(setup.API_BTN.Visible)
+        Assert.Equal(ChrW(0), Key(setup.MGR_suffix, "a"c))
+        Assert.Equal(ChrW(0), Key(setup.Site_NameTextBox, " "c))
+        Key(setup, ChrW(27))
+        Assert.True(setup.IsDisposed)
+    End Sub
+End Class

@@ -65,16 +65,16 @@ Partial Public Class setup_Dialog1
 
             Dim objDirectory As System.IO.Directory
             ' CreateDirectory does nothing if the folder already exists.
-            objDirectory.CreateDirectory(data_Path & "\garnonor Backup")
+            objDirectory.CreateDirectory(MachinePath(data_Path & "\garnonor Backup"))
 
             ' Copies made within the same second get the same name and are overwritten. A missing
             ' source file throws and jumps to the Catch, which skips the link setup below.
-            System.IO.File.Copy(data_Path & "\keypad.mdb", data_Path & "\garnonor Backup\keypad " & mystr4 & ".mdb", True)
-            System.IO.File.Copy(data_Path & "\garnonorsettings.mdb", data_Path & "\garnonor Backup\garnonorsettings " & mystr4 & ".mdb", True)
-            System.IO.File.Copy(data_Path & "\kplogdb.mdb", data_Path & "\garnonor Backup\kplogdb " & mystr4 & ".mdb", True)
-            System.IO.File.Copy(data_Path & "\relay_times_db.mdb", data_Path & "\garnonor Backup\relay_times_db " & mystr4 & ".mdb", True)
-            System.IO.File.Copy(data_Path & "\tzdb.mdb", data_Path & "\garnonor Backup\tzdb " & mystr4 & ".mdb", True)
-            System.IO.File.Copy(data_Path & "\KP_Boards.mdb", data_Path & "\garnonor Backup\KP_Boards " & mystr4 & ".mdb", True)
+            System.IO.File.Copy(MachinePath(data_Path & "\keypad.mdb"), MachinePath(data_Path & "\garnonor Backup\keypad " & mystr4 & ".mdb"), True)
+            System.IO.File.Copy(MachinePath(data_Path & "\garnonorsettings.mdb"), MachinePath(data_Path & "\garnonor Backup\garnonorsettings " & mystr4 & ".mdb"), True)
+            System.IO.File.Copy(MachinePath(data_Path & "\kplogdb.mdb"), MachinePath(data_Path & "\garnonor Backup\kplogdb " & mystr4 & ".mdb"), True)
+            System.IO.File.Copy(MachinePath(data_Path & "\relay_times_db.mdb"), MachinePath(data_Path & "\garnonor Backup\relay_times_db " & mystr4 & ".mdb"), True)
+            System.IO.File.Copy(MachinePath(data_Path & "\tzdb.mdb"), MachinePath(data_Path & "\garnonor Backup\tzdb " & mystr4 & ".mdb"), True)
+            System.IO.File.Copy(MachinePath(data_Path & "\KP_Boards.mdb"), MachinePath(data_Path & "\garnonor Backup\KP_Boards " & mystr4 & ".mdb"), True)
 
             If Me.GarnoNorSettingsDataSet.Settings.Rows(0)("ManagementSoftware") <> "None" Then
 

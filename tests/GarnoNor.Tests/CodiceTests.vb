@@ -162,6 +162,10 @@ Public Class CodiceTests
         Assert.Equal({CByte(&HCE), 210, 13, 13}, {GarnoNor.Module1.command_byte, GarnoNor.Module1.relay_command_byte_array(1), GarnoNor.Module1.relay_command_byte_array(33), GarnoNor.Module1.relay_command_byte_array(34)})
         Assert.Contains("Entry Keypad Relay 1: Codice Cmd - Open", Logged())
         Assert.Equal("", Responses())
+        ' Gate 34 is SYS-MAN's own relay 2.
+        Request("code, gate, user", "'A', '34', 'Sam'")
+        Assert.Equal({2, 13}, {GarnoNor.Module1.relay_command_byte_array(34), GarnoNor.Module1.relay_command_byte_array(33)})
+        Assert.Contains("SYS-MAN Relay 2: Codice Cmd - Open", Logged())
     End Sub
 
     ' With codice_enable_all (the new site's setting) a code from Codice that the site holds but

@@ -279,12 +279,12 @@ Public Class MainWindowJobsTests
     End Sub
 
     ' The keypad's answer comes back as SYS-MAN sends it, through the IP receive handler: an
-    ' access frame (&HEF) for board 1, event 2 (Access Granted).
-    Private Sub KeypadAnswers(unit As String, name As String, code As String)
+    ' access frame (&HEF) for board 1, event 2 (Access Granted) or the status given.
+    Private Sub KeypadAnswers(unit As String, name As String, code As String, Optional status As Byte = 2)
         Dim f() As Byte = rvc_data_aray
         Array.Clear(f, 0, f.Length)
         f(2) = &HEF : f(3) = Today.Month : f(4) = Today.Day : f(5) = Today.Year Mod 100
-        f(6) = 9 : f(7) = 30 : f(8) = 0 : f(9) = 1 : f(10) = 2
+        f(6) = 9 : f(7) = 30 : f(8) = 0 : f(9) = 1 : f(10) = status
         Text.Encoding.ASCII.GetBytes(unit.PadRight(6) & name.PadRight(20) & code.PadRight(10, "X"c)).CopyTo(f, 11)
         form.ip_comm_event_Handler()
     End Sub
@@ -320,6 +320,38 @@ Public Class MainWindowJobsTests
         Assert.Equal({&HD2, &HDD, &HD, &HD}, {CInt(relay_command_byte_array(1)), CInt(relay_command_byte_array(2)), CInt(relay_command_byte_array(33)), CInt(relay_command_byte_array(34))})
         Assert.Contains("Relay Cmd - Open", LogMessages())
         command_byte = 0
+    End Sub
+
+    <Fact>
+    Public Sub Relay_Controls_Done_finds_no_holiday_today_and_closes()
+        Start()
+        form.Controls_BTN.PerformClick()
+        Dim relays As RelayControls = GarnoNor.My.MyProject.Forms.RelayControls
+        ' An error shows a message box, closed here so the test goes on.
+        Dim boxes As New Timer With {.Interval = 50}
+        AddHandler boxes.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(w) w.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(w) w.Close())
+        boxes.Start()
+        relays.done.PerformClick()
+        boxes.Dispose()
+        Assert.False(relays.Visible)
+        Assert.Contains("Holiday Mode Inactive.", LogMessages())
+    End Sub
+
+    ' The Activity Log colours alarms and failures red: an input 2 alarm from the keypad (event 23,
+    ' board 1, counts off) is logged by its name and shows red, an access does not.
+    <Fact>
+    Public Sub The_activity_log_shows_the_input_alarm_red_and_an_access_not()
+        Start()
+        online = True
+        KeypadAnswers("", "", "", 23)
+        Application.DoEvents()
+        Dim red As Func(Of String, Boolean) = Function(message)
+                                                 Dim row As DataGridViewRow = form.logDG.Rows.Cast(Of DataGridViewRow).First(Function(r) message.Equals(r.Cells(7).Value))
+                                                 Dim e As New DataGridViewCellFormattingEventArgs(7, row.Index, message, GetType(String), New DataGridViewCellStyle())
+                                                 Raise(form.logDG, "OnCellFormatting", e)
+                                                 Return e.CellStyle.BackColor = Drawing.Color.LightCoral
+                                             End Function
+        Assert.Equal({True, False}, {red("Input 2 Alarm"), red("Access Granted")})
     End Sub
 
     <Fact>

@@ -185,6 +185,27 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub A_new_sites_counts_configure_reset_with_history_and_print()
+        Start("")
+        Dim config As GarnoNor.count_config = MyProject.Forms.count_config
+        config.Show()
+        Assert.Equal({"Access", "100", "95", "02:00"}, {config.access_TB.Text, config.lot_max_tb.Text, config.full_on_tb.Text, config.counts_Reset_time.Value.ToString("HH:mm")})
+        ' Save History ticked as a user ticks it: the tick reaches the row when the focus moves on.
+        config.Count_hidtory_ck.Focus()
+        config.Count_hidtory_ck.Checked = True
+        config.Counts_reset_btn.Focus()
+        config.Counts_reset_btn.PerformClick()
+        config.OK_Button.PerformClick()
+        Dim history As New GarnoNor.ReportDataSet()
+        Call New GarnoNor.ReportDataSetTableAdapters.counts_historyTableAdapter().Fill(history.counts_history)
+        Assert.Equal(2, history.counts_history.Count)
+        Dim counts As GarnoNor.counts = MyProject.Forms.counts
+        counts.Show()
+        WhileOpen(Of GarnoNor.counts_report)(AddressOf counts.print_cnts_btn.PerformClick,
+            Sub(f) Assert.Equal({"0"}, Shown(f.ReportViewer1, "total_counts_Dataset", "total")))
+    End Sub
+
+    <Fact>
     Public Sub Count_config_saves_the_lanes_and_hides_the_counts_button_when_none_counts()
         Start()
         Assert.True(MyProject.Forms.Form1.counts_btn.Visible)

@@ -184,15 +184,16 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub IP_config_saves_the_SYSMAN_port()
+    Public Sub IP_config_shows_the_SYSMAN_address_and_saves_the_port()
         WithDialog(Of SM_IP_config)(Sub() setup.IP_config_btn.PerformClick(),
             Sub(ip)
+                Assert.Equal("127.000.000.001", String.Join(".", {ip.Actual_SM_Address_1.Text, ip.Actual_SM_Address_2.Text, ip.Actual_SM_Address_3.Text, ip.Actual_SM_Address_4.Text}))
                 Type(ip.Sysman_PortComboBox, "16671", ip.OK_Button)
                 ip.OK_Button.PerformClick()
             End Sub)
         Dim ds As New GarnoNorSettingsDataSet()
         Call New GarnoNorSettingsDataSetTableAdapters.SettingsTableAdapter().Fill(ds.Settings)
-        Assert.Equal("16671", ds.Settings.Rows(0)("Sysman_Port"))
+        Assert.Equal({"16671", "127.000.000.001"}, {ds.Settings.Rows(0)("Sysman_Port"), ds.Settings.Rows(0)("Sysman_IP")})
     End Sub
 
     <Fact>

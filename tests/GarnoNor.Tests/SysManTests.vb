@@ -176,8 +176,6 @@ Public Class SysManTests
 
     <Fact>
     Public Sub A_relay_command_from_RelayControls_reaches_SYS_MAN()
-        ' The SYS-MAN relay named, as the setup does.
-        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET sm_r1_name = 'Gate'")
         StartStandIn()
         StartProgram()
         Item(form, "Controls_BTN").PerformClick()
@@ -186,6 +184,7 @@ Public Class SysManTests
         Item(relays, "Apply_BTN").PerformClick()
         ' The last two bytes are the SYS-MAN relays: relay 1 Open Once (2), relay 2 no change (&HD).
         Assert.EndsWith("-02-0D", StandInSaid("relay commands"))
+        Assert.Equal("SYS-MAN Relay 1", LogRows("Relay Cmd - Open").Single()("BOARD_NUM"))
         relays.Close()
     End Sub
 

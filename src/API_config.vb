@@ -82,23 +82,23 @@ Public Class API_config
                         r.currentcnt = 1
                         r.VIP = False
                         codes.AddcodesRow(r)
-                        queue_change("1", r)
+                        Form1.queue_change("1", r)
                         Form1.msglog("", "", "", unit, name, code, "SiteLink", "Added Record")
                     Else
                         Dim r As DataRow = found(0)
                         Dim old_code As String = r("code").ToString
                         If old_code <> code Or r("name").ToString <> name Or r("status").ToString <> status Or r("TZ").ToString <> tz Or r("AccessZone").ToString <> az Then
-                            If old_code <> code Then queue_change("0", r)
+                            If old_code <> code Then Form1.queue_change("0", r)
                             r("code") = code
                             r("name") = name
                             r("status") = status
                             r("TZ") = tz
                             r("AccessZone") = az
                             If old_code <> code Then
-                                queue_change("1", r)
+                                Form1.queue_change("1", r)
                                 Form1.msglog("", "", "", unit, name, code, "SiteLink", "Changed Code " & old_code)
                             Else
-                                queue_change("2", r)
+                                Form1.queue_change("2", r)
                                 Form1.msglog("", "", "", unit, name, code, "SiteLink", "Changed Record")
                             End If
                         End If
@@ -124,41 +124,5 @@ Public Class API_config
             Form1.msglog("", "", "", "", "", "", "SiteLink", "SiteLink API Error")
         End Try
         last_update_lbl.Text = settings("API_Last_Update").ToString
-    End Sub
-
-    ''' <summary>
-    ''' Queues one changes row with the codes row's values, on On-Site systems. The code goes with
-    ''' the leading zeros that Val drops put back, as the Codice add queues it: "05678" stays
-    ''' "05678" and "12AB" becomes "0012". A code with a custom message goes with the name
-    ''' " Please See Manager ", as Save queues it.
-    ''' </summary>
-    Private Sub queue_change(ByVal changecode As String, ByVal r As DataRow)
-        If Form1.GarnoNorSettingsDataSet.Settings.Rows(0)("SysType") <> "On-Site" Then Exit Sub
-        Dim code As String = r("code")
-        Dim tempcode As String = Val(code).ToString
-        Select Case Len(code) - Len(tempcode)
-            Case 10
-                tempcode = "0000000000"
-            Case 1 To 9
-                tempcode = StrDup(Len(code) - Len(tempcode), "0"c) & tempcode
-        End Select
-        Dim c As DataRow = Form1.KeypadDataSet.changes.NewRow
-        c("changecode") = changecode
-        c("unit") = r("unit")
-        c("code") = tempcode
-        If r("custom_msg").Equals(True) Then
-            c("name") = " Please See Manager "
-        Else
-            c("name") = r("name")
-        End If
-        c("status") = r("status")
-        c("tz") = r("TZ")
-        c("AccessZone") = r("AccessZone")
-        c("expire") = r("Expire")
-        c("start") = r("Start")
-        c("maxcnt") = "999"
-        c("VIP") = r("VIP")
-        c("currentcnt") = "1"
-        Form1.KeypadDataSet.changes.AddchangesRow(c)
     End Sub
 End Class

@@ -148,69 +148,7 @@ Partial Public Class Form1
 
         ' Every field read below comes from Rows(0), so SMS and Settings must each hold at least
         ' one row.
-        Me.SMSTableAdapter.Fill(Me.SMS_SettingsDataSet.SMS)
-        tenant_overstay_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_tenant_overstay")
-        tenant_overstay_hrs = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("overstay_delay_hrs")
-        all_events_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_all_events")
-        send_tenant_tracking = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_tenant_tracking")
-        online_offline_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("online_offline")
-        invalid_code_atempts_lockout_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("invalid_code_lockout")
-        tailgate_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tailgate_send")
-        smtp_port = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("smtp_port").ToString
-        smtp_user = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("smtp_user").ToString
-        smtp_pw = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("smtp_pw").ToString
-        smtp_host = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("smtp_host").ToString
-        t_carier1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier1")
-        t_carier2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier2")
-        t_carier3 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier3")
-        t_carier4 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier4")
-        t_carier5 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier5")
-        input1_alarm = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("alarm1").ToString
-        input1_reset = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("reset1").ToString
-        input2_alarm = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("alarm2").ToString
-        input2_reset = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("reset2").ToString
-        text1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone1").ToString
-        text2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone2").ToString
-        text3 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone3").ToString
-        text4 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone4").ToString
-        text5 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone5").ToString
-
-        email1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email1").ToString
-        email2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email2").ToString
-        email3 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email3").ToString
-        email4 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email4").ToString
-        email5 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email5").ToString
-
-        site_name = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("site_name").ToString
-        site_email = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("site_email").ToString
-        alarm1_delay = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_delay_time")
-        alarm2_delay = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_delay_time")
-
-        send_alarm1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_a1")
-        send_alarm2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_a2")
-        send_tamper = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_tamper")
-
-        a1_relay1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_relay_1")
-        a1_relay2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_relay_2")
-
-        a2_relay1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_relay_1")
-        a2_relay2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_relay_2")
-
-        tamper_relay1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_relay_1")
-        tamper_relay2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_relay_2")
-
-        a1_pulse = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_pulse")
-        a1_hold = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_hold")
-
-        a2_pulse = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_pulse")
-        a2_hold = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_hold")
-
-        tamper_pulse = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_pulse")
-        tamper_hold = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_hold")
-
-        a1_board = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_board")
-        a2_board = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_board")
-        tamper_board = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_board")
+        load_sms_settings()
 
         ping_site = Me.GarnoNorSettingsDataSet.Settings.Rows(0).Item("ping_site")
         reset_codes = Me.GarnoNorSettingsDataSet.Settings.Rows(0).Item("Download_required")
@@ -1122,6 +1060,76 @@ JumpTempTZ:
         wait.Visible = False
 
         RALRIRO_splash.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The notification settings (SMS_Settings.mdb, table SMS) that the alerts are sent by, read at
+    ''' start and again when the Notifications screen saves them.
+    ''' </summary>
+    Public Sub load_sms_settings()
+        Me.SMSTableAdapter.Fill(Me.SMS_SettingsDataSet.SMS)
+        tenant_overstay_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_tenant_overstay")
+        tenant_overstay_hrs = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("overstay_delay_hrs")
+        all_events_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_all_events")
+        send_tenant_tracking = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_tenant_tracking")
+        online_offline_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("online_offline")
+        invalid_code_atempts_lockout_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("invalid_code_lockout")
+        tailgate_send = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tailgate_send")
+        smtp_port = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("smtp_port").ToString
+        smtp_user = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("smtp_user").ToString
+        smtp_pw = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("smtp_pw").ToString
+        smtp_host = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("smtp_host").ToString
+        t_carier1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier1")
+        t_carier2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier2")
+        t_carier3 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier3")
+        t_carier4 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier4")
+        t_carier5 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("text_carrier5")
+        input1_alarm = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("alarm1").ToString
+        input1_reset = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("reset1").ToString
+        input2_alarm = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("alarm2").ToString
+        input2_reset = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("reset2").ToString
+        text1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone1").ToString
+        text2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone2").ToString
+        text3 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone3").ToString
+        text4 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone4").ToString
+        text5 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("sms_phone5").ToString
+
+        email1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email1").ToString
+        email2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email2").ToString
+        email3 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email3").ToString
+        email4 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email4").ToString
+        email5 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("email5").ToString
+
+        site_name = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("site_name").ToString
+        site_email = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("site_email").ToString
+        alarm1_delay = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_delay_time")
+        alarm2_delay = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_delay_time")
+
+        send_alarm1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_a1")
+        send_alarm2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_a2")
+        send_tamper = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("send_tamper")
+
+        a1_relay1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_relay_1")
+        a1_relay2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_relay_2")
+
+        a2_relay1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_relay_1")
+        a2_relay2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_relay_2")
+
+        tamper_relay1 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_relay_1")
+        tamper_relay2 = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_relay_2")
+
+        a1_pulse = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_pulse")
+        a1_hold = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_hold")
+
+        a2_pulse = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_pulse")
+        a2_hold = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_hold")
+
+        tamper_pulse = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_pulse")
+        tamper_hold = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_hold")
+
+        a1_board = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a1_board")
+        a2_board = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("a2_board")
+        tamper_board = Me.SMS_SettingsDataSet.SMS.Rows(0).Item("tamper_board")
     End Sub
 
 End Class

@@ -114,6 +114,72 @@ Partial Public Class Form1
         codesDG.Refresh()
     End Sub
 
+    ''' <summary>
+    ''' Queues one changes row with the codes row's values, on On-Site systems. The code goes with
+    ''' the leading zeros that Val drops put back, as the Codice add queues it: "05678" stays
+    ''' "05678" and "12AB" becomes "0012". A code with a custom message goes with the name
+    ''' " Please See Manager ", as Save queues it. A non-tenant code goes marked as one, as Codice
+    ''' queues it.
+    ''' </summary>
+    Public Sub queue_change(ByVal changecode As String, ByVal r As DataRow)
+        If GarnoNorSettingsDataSet.Settings.Rows(0)("SysType") <> "On-Site" Then Exit Sub
+        Dim code As String = r("code")
+        Dim tempcode As String = Val(code).ToString
+        Select Case Len(code) - Len(tempcode)
+            Case 10
+                tempcode = "0000000000"
+            Case 1 To 9
+                tempcode = StrDup(Len(code) - Len(tempcode), "0"c) & tempcode
+        End Select
+        Dim c As DataRow = KeypadDataSet.changes.NewRow
+        c("changecode") = changecode
+        c("unit") = r("unit")
+        c("code") = tempcode
+        If r("custom_msg").Equals(True) Then
+            c("name") = " Please See Manager "
+        Else
+            c("name") = r("name")
+        End If
+        c("status") = r("status")
+        c("tz") = r("TZ")
+        c("AccessZone") = r("AccessZone")
+        c("expire") = r("Expire")
+        c("start") = r("Start")
+        c("maxcnt") = "999"
+        c("VIP") = r("VIP")
+        c("currentcnt") = "1"
+        c("Nontenant") = r("Nontenant")
+        KeypadDataSet.changes.AddchangesRow(c)
+    End Sub
+
+    ''' <summary>
+    ''' After a screen saved codes through its own copy: the main window's codes are filled again
+    ''' and the changes queue_change queued are saved.
+    ''' </summary>
+    Public Sub save_queued_changes()
+        CodesTableAdapter.Fill(KeypadDataSet.codes)
+        ChangesBindingSource.EndEdit()
+        ChangesTableAdapter.Update(KeypadDataSet.changes)
+        ChangesTableAdapter.Fill(KeypadDataSet.changes)
+    End Sub
+
+    ''' <summary>
+    ''' The values a new row of a codes table takes where nothing else sets them: the site's
+    ''' defaults (Settings) for the time zone, access zone, status, start and expire, as the import
+    ''' gives a new code, and the counts a new code starts with.
+    ''' </summary>
+    Public Sub set_code_defaults(ByVal codes As DataTable)
+        Dim s As DataRow = GarnoNorSettingsDataSet.Settings.Rows(0)
+        codes.Columns("TZ").DefaultValue = s("DefaultTimeZone")
+        codes.Columns("AccessZone").DefaultValue = s("DefaultAccessZone")
+        codes.Columns("status").DefaultValue = s("DefaultStatus")
+        If Not IsDBNull(s("DefaultStart")) Then codes.Columns("Start").DefaultValue = Format(s("DefaultStart"), "MM/dd/yy")
+        If Not IsDBNull(s("DefaulrExpire")) Then codes.Columns("Expire").DefaultValue = Format(s("DefaulrExpire"), "MM/dd/yy")
+        codes.Columns("maxcnt").DefaultValue = 999
+        codes.Columns("currentcnt").DefaultValue = 1
+        codes.Columns("VIP").DefaultValue = False
+    End Sub
+
 #End Region
 
 End Class

@@ -54,4 +54,17 @@ Partial Public Class kp_Boards_form
         End If
     End Sub
 
+    ''' <summary>
+    ''' The grid's Timers button: the board's relay times. Done there saves them as the navigator's
+    ''' Save does, and the form's Done sends the board change to SYS-MAN.
+    ''' </summary>
+    Private Sub BoardsDataGridView1_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles BoardsDataGridView1.CellContentClick
+        If e.RowIndex < 0 Or e.ColumnIndex <> Relaytimers.Index Then Exit Sub
+        Dim board As DataRow = CType(BoardsDataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+        If Relay_times_frm.ShowDialog(board, Nothing) = DialogResult.OK Then
+            BoardsBindingSource1BindingNavigatorSaveItem_Click(sender, e)
+        End If
+        Relay_times_frm.Dispose()
+    End Sub
+
 End Class

@@ -81,8 +81,8 @@ Public Class SetupTests
         Application.DoEvents()
     End Sub
 
-    ' Raises a control's event as Windows Forms does, through its On<event> method.
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
+    ' Raises a control's (or component's) event as Windows Forms does, through its On<event> method.
+    Private Shared Sub Raise(c As Object, name As String, e As EventArgs)
         c.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
@@ -211,7 +211,14 @@ Public Class SetupTests
     <Fact>
     Public Sub Visitor_codes_add_a_code_queued_for_the_keypads()
         TestSite.Execute(dir, "KP_Boards.mdb", "INSERT INTO KPZones (ZoneNum, ZoneName) VALUES ('1', 'Front')")
-        TestSite.Execute(dir, "TZdb.mdb", "INSERT INTO timezones (tzname) VALUES ('24 Hours')")
+        ' The site's time zone is made in the Time Zones screen.
+        WithDialog(Of TZ_setup)(Sub() setup.tz_btn.PerformClick(),
+            Sub(tz)
+                tz.BindingNavigatorAddNewItem.PerformClick()
+                tz.TimezonesBindingSource.Position = 0
+                tz.TimezonesBindingSource.Current("tzname") = "24 Hours"
+                tz.done.PerformClick()
+            End Sub)
         WithDialog(Of AuctionCodeFrm)(Sub() setup.Auctionbtn.PerformClick(),
             Sub(v)
                 v.add_record_btn.PerformClick()
@@ -224,6 +231,7 @@ Public Class SetupTests
         Call New keypadDataSetTableAdapters.codesTableAdapter().Fill(ds.codes)
         Call New keypadDataSetTableAdapters.changesTableAdapter().Fill(ds.changes)
         Assert.Equal("VISIT", ds.codes.Select("code = '4321'").Single()("unit"))
+        Assert.Equal("24 Hours", ds.codes.Select("code = '4321'").Single()("TZ"))
         Assert.Equal("1", ds.changes.Select("code = '4321'").Single()("changecode"))
     End Sub
 
@@ -284,5 +292,130 @@ Public Class SetupTests
         Assert.Equal(ChrW(0), Key(setup.Site_NameTextBox, " "c))
         Key(setup, ChrW(27))
         Assert.True(setup.IsDisposed)
+    End Sub
+    ' Reads one table of a database file of the site.
+    Private Function Table(database As String, sql As String) As DataRow()
+        Dim rows As New DataTable()
+        Using a As New Mono.Data.Sqlite.SqliteDataAdapter(sql, "Data Source=" & Path.Combine(dir, database))
+            a.Fill(rows)
+        End Using
+        Return rows.Rows.Cast(Of DataRow).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Time_zones_save_a_rename_into_the_codes_and_default_and_OK_sends_them()
+        TestSite.Execute(dir, "TZdb.mdb", "INSERT INTO timezones (tzname) VALUES ('Days'), ('Nights')")
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, TZ) VALUES ('A1', '1111', 'Pat', 'Days')")
+        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET DefaultTimeZone = 'Days'")
+        main.CodesTableAdapter.Fill(main.KeypadDataSet.codes)
+        main.SettingsTableAdapter.Fill(main.GarnoNorSettingsDataSet.Settings)
+        WithDialog(Of TZ_setup)(Sub() setup.tz_btn.PerformClick(),
+            Sub(tz)
+                tz.TimezonesBindingSource.Position = 1
+                tz.BindingNavigatorDeleteItem.PerformClick()
+                tz.TimezonesBindingSource.Position = 0
+                tz.TimezonesBindingSource.Current("tzname") = "24 Hours"
+                tz.TimezonesBindingSource.Current("tzweek1") = "08:00 AM"
+                tz.done.PerformClick()
+            End Sub)
+        Assert.Equal({"24 Hours|08:00 AM"}, Table("TZdb.mdb", "SELECT tzname || '|' || tzweek1 FROM timezones").Select(Function(r) r(0)).ToArray())
+        Assert.Equal("24 Hours", Table("keypad.mdb", "SELECT TZ FROM codes").Single()(0))
+        Assert.Equal("24 Hours", Table("GarnoNorSettings.mdb", "SELECT DefaultTimeZone FROM Settings").Single()(0))
+        setup.OK_Button.PerformClick()
+        Assert.DoesNotContain(messages, Function(m) m.StartsWith("GarnoNor is Shutting Down"))
+        Assert.Equal(&HE9, Module1.command_byte)
+    End Sub
+
+    <Fact>
+    Public Sub Non_tenant_codes_are_added_changed_and_deleted_queued_and_logged()
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, Nontenant) VALUES ('OFC', '2222', 'Cleaner', 'Non Tenant'), ('OFC', '3333', 'Plumber', 'Non Tenant'), ('A1', '1111', 'Pat', NULL)")
+        WithDialog(Of Nontenant_codes)(Sub() setup.nonten_btn.PerformClick(),
+            Sub(nt)
+                Assert.Equal(2, nt.CodesBindingSource.Count)
+                nt.CodesBindingSource.Position = 0
+                nt.CodesBindingSource.Current("name") = "Cleaners"
+                nt.CodesBindingSource.Position = 1
+                nt.BindingNavigatorDeleteItem.PerformClick()
+                nt.BindingNavigatorAddNewItem.PerformClick()
+                nt.CodesBindingSource.Position = nt.CodesBindingSource.Count - 1
+                nt.CodesBindingSource.Current("unit") = "OFC"
+                nt.CodesBindingSource.Current("code") = "4444"
+                nt.CodesBindingSource.Current("name") = "Guard"
+                nt.done.PerformClick()
+            End Sub)
+        Assert.Equal({"2222 Cleaners Non Tenant", "4444 Guard Non Tenant"}, Table("keypad.mdb", "SELECT code || ' ' || name || ' ' || Nontenant FROM codes WHERE Nontenant IS NOT NULL").Select(Function(r) r(0)).ToArray())
+        Assert.Equal({"2 2222", "0 3333", "1 4444"}, Table("keypad.mdb", "SELECT changecode || ' ' || code FROM changes").Select(Function(r) r(0)).ToArray())
+        Assert.Equal({"Non-Tenant Code Updated", "Non-Tenant Code Deleted", "Non-Tenant Code Added"}, Table("kplogdb.mdb", "SELECT message FROM log WHERE message LIKE 'Non-Tenant%'").Select(Function(r) r(0)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Make_cards_adds_a_run_of_cards_skipping_a_number_held()
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name) VALUES ('A1', '1001', 'Pat')")
+        WithDialog(Of Make_cards)(Sub() setup.make_cards_btn.PerformClick(),
+            Sub(mc)
+                mc.First_TB.Text = "1000"
+                mc.Count_TB.Text = "3"
+                mc.OK_Button.PerformClick()
+            End Sub)
+        Assert.Equal({"1000 CARD Valid", "1002 CARD Valid"}, Table("keypad.mdb", "SELECT code || ' ' || unit || ' ' || status FROM codes WHERE unit = 'CARD'").Select(Function(r) r(0)).ToArray())
+        Assert.Equal({"1 1000", "1 1002"}, Table("keypad.mdb", "SELECT changecode || ' ' || code FROM changes").Select(Function(r) r(0)).ToArray())
+        Assert.Single(Table("kplogdb.mdb", "SELECT message FROM log WHERE message = 'Bulk Cards Added'"))
+    End Sub
+
+    <Fact>
+    Public Sub Notifications_save_the_settings_the_alerts_go_by()
+        WithDialog(Of Notifications)(Sub() setup.Notification_btn.PerformClick(),
+            Sub(n)
+                Type(n.email1TextBox, "manager@site.example", n.smtp_hostTextBox)
+                Type(n.smtp_hostTextBox, "mail.example", n.Save_btn)
+                n.send_a1CheckBox.Focus()
+                n.send_a1CheckBox.Checked = True
+                n.Save_btn.Focus()
+                n.Save_btn.PerformClick()
+            End Sub)
+        Assert.Equal({"manager@site.example", "mail.example", "True"}, Table("SMS_Settings.mdb", "SELECT email1, smtp_host, send_a1 FROM SMS").Single().ItemArray.Select(Function(v) v.ToString).ToArray())
+        Assert.Equal("manager@site.example", Module1.email1)
+        Assert.Equal("mail.example", Module1.smtp_host)
+    End Sub
+
+    <Fact>
+    Public Sub System_edit_saves_the_SYSMAN_relay_names_and_times()
+        WithDialog(Of Relay_times_frm)(Sub() setup.sys_edit_btn.PerformClick(),
+            Sub(rt)
+                Type(rt.R1_name_TB, "Front Gate", rt.R1_time_TB)
+                Type(rt.R1_time_TB, "5", rt.Done_btn)
+                rt.TimesDataGridView.Rows(1).Cells(5).Value = "07:00 AM"
+                rt.Done_btn.PerformClick()
+            End Sub)
+        Assert.Equal("Front Gate", Table("GarnoNorSettings.mdb", "SELECT sm_r1_name FROM Settings").Single()(0))
+        Assert.Equal({"5", "07:00 AM", "12:00 AM"}, Table("GarnoNorSettings.mdb", "SELECT sm_r1_time, mon1on2, mon1on FROM SysMan").Single().ItemArray)
+    End Sub
+
+    <Fact>
+    Public Sub A_boards_Timers_button_edits_its_relay_times_and_Done_sends_the_boards()
+        WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
+            Sub(kp) WithDialog(Of Relay_times_frm)(Sub() Raise(kp.BoardsDataGridView1, "CellContentClick", New DataGridViewCellEventArgs(kp.Relaytimers.Index, 0)),
+                Sub(rt)
+                    Assert.False(rt.SM_relays_GB.Visible)
+                    rt.TimesDataGridView.Rows(2).Cells(2).Value = "06:30 PM"
+                    rt.Done_btn.PerformClick()
+                    kp.Btn_Done.PerformClick()
+                End Sub))
+        Assert.Equal("06:30 PM", Table("KP_Boards.mdb", "SELECT tue1off FROM Boards").Single()(0))
+        Assert.Equal(&HE7, Module1.command_byte)
+    End Sub
+
+    ' No printer is installed here: the page is drawn on a bitmap, as a printer's page.
+    <Fact>
+    Public Sub The_boards_print_page_draws_the_boards_on_one_page()
+        Dim page As New Drawing.Bitmap(850, 1100)
+        Dim e As Drawing.Printing.PrintPageEventArgs
+        Using g As Drawing.Graphics = Drawing.Graphics.FromImage(page)
+            g.Clear(Drawing.Color.White)
+            e = New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(100, 100, 650, 900), New Drawing.Rectangle(0, 0, 850, 1100), Nothing)
+            Raise(setup.Print_boards_doc, "PrintPage", e)
+        End Using
+        Assert.False(e.HasMorePages)
+        Assert.Contains(Enumerable.Range(100, 300).SelectMany(Function(y) Enumerable.Range(100, 300).Select(Function(x) page.GetPixel(x, y))), Function(c) c.R < 128)
     End Sub
 End Class

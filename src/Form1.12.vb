@@ -531,20 +531,20 @@ endfix:
 update_count:
                                 on_site_update = True
 
-                                ' Whether counting is on, and the direction, are read from the
-                                ' first Boards row. The per-board tallies go to the board that
-                                ' raised the event. f1 counts every grant. f2 and the site totals
-                                ' change only when "accessadd" is set.
-                                If KP_BoardsDataSet.Boards.Rows(0).Item("counts") = True Then
+                                ' Whether counting is on, the direction and the per-board
+                                ' tallies are those of the board that raised the event. f1 counts
+                                ' every grant. f2 and the site totals change only when
+                                ' "accessadd" is set.
+                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
                                     KP_BoardsDataSet.Boards.Rows(board_rd).Item("f1") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f1") + 1
-                                    If KP_BoardsDataSet.Boards.Rows(0).Item("entryexit") = "Entry" Then
+                                    If KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit") = "Entry" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("accessadd") = True Then
                                             KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") + 1
                                             KP_BoardsDataSet.counts.Rows(0).Item("total1") = KP_BoardsDataSet.counts.Rows(0).Item("total1") + 1
                                             KP_BoardsDataSet.counts.Rows(0).Item("et1") = KP_BoardsDataSet.counts.Rows(0).Item("et1") + 1
                                         End If
                                         KP_BoardsDataSet.counts.Rows(0).Item("ea") = KP_BoardsDataSet.counts.Rows(0).Item("ea") + 1
-                                    ElseIf Strings.Left(KP_BoardsDataSet.Boards.Rows(0).Item("entryexit"), 4) = "Exit" Then
+                                    ElseIf Strings.Left(KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit"), 4) = "Exit" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("accessadd") = True Then
                                             KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") + 1
                                             Dim nbr16 As Integer
@@ -1127,9 +1127,9 @@ stat_ok1:
                                 ' With counting on, input 2 is a counter. With counting off, this
                                 ' status is the input 2 alarm reset and status 23 is the alarm.
                                 ' Statuses 24 and 25 do the same for input 1.
-                                If KP_BoardsDataSet.Boards.Rows(0).Item("counts") = True Then
+                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
                                     KP_BoardsDataSet.Boards.Rows(board_rd).Item("input2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("input2") + 1
-                                    If KP_BoardsDataSet.Boards.Rows(0).Item("entryexit") = "Entry" Then
+                                    If KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit") = "Entry" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("in2add") = True Then
                                             KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") + 1
                                             KP_BoardsDataSet.counts.Rows(0).Item("total1") = KP_BoardsDataSet.counts.Rows(0).Item("total1") + 1
@@ -1258,18 +1258,18 @@ stat_ok1:
 
                             Case 24
 
-                                If KP_BoardsDataSet.Boards.Rows(0).Item("counts") = True Then
+                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
 
                                     KP_BoardsDataSet.Boards.Rows(board_rd).Item("input1") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("input1") + 1
 
-                                    If KP_BoardsDataSet.Boards.Rows(0).Item("entryexit") = "Entry" Then
+                                    If KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit") = "Entry" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("in1add") = True Then
                                             KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") + 1
                                             KP_BoardsDataSet.counts.Rows(0).Item("total1") = KP_BoardsDataSet.counts.Rows(0).Item("total1") + 1
                                             KP_BoardsDataSet.counts.Rows(0).Item("et1") = KP_BoardsDataSet.counts.Rows(0).Item("et1") + 1
                                         End If
                                         KP_BoardsDataSet.counts.Rows(0).Item("ei1") = KP_BoardsDataSet.counts.Rows(0).Item("ei1") + 1
-                                    ElseIf Strings.Left(KP_BoardsDataSet.Boards.Rows(0).Item("entryexit"), 4) = "Exit" Then
+                                    ElseIf Strings.Left(KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit"), 4) = "Exit" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("in1add") = True Then
                                             KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") + 1
                                             Dim nbr14 As Integer
@@ -1431,17 +1431,17 @@ stat_ok1:
 
 
                             Case 29
-                                If KP_BoardsDataSet.Boards.Rows(0).Item("counts") = True Then
+                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
 
                                     KP_BoardsDataSet.Boards.Rows(board_rd).Item("input1") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("input1") + 1
-                                    If KP_BoardsDataSet.Boards.Rows(0).Item("entryexit") = "Entry" Then
+                                    If KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit") = "Entry" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("in1add") = True Then
                                             KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") + 1
                                             KP_BoardsDataSet.counts.Rows(0).Item("total1") = KP_BoardsDataSet.counts.Rows(0).Item("total1") + 1
                                             KP_BoardsDataSet.counts.Rows(0).Item("et1") = KP_BoardsDataSet.counts.Rows(0).Item("et1") + 1
                                         End If
                                         KP_BoardsDataSet.counts.Rows(0).Item("ei1") = KP_BoardsDataSet.counts.Rows(0).Item("ei1") + 1
-                                    ElseIf Strings.Left(KP_BoardsDataSet.Boards.Rows(0).Item("entryexit"), 4) = "Exit" Then
+                                    ElseIf Strings.Left(KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit"), 4) = "Exit" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("in1add") = True Then
                                             KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f2") + 1
                                             Dim nbr13 As Integer

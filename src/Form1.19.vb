@@ -354,19 +354,19 @@ L3:
 ' on_site_update is set even when nothing changed.
 EXIT1:
                             on_site_update = True
-                            ' The counts switch and the entry/exit direction are read from the
-                            ' first board row. The f1 and f2 tallies go to Boards.Rows(tempint),
-                            ' the row found by the board lookup.
-                            If KP_BoardsDataSet.Boards.Rows(0)("counts") = True Then
+                            ' The counts switch, the entry/exit direction and the f1 and f2
+                            ' tallies are those of Boards.Rows(tempint), the row found by the
+                            ' board lookup.
+                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
                                 KP_BoardsDataSet.Boards.Rows(tempint)("f1") = KP_BoardsDataSet.Boards.Rows(tempint)("f1") + 1
-                                If KP_BoardsDataSet.Boards.Rows(0)("entryexit") = "Entry" Then
+                                If KP_BoardsDataSet.Boards.Rows(tempint)("entryexit") = "Entry" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("accessadd") = True Then
                                         KP_BoardsDataSet.Boards.Rows(tempint)("f2") = KP_BoardsDataSet.Boards.Rows(tempint)("f2") + 1
                                         KP_BoardsDataSet.counts.Rows(0)("total1") = KP_BoardsDataSet.counts.Rows(0)("total1") + 1
                                         KP_BoardsDataSet.counts.Rows(0)("et1") = KP_BoardsDataSet.counts.Rows(0)("et1") + 1
                                     End If
                                     KP_BoardsDataSet.counts.Rows(0)("ea") = KP_BoardsDataSet.counts.Rows(0)("ea") + 1
-                                ElseIf Microsoft.VisualBasic.Left$(KP_BoardsDataSet.Boards.Rows(0)("entryexit"), 4) = "Exit" Then
+                                ElseIf Microsoft.VisualBasic.Left$(KP_BoardsDataSet.Boards.Rows(tempint)("entryexit"), 4) = "Exit" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("accessadd") = True Then
                                         KP_BoardsDataSet.Boards.Rows(tempint)("f2") = KP_BoardsDataSet.Boards.Rows(tempint)("f2") + 1
                                         Dim tempint2 As Integer
@@ -905,9 +905,9 @@ VALOUT:
                         ' When counts is off, input 2 acts as an alarm input instead of a counter.
                         ' Case 22 is its reset and case 23 its alarm.
                         Case 22
-                            If KP_BoardsDataSet.Boards.Rows(0)("counts") = True Then
+                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
                                 KP_BoardsDataSet.Boards.Rows(tempint)("input2") = KP_BoardsDataSet.Boards.Rows(tempint)("input2") + 1
-                                If KP_BoardsDataSet.Boards.Rows(0)("entryexit") = "Entry" Then
+                                If KP_BoardsDataSet.Boards.Rows(tempint)("entryexit") = "Entry" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("in2add") = True Then
                                         KP_BoardsDataSet.Boards.Rows(tempint)("f2") = KP_BoardsDataSet.Boards.Rows(tempint)("f2") + 1
                                         KP_BoardsDataSet.counts.Rows(0)("total1") = KP_BoardsDataSet.counts.Rows(0)("total1") + 1
@@ -1022,9 +1022,9 @@ VALOUT:
                                 MsgBox(ex.ToString)
                             End Try
                         Case 24
-                            If KP_BoardsDataSet.Boards.Rows(0)("counts") = True Then
+                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
                                 KP_BoardsDataSet.Boards.Rows(tempint)("input1") = KP_BoardsDataSet.Boards.Rows(tempint)("input1") + 1
-                                If KP_BoardsDataSet.Boards.Rows(0)("entryexit") = "Entry" Then
+                                If KP_BoardsDataSet.Boards.Rows(tempint)("entryexit") = "Entry" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("in1add") = True Then
                                         KP_BoardsDataSet.Boards.Rows(tempint)("f2") = KP_BoardsDataSet.Boards.Rows(tempint)("f2") + 1
                                         KP_BoardsDataSet.counts.Rows(0)("total1") = KP_BoardsDataSet.counts.Rows(0)("total1") + 1
@@ -1032,7 +1032,7 @@ VALOUT:
                                     End If
                                     KP_BoardsDataSet.counts.Rows(0)("ei1") = KP_BoardsDataSet.counts.Rows(0)("ei1") + 1
 
-                                ElseIf Microsoft.VisualBasic.Left$(KP_BoardsDataSet.Boards.Rows(0)("entryexit"), 4) = "Exit" Then
+                                ElseIf Microsoft.VisualBasic.Left$(KP_BoardsDataSet.Boards.Rows(tempint)("entryexit"), 4) = "Exit" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("in1add") = True Then
                                         KP_BoardsDataSet.Boards.Rows(tempint)("f2") = KP_BoardsDataSet.Boards.Rows(tempint)("f2") + 1
                                         Dim tempint2 As Integer
@@ -1267,9 +1267,9 @@ VALOUT:
                         ' This case counts input 1 like case 24 but has no alarm branch, so it
                         ' does nothing when counts is off.
                         Case 29
-                            If KP_BoardsDataSet.Boards.Rows(0)("counts") = True Then
+                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
                                 KP_BoardsDataSet.Boards.Rows(tempint)("input1") = KP_BoardsDataSet.Boards.Rows(tempint)("input1") + 1
-                                If KP_BoardsDataSet.Boards.Rows(0)("entryexit") = "Entry" Then
+                                If KP_BoardsDataSet.Boards.Rows(tempint)("entryexit") = "Entry" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("in1add") = True Then
                                         KP_BoardsDataSet.Boards.Rows(tempint)("f2") = KP_BoardsDataSet.Boards.Rows(tempint)("f2") + 1
                                         KP_BoardsDataSet.counts.Rows(0)("total1") = KP_BoardsDataSet.counts.Rows(0)("total1") + 1
@@ -1277,7 +1277,7 @@ VALOUT:
                                     End If
                                     KP_BoardsDataSet.counts.Rows(0)("ei1") = KP_BoardsDataSet.counts.Rows(0)("ei1") + 1
 
-                                ElseIf Microsoft.VisualBasic.Left$(KP_BoardsDataSet.Boards.Rows(0)("entryexit"), 4) = "Exit" Then
+                                ElseIf Microsoft.VisualBasic.Left$(KP_BoardsDataSet.Boards.Rows(tempint)("entryexit"), 4) = "Exit" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("in1add") = True Then
                                         KP_BoardsDataSet.Boards.Rows(tempint)("f2") = KP_BoardsDataSet.Boards.Rows(tempint)("f2") + 1
                                         Dim tempint2 As Integer

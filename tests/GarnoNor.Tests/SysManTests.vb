@@ -207,6 +207,35 @@ Public Class SysManTests
         Assert.Equal(2, counts.counts.Rows(0)("ei1"))
     End Sub
 
+    ' Board 2 beside the new site's board 1 (Entry): an Exit board, counting as board 1 does.
+    Private Sub AddExitBoard()
+        TestSite.Execute(dir, "KP_Boards.mdb", "CREATE TEMP TABLE b AS SELECT * FROM Boards; UPDATE b SET ID = 2, Board = '2', EntryExit = 'Exit', Name = 'Front Exit'; INSERT INTO Boards SELECT * FROM b")
+    End Sub
+
+    ' KP_Boards.mdb as saved (the boards and the counts), once the condition on it holds.
+    Private Function KPBoardsWhen(ByVal condition As Func(Of KP_BoardsDataSet, Boolean)) As KP_BoardsDataSet
+        Dim saved As New KP_BoardsDataSet()
+        WaitFor(Function()
+                    Call New KP_BoardsDataSetTableAdapters.BoardsTableAdapter().Fill(saved.Boards)
+                    Call New KP_BoardsDataSetTableAdapters.countsTableAdapter().Fill(saved.counts)
+                    Return condition(saved)
+                End Function)
+        Return saved
+    End Function
+
+    <Fact>
+    Public Sub Each_boards_input_counts_in_its_own_direction()
+        TestSite.Execute(dir, "KP_Boards.mdb", "UPDATE Boards SET Counts = 1")
+        AddExitBoard()
+        StartStandIn()
+        StartProgram()
+        Keypad("event 24 1")
+        Keypad("event 24 2")
+        Keypad("event 24 2")
+        Dim c As DataRow = KPBoardsWhen(Function(s) s.counts.Rows(0)("xi1") + s.counts.Rows(0)("ei1") = 3).counts.Rows(0)
+        Assert.Equal({1, 1, 2, 2, 0}, {c("ei1"), c("et1"), c("xi1"), c("xt1"), c("total1")})
+    End Sub
+
     <Fact>
     Public Sub Goes_offline_when_SYS_MAN_stops_and_online_when_it_returns()
         StartStandIn()

@@ -1073,34 +1073,34 @@ VALOUT:
                                     msglog(use_date, sday, use_time, Trim(unit), Trim(name), code, board_name, access_message)
                                 End If
                                 ' This runs only when input 1 was in alarm (state 1). The board's
-                                ' input1 flag in kp_boards.mdb is cleared and the Boards table is
-                                ' reloaded. OLE DB binds the ? placeholders by position, so the
+                                ' input1 flag in KP_Boards.mdb is cleared and the Boards table is
+                                ' reloaded. The ? placeholders are bound by position, so the
                                 ' parameter names are ignored, but @input1 must be added before
                                 ' @board.
                                 Try
                                     If alarm1_state(rvc_data_aray(9)) = 1 Then
                                         ' Create connection and command object
-                                        Dim connString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\kp_boards.mdb;Jet OLEDB:Database Password = YOUR_DB_PASSWORD;"
+                                        Dim connString As String = My.Settings.KP_BoardsConnectionString
                                         Dim strSQL As String = "SELECT * FROM boards WHERE board = ?;"
                                         Dim updateSQL As String = "UPDATE boards SET input1 = ? WHERE board = ?"
 
                                         ' Open connection and execute query
-                                        Using conn As New OleDb.OleDbConnection(connString)
+                                        Using conn As New Mono.Data.Sqlite.SqliteConnection(connString)
 
                                             conn.Open()
 
-                                            Using comm As New OleDb.OleDbCommand(strSQL, conn)
+                                            Using comm As New Mono.Data.Sqlite.SqliteCommand(strSQL, conn)
 
-                                                comm.Parameters.AddWithValue("@board", board_name)
+                                                comm.Parameters.AddWithValue("@board", rvc_data_aray(9).ToString)
 
-                                                Using Record As OleDb.OleDbDataReader = comm.ExecuteReader()
+                                                Using Record As Mono.Data.Sqlite.SqliteDataReader = comm.ExecuteReader()
                                                     If Record.HasRows Then
 
                                                         Record.Read()
                                                         ' found row, update it
-                                                        Using comm2 As New OleDb.OleDbCommand(updateSQL, conn)
+                                                        Using comm2 As New Mono.Data.Sqlite.SqliteCommand(updateSQL, conn)
                                                             comm2.Parameters.AddWithValue("@input1", False)
-                                                            comm2.Parameters.AddWithValue("@board", board_name)
+                                                            comm2.Parameters.AddWithValue("@board", rvc_data_aray(9).ToString)
                                                             comm2.ExecuteNonQuery()
                                                             comm2.ExecuteNonQuery()
                                                         End Using
@@ -1136,7 +1136,7 @@ VALOUT:
                                     Beep()
                                 End If
                                 ' Only the first alarm from idle records the time and sets input1
-                                ' in kp_boards.mdb. Repeats while in state 1 change nothing.
+                                ' in KP_Boards.mdb. Repeats while in state 1 change nothing.
                                 ' Errors from the database update are swallowed, and alarm1_master
                                 ' is then left unchanged.
                                 If alarm1_state(rvc_data_aray(9)) = 0 Then
@@ -1145,27 +1145,27 @@ VALOUT:
                                     Try
 
                                         ' Create connection and command object
-                                        Dim connString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\kp_boards.mdb;Jet OLEDB:Database Password = YOUR_DB_PASSWORD;"
+                                        Dim connString As String = My.Settings.KP_BoardsConnectionString
                                         Dim strSQL As String = "SELECT * FROM boards WHERE board = ?;"
                                         Dim updateSQL As String = "UPDATE boards SET input1 = ? WHERE board = ?"
 
                                         ' Open connection and execute query
-                                        Using conn As New OleDb.OleDbConnection(connString)
+                                        Using conn As New Mono.Data.Sqlite.SqliteConnection(connString)
 
                                             conn.Open()
 
-                                            Using comm As New OleDb.OleDbCommand(strSQL, conn)
+                                            Using comm As New Mono.Data.Sqlite.SqliteCommand(strSQL, conn)
 
-                                                comm.Parameters.AddWithValue("@board", board_name)
+                                                comm.Parameters.AddWithValue("@board", rvc_data_aray(9).ToString)
 
-                                                Using Record As OleDb.OleDbDataReader = comm.ExecuteReader()
+                                                Using Record As Mono.Data.Sqlite.SqliteDataReader = comm.ExecuteReader()
                                                     If Record.HasRows Then
 
                                                         Record.Read()
                                                         ' found row, update it
-                                                        Using comm2 As New OleDb.OleDbCommand(updateSQL, conn)
+                                                        Using comm2 As New Mono.Data.Sqlite.SqliteCommand(updateSQL, conn)
                                                             comm2.Parameters.AddWithValue("@input1", True)
-                                                            comm2.Parameters.AddWithValue("@board", board_name)
+                                                            comm2.Parameters.AddWithValue("@board", rvc_data_aray(9).ToString)
                                                             comm2.ExecuteNonQuery()
                                                             comm2.ExecuteNonQuery()
                                                         End Using

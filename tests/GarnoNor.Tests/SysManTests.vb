@@ -237,6 +237,18 @@ Public Class SysManTests
     End Sub
 
     <Fact>
+    Public Sub The_input_1_alarm_and_its_reset_flag_their_own_board()
+        AddExitBoard()
+        StartStandIn()
+        StartProgram()
+        Keypad("event 25 1")
+        Keypad("event 25 2")
+        KPBoardsWhen(Function(s) s.Boards.Rows(0)("input1") = 1 And s.Boards.Rows(1)("input1") = 1)
+        Keypad("event 24 2")
+        Assert.Equal(1, KPBoardsWhen(Function(s) s.Boards.Rows(1)("input1") = 0).Boards.Rows(0)("input1"))
+    End Sub
+
+    <Fact>
     Public Sub Goes_offline_when_SYS_MAN_stops_and_online_when_it_returns()
         StartStandIn()
         StartProgram()

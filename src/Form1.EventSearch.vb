@@ -88,18 +88,21 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Make Report after a code search: Report_Form's codes report (reportnum 1).
+    ''' Make Report after a code search: Report_Form's codes report (reportnum 1) of the codes found.
     ''' </summary>
     Private Sub make_codes_report_btn_Click(sender As Object, e As EventArgs) Handles make_codes_report_btn.Click
         reportnum = 1
+        Report_Form.found_rows = report_code_row
         Report_Form.ShowDialog()
     End Sub
 
     ''' <summary>
-    ''' Make Report after an event search: Report_Form's activity (log) report (reportnum 2).
+    ''' Make Report after an event search: Report_Form's activity (log) report (reportnum 2) of the
+    ''' log rows found.
     ''' </summary>
     Private Sub make_log_report_btn_Click(sender As Object, e As EventArgs) Handles make_log_report_btn.Click
         reportnum = 2
+        Report_Form.found_rows = report_log_row
         Report_Form.ShowDialog()
     End Sub
 

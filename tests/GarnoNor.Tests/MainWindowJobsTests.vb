@@ -217,15 +217,18 @@ Public Class MainWindowJobsTests
     End Sub
 
     <Fact>
-    Public Sub Make_Report_opens_the_codes_and_the_activity_reports()
+    Public Sub Make_Report_reports_the_codes_and_the_log_rows_found()
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, status, VIP, Account) VALUES ('A102', '4321', 'Pam', 'Valid', 0, '-')")
         Start()
         form.search_btn.PerformClick()
+        form.tb_name_search.Text = "Pa"
         form.Run_Search_btn.PerformClick()
-        OnWindow("Report_Form", Sub(r) Assert.Equal(3, CType(r, Report_Form).ReportDataSet.codes.Count), Sub() form.make_codes_report_btn.PerformClick())
+        OnWindow("Report_Form", Sub(r) Assert.Equal({"Pat", "Pam"}, CType(r, Report_Form).ReportDataSet.codes.Rows.Cast(Of DataRow).Select(Function(c) c("name"))), Sub() form.make_codes_report_btn.PerformClick())
         form.search_btn.PerformClick()
         form.event_search_btn.PerformClick()
+        form.tr_name.Text = "Pa"
         form.Event_Run_Search_btn.PerformClick()
-        OnWindow("Report_Form", Sub(r) Assert.True(CType(r, Report_Form).RVallActivity.Visible), Sub() form.make_log_report_btn.PerformClick())
+        OnWindow("Report_Form", Sub(r) Assert.Equal({"Access Granted", "Changed Record"}, CType(r, Report_Form).ReportDataSet.log.Rows.Cast(Of DataRow).Select(Function(l) l("message"))), Sub() form.make_log_report_btn.PerformClick())
     End Sub
 
     <Fact>

@@ -8,7 +8,9 @@ Partial Public Class Form1
     ''' as Form1_Load found it at start, so queued changes go out only inside it. An input alarm
     ''' that the site is told of (send_alarm1/2 or all events) and that is still on after its delay
     ''' (a1/a2_delay_time, minutes) is logged and sent once; state 2 then lets the receive handlers
-    ''' log and send its reset. Last the status labels show the states the handlers keep.
+    ''' log and send its reset. With Configure Counts' Automatic on, the counts are reset as its
+    ''' Reset Now does at the first tick from the day's reset time on (once: last_reset is then
+    ''' past it), logged as "Reset Counts". Last the status labels show the states the handlers keep.
     ''' </summary>
     Private Sub minut_timer_Tick(sender As Object, e As EventArgs) Handles minut_timer.Tick
         If DU_enable Then
@@ -21,6 +23,12 @@ Partial Public Class Form1
                 Case Else
                     If Now.TimeOfDay >= DU_Won.TimeOfDay And Now.TimeOfDay <= DU_Woff.TimeOfDay Then DU_allowed = True
             End Select
+        End If
+
+        Dim counts_row As DataRow = KP_BoardsDataSet.counts.Rows(0)
+        If counts_row("auto_reset") = True Then
+            Dim reset_at As Date = Today.AddHours(counts_row("reset_time").Hour).AddMinutes(counts_row("reset_time").Minute)
+            If Now >= reset_at And counts_row("last_reset") < reset_at Then count_config.reset_counts(KP_BoardsDataSet, "GarnoNor", "Reset Counts")
         End If
 
         ' The arrays are indexed by board number, as the receive handlers keep them.

@@ -65,79 +65,28 @@ Public Class count_config
     End Sub
 
     Private Sub Counts_reset_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Counts_reset_btn.Click
+        reset_counts(Me.KP_BoardsDataSet, "User", "Reset Counts - Manual")
+
+        ' Repaints the dialog right away.
+        Me.Update()
+    End Sub
+
+    ''' <summary>
+    ''' Resets the counts, saving a history row first and last when Save History is on, and logs
+    ''' message from source: Reset Now on this dialog's copy of the counts, the automatic reset
+    ''' (Form1.minut_timer_Tick) on the main window's.
+    ''' </summary>
+    Public Shared Sub reset_counts(ByVal data As KP_BoardsDataSet, ByVal source As String, ByVal message As String)
         count_reset_stat = 0
 
 
         ' Only the first counts row is read, here and below, so that row must exist.
-        If Me.KP_BoardsDataSet.counts.Rows(0)("count_history") = True Then
-
-
-            Dim newNum As Integer = Form1.ReportDataSet.counts_history.Count - 1
-
-            Dim TestRow2 As ReportDataSet.counts_historyRow
-            TestRow2 = Form1.ReportDataSet.counts_history.NewRow()
-            ' newNum is -1 when counts_history is empty, so the first row stores the running
-            ' values as both the delta and the p value.
-            If newNum < 0 Then
-
-                TestRow2.ea = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("ea"))
-                TestRow2.pea = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("ea"))
-                TestRow2.ei1 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("ei1"))
-                TestRow2.pei1 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("ei1"))
-                TestRow2.ei2 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("ei2"))
-                TestRow2.pei2 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("ei2"))
-                TestRow2.et1 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("et1"))
-                TestRow2.pet1 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("et1"))
-
-                TestRow2.xa = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("xa"))
-                TestRow2.pxa = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("xa"))
-                TestRow2.xi1 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("xi1"))
-                TestRow2.pxi1 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("xi1"))
-                TestRow2.xi2 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("xi2"))
-                TestRow2.pxi2 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("xi2"))
-                TestRow2.xt1 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("xt1"))
-                TestRow2.pxt1 = CInt(Me.KP_BoardsDataSet.counts.Rows(0)("xt1"))
-
-            Else
-                ' Each field stores the change since the previous history row, and its p field
-                ' stores the running value. For example, ea 120 with a previous pea of 100 saves
-                ' ea 20 and pea 120.
-                TestRow2.ea = Me.KP_BoardsDataSet.counts.Rows(0)("ea") - Form1.ReportDataSet.counts_history.Rows(newNum)("pea")
-                TestRow2.pea = Me.KP_BoardsDataSet.counts.Rows(0)("ea")
-                TestRow2.ei1 = Me.KP_BoardsDataSet.counts.Rows(0)("ei1") - Form1.ReportDataSet.counts_history.Rows(newNum)("pei1")
-                TestRow2.pei1 = Me.KP_BoardsDataSet.counts.Rows(0)("ei1")
-                TestRow2.ei2 = Me.KP_BoardsDataSet.counts.Rows(0)("ei2") - Form1.ReportDataSet.counts_history.Rows(newNum)("pei2")
-                TestRow2.pei2 = Me.KP_BoardsDataSet.counts.Rows(0)("ei2")
-                TestRow2.et1 = Me.KP_BoardsDataSet.counts.Rows(0)("et1") - Form1.ReportDataSet.counts_history.Rows(newNum)("pet1")
-                TestRow2.pet1 = Me.KP_BoardsDataSet.counts.Rows(0)("et1")
-
-                TestRow2.xa = Me.KP_BoardsDataSet.counts.Rows(0)("xa") - Form1.ReportDataSet.counts_history.Rows(newNum)("pxa")
-                TestRow2.pxa = Me.KP_BoardsDataSet.counts.Rows(0)("xa")
-                TestRow2.xi1 = Me.KP_BoardsDataSet.counts.Rows(0)("xi1") - Form1.ReportDataSet.counts_history.Rows(newNum)("pxi1")
-                TestRow2.pxi1 = Me.KP_BoardsDataSet.counts.Rows(0)("xi1")
-                TestRow2.xi2 = Me.KP_BoardsDataSet.counts.Rows(0)("xi2") - Form1.ReportDataSet.counts_history.Rows(newNum)("pxi2")
-                TestRow2.pxi2 = Me.KP_BoardsDataSet.counts.Rows(0)("xi2")
-                TestRow2.xt1 = Me.KP_BoardsDataSet.counts.Rows(0)("xt1") - Form1.ReportDataSet.counts_history.Rows(newNum)("pxt1")
-                TestRow2.pxt1 = Me.KP_BoardsDataSet.counts.Rows(0)("xt1")
-
-            End If
-
-
-            TestRow2.total = Me.KP_BoardsDataSet.counts.Rows(0)("total1")
-            TestRow2.last_reset = Me.KP_BoardsDataSet.counts.Rows(0)("last_reset")
-            TestRow2.saved_time = Format(Now, "g")
-            Form1.ReportDataSet.counts_history.Rows.Add(TestRow2)
-
-            Form1.Counts_historyBindingSource.EndEdit()
-            Form1.Counts_historyTableAdapter.Update(Form1.ReportDataSet.counts_history)
-            Form1.Counts_historyTableAdapter.Fill(Form1.ReportDataSet.counts_history)
-
-        End If
+        If data.counts.Rows(0)("count_history") = True Then save_history(data)
 
 
         Dim A As Integer
-        For A = 0 To Me.KP_BoardsDataSet.Boards.Count - 1 Step 1
-            If Me.KP_BoardsDataSet.Boards.Rows(A)("counts") = True Then
+        For A = 0 To data.Boards.Count - 1 Step 1
+            If data.Boards.Rows(A)("counts") = True Then
                 ' Rows are matched by index, so this dialog's Boards and the main form's Boards
                 ' must hold the same rows in the same order.
                 Form1.KP_BoardsDataSet.Boards.Rows(A)("f1") = 0
@@ -147,19 +96,19 @@ Public Class count_config
             End If
         Next
 
-        ' These zeroes go into this dialog's copy of counts; they reach the database when Done
-        ' calls CountsTableAdapter.Update.
-        Me.KP_BoardsDataSet.counts.Rows(0)("ea") = 0
-        Me.KP_BoardsDataSet.counts.Rows(0)("ei1") = 0
-        Me.KP_BoardsDataSet.counts.Rows(0)("ei2") = 0
-        Me.KP_BoardsDataSet.counts.Rows(0)("et1") = 0
-        Me.KP_BoardsDataSet.counts.Rows(0)("xa") = 0
-        Me.KP_BoardsDataSet.counts.Rows(0)("xi1") = 0
-        Me.KP_BoardsDataSet.counts.Rows(0)("xi2") = 0
-        Me.KP_BoardsDataSet.counts.Rows(0)("xt1") = 0
-        Me.KP_BoardsDataSet.counts.Rows(0)("total1") = 0
+        ' These zeroes go into the given copy of counts: this dialog's reaches the database when
+        ' Done calls CountsTableAdapter.Update, the main window's just below.
+        data.counts.Rows(0)("ea") = 0
+        data.counts.Rows(0)("ei1") = 0
+        data.counts.Rows(0)("ei2") = 0
+        data.counts.Rows(0)("et1") = 0
+        data.counts.Rows(0)("xa") = 0
+        data.counts.Rows(0)("xi1") = 0
+        data.counts.Rows(0)("xi2") = 0
+        data.counts.Rows(0)("xt1") = 0
+        data.counts.Rows(0)("total1") = 0
         ' Format "g" stores the current culture's short date and short time as text.
-        Me.KP_BoardsDataSet.counts.Rows(0)("last_reset") = Format(Now, "g")
+        data.counts.Rows(0)("last_reset") = Format(Now, "g")
 
         ' Commit pending edits on the main form before its tables are written back.
         Form1.BoardsBindingSource.EndEdit()
@@ -168,52 +117,42 @@ Public Class count_config
         Form1.BoardsTableAdapter.Fill(Form1.KP_BoardsDataSet.Boards)
         Form1.CountsTableAdapter.Update(Form1.KP_BoardsDataSet.counts)
         Form1.CountsTableAdapter.Fill(Form1.KP_BoardsDataSet.counts)
-        If Me.KP_BoardsDataSet.counts.Rows(0)("count_history") = True Then
-
-
-            Dim newNum As Integer = Form1.ReportDataSet.counts_history.Count - 1
-
-            Dim TestRow2 As ReportDataSet.counts_historyRow
-            TestRow2 = Form1.ReportDataSet.counts_history.NewRow()
-            ' Counts were zeroed just above, so each delta is minus the previous running value and
-            ' each p field becomes 0. For example, a previous pea of 120 saves ea -120 and pea 0,
-            ' so the next history row measures from zero.
-            TestRow2.ea = Me.KP_BoardsDataSet.counts.Rows(0)("ea") - Form1.ReportDataSet.counts_history.Rows(newNum)("pea")
-            TestRow2.pea = Me.KP_BoardsDataSet.counts.Rows(0)("ea")
-            TestRow2.ei1 = Me.KP_BoardsDataSet.counts.Rows(0)("ei1") - Form1.ReportDataSet.counts_history.Rows(newNum)("pei1")
-            TestRow2.pei1 = Me.KP_BoardsDataSet.counts.Rows(0)("ei1")
-            TestRow2.ei2 = Me.KP_BoardsDataSet.counts.Rows(0)("ei2") - Form1.ReportDataSet.counts_history.Rows(newNum)("pei2")
-            TestRow2.pei2 = Me.KP_BoardsDataSet.counts.Rows(0)("ei2")
-            TestRow2.et1 = Me.KP_BoardsDataSet.counts.Rows(0)("et1") - Form1.ReportDataSet.counts_history.Rows(newNum)("pet1")
-            TestRow2.pet1 = Me.KP_BoardsDataSet.counts.Rows(0)("et1")
-
-            TestRow2.xa = Me.KP_BoardsDataSet.counts.Rows(0)("xa") - Form1.ReportDataSet.counts_history.Rows(newNum)("pxa")
-            TestRow2.pxa = Me.KP_BoardsDataSet.counts.Rows(0)("xa")
-            TestRow2.xi1 = Me.KP_BoardsDataSet.counts.Rows(0)("xi1") - Form1.ReportDataSet.counts_history.Rows(newNum)("pxi1")
-            TestRow2.pxi1 = Me.KP_BoardsDataSet.counts.Rows(0)("xi1")
-            TestRow2.xi2 = Me.KP_BoardsDataSet.counts.Rows(0)("xi2") - Form1.ReportDataSet.counts_history.Rows(newNum)("pxi2")
-            TestRow2.pxi2 = Me.KP_BoardsDataSet.counts.Rows(0)("xi2")
-            TestRow2.xt1 = Me.KP_BoardsDataSet.counts.Rows(0)("xt1") - Form1.ReportDataSet.counts_history.Rows(newNum)("pxt1")
-            TestRow2.pxt1 = Me.KP_BoardsDataSet.counts.Rows(0)("xt1")
-
-            TestRow2.total = Me.KP_BoardsDataSet.counts.Rows(0)("total1")
-            TestRow2.last_reset = Me.KP_BoardsDataSet.counts.Rows(0)("last_reset")
-            TestRow2.saved_time = Format(Now, "g")
-            Form1.ReportDataSet.counts_history.Rows.Add(TestRow2)
-
-            Form1.Counts_historyBindingSource.EndEdit()
-            Form1.Counts_historyTableAdapter.Update(Form1.ReportDataSet.counts_history)
-            Form1.Counts_historyTableAdapter.Fill(Form1.ReportDataSet.counts_history)
-
-        End If
+        ' Counts were zeroed just above, so this row's deltas are minus the previous running values
+        ' and its p fields 0. For example, a previous pea of 120 saves ea -120 and pea 0, so the next
+        ' history row measures from zero.
+        If data.counts.Rows(0)("count_history") = True Then save_history(data)
         msg_flg2 = 0
-        Form1.msglog("", "", "", "", "", "", "User", "Reset Counts - Manual")
+        Form1.msglog("", "", "", "", "", "", source, message)
 
         Form1.sign_control()
+    End Sub
 
+    ''' <summary>
+    ''' Saves a counts history row from data's counts: their changes since the previous history row
+    ''' and their running values.
+    ''' </summary>
+    Private Shared Sub save_history(ByVal data As KP_BoardsDataSet)
+        Dim newNum As Integer = Form1.ReportDataSet.counts_history.Count - 1
 
-        ' Repaints the dialog right away.
-        Me.Update()
+        Dim TestRow2 As ReportDataSet.counts_historyRow
+        TestRow2 = Form1.ReportDataSet.counts_history.NewRow()
+        ' Each field stores the change since the previous history row, and its p field stores the
+        ' running value. For example, ea 120 with a previous pea of 100 saves ea 20 and pea 120.
+        ' newNum is -1 when counts_history is empty, so the first row stores the running values
+        ' as both the delta and the p value.
+        For Each f As String In {"ea", "ei1", "ei2", "et1", "xa", "xi1", "xi2", "xt1"}
+            TestRow2(f) = data.counts.Rows(0)(f) - If(newNum < 0, 0, Form1.ReportDataSet.counts_history.Rows(newNum)("p" & f))
+            TestRow2("p" & f) = data.counts.Rows(0)(f)
+        Next
+
+        TestRow2.total = data.counts.Rows(0)("total1")
+        TestRow2.last_reset = data.counts.Rows(0)("last_reset")
+        TestRow2.saved_time = Format(Now, "g")
+        Form1.ReportDataSet.counts_history.Rows.Add(TestRow2)
+
+        Form1.Counts_historyBindingSource.EndEdit()
+        Form1.Counts_historyTableAdapter.Update(Form1.ReportDataSet.counts_history)
+        Form1.Counts_historyTableAdapter.Fill(Form1.ReportDataSet.counts_history)
     End Sub
 
 

@@ -148,6 +148,24 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub The_minute_job_resets_the_counts_at_the_reset_time_once()
+        Start("ea = 7, total1 = 6, count_history = 1, auto_reset = 1, reset_time = '2000-01-01 00:00:00', last_reset = '2000-01-01 00:00:00'")
+        Dim tick As Action = Sub() GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MyProject.Forms.Form1.minut_timer, {EventArgs.Empty})
+        tick()
+        tick()
+        Dim saved As New GarnoNor.KP_BoardsDataSet()
+        Call New GarnoNor.KP_BoardsDataSetTableAdapters.countsTableAdapter().Fill(saved.counts)
+        Call New GarnoNor.KP_BoardsDataSetTableAdapters.BoardsTableAdapter().Fill(saved.Boards)
+        Assert.Equal({0, 0, 0, 0}, {saved.counts.Rows(0)("ea"), saved.counts.Rows(0)("total1"), saved.Boards.Rows(0)("f2"), saved.Boards.Rows(1)("f2")})
+        Dim history As New GarnoNor.ReportDataSet()
+        Call New GarnoNor.ReportDataSetTableAdapters.counts_historyTableAdapter().Fill(history.counts_history)
+        Assert.Equal({7, -7}, history.counts_history.Select(Function(r) r.ea))
+        Dim log As New GarnoNor.kplogdbDataSet()
+        Call New GarnoNor.kplogdbDataSetTableAdapters.logTableAdapter().Fill(log.log)
+        Assert.Single(log.log.Select("message = 'Reset Counts'"))
+    End Sub
+
+    <Fact>
     Public Sub The_counts_form_saves_edited_counts()
         Start()
         Dim counts As GarnoNor.counts = MyProject.Forms.counts

@@ -1210,7 +1210,7 @@ stat_ok1:
                             Case 23
 
                                 Try
-                                    If KP_BoardsDataSet.Boards.Rows(0).Item("counts") = False Then
+                                    If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = False Then
                                         testcode = input2_alarm
                                         unit = ""
                                         user_name = ""
@@ -1319,7 +1319,7 @@ stat_ok1:
                                 End If
 
                             Case 25
-                                If KP_BoardsDataSet.Boards.Rows(0).Item("counts") = False Then
+                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = False Then
                                     testcode = input1_alarm
                                     unit = ""
                                     user_name = ""

@@ -986,7 +986,7 @@ VALOUT:
                             ' Errors in this case show a message box instead of reaching the outer
                             ' Catch.
                             Try
-                                If KP_BoardsDataSet.Boards.Rows(0)("counts") = False Then
+                                If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = False Then
                                     access_message = input2_alarm
 
                                     unit = ""
@@ -1122,7 +1122,7 @@ VALOUT:
                             End If
                         Case 25
 
-                            If KP_BoardsDataSet.Boards.Rows(0)("counts") = False Then
+                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = False Then
                                 access_message = input1_alarm
 
                                 unit = ""

@@ -1715,6 +1715,8 @@ stat_ok1:
                         End Select
                         '*********************************
 commtimer_skip:
+                        ' The event answered the code for a gate that the poll sent, if any.
+                        processingRemoteCode = False
                         ' Every event status, including the error statuses that jump here, puts
                         ' polling on dl_speed.
                         comm_poll_Timer.Enabled = False

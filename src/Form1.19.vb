@@ -398,7 +398,7 @@ EXIT1:
 
                             ' Testing takes priority over remote processing. A test result clears
                             ' processingRemoteCode, while a remote code only prefixes board_name
-                            ' with "Codice " and leaves the flag set. sim_kp_top and sim_kp_bottom
+                            ' with "Codice " (the flag ends with the event). sim_kp_top and sim_kp_bottom
                             ' get the name and message before "Testing: " is prefixed.
                             If code_testing = True Then
                                 code_testing_result = True
@@ -1600,6 +1600,8 @@ VALOUT:
 
 
                     End Select
+                    ' The event answered the code for a gate that the poll sent, if any.
+                    processingRemoteCode = False
                     ' After any event, the poll timer restarts at dl_speed.
                     comm_poll_Timer.Enabled = False
                     comm_poll_Timer.Interval = dl_speed

@@ -2,8 +2,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Poll tick. Sends the pending command_byte to SYS-MAN, or, when it is &amp;HC0, the next
-    ''' queued change (&amp;HF4) or a plain poll. Download requests (&amp;HC2, &amp;HE9, &amp;HE7),
+    ''' Poll tick. Sends the pending command_byte to SYS-MAN, or, when it is &amp;HC0, a code for a
+    ''' gate (&amp;HDC), the next queued change (&amp;HF4) or a plain poll. Download requests (&amp;HC2, &amp;HE9, &amp;HE7),
     ''' the ends of the download phases (&amp;HC6, &amp;HDA, &amp;HF0, &amp;HCA), the clock (&amp;HD6)
     ''' and single relay commands (&amp;HD8, &amp;HD9) go out once and put &amp;HC0 back; every other
     ''' command stays until the receive handler's answer changes it.
@@ -103,7 +103,17 @@ Partial Public Class Form1
                     ' no plain poll is sent. Changes wait while a record is being edited
                     ' (poll_toggle_flg) and outside the delay-updates window.
                     If downloading And DL_mode = 0 Then Exit Try
-                    If online And Not downloading And poll_toggle_flg And KeypadDataSet.changes.Rows.Count > 0 And (DU_enable = False Or DU_allowed) Then
+                    If remoteCode And online And Not downloading Then
+                        ' A code for a gate (Test Code, Codice): &HDC, the board, then the code's
+                        ' 10 characters as rCode holds them, 'X' filled. The keypad answers it as a
+                        ' code entered there, with an access event (&HEF).
+                        Dim d(10) As Byte
+                        d(0) = Val(Replace(rGate, "X", ""))
+                        sm_text(d, 1, rCode, 10)
+                        remoteCode = False
+                        processingRemoteCode = True
+                        sysman_send(&HDC, d)
+                    ElseIf online And Not downloading And poll_toggle_flg And KeypadDataSet.changes.Rows.Count > 0 And (DU_enable = False Or DU_allowed) Then
                         Dim r As DataRow = KeypadDataSet.changes.Rows(0)
                         db_udating_flg = True
                         sending_update_flg = True

@@ -93,6 +93,8 @@ Partial Public Class Form1
             Application.DoEvents()
         Loop Until code_testing_result Or Now > wait_until
         code_testing = False
+        ' A code the poll has not sent yet (SYS-MAN off line) is not sent later.
+        remoteCode = False
         If code_testing_result Then
             kp_sim_btn_Click(sender, e)
         Else

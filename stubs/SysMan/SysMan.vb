@@ -16,7 +16,9 @@
 '
 ' A frame is &HA0, its length (the whole frame: 5, 49, 61 or 236), the command, the payload, the
 ' XOR of the bytes before it (plus 2 when that is 160 or 161) and &HA1. Events wait for the next
-' poll (&HC0, or &HEE after an event), as the controller answers only when it is polled.
+' poll (&HC0, or &HEE after an event), as the controller answers only when it is polled. A code
+' the program sends to a gate (&HDC, derived) is answered at once with the access event that
+' `code` gives.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -156,6 +158,10 @@ Module SysMan
                         Return last
                     End If
                 Case &HD1
+                    Return last
+                Case &HDC
+                    ' A code sent to a gate: board, code 'X' filled. Answered as a code entered there.
+                    last = Access(Ascii(p, 1, 10).Replace("X", ""), p(0))
                     Return last
                 Case &HC2
                     codes.Clear()

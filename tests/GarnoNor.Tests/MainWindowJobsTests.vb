@@ -278,40 +278,6 @@ Public Class MainWindowJobsTests
         Assert.False(form.AC_stat.Visible)
     End Sub
 
-    ' The keypad's answer comes back as SYS-MAN sends it, through the IP receive handler: an
-    ' access frame (&HEF) for board 1, event 2 (Access Granted).
-    Private Sub KeypadAnswers(unit As String, name As String, code As String)
-        Dim f() As Byte = rvc_data_aray
-        Array.Clear(f, 0, f.Length)
-        f(2) = &HEF : f(3) = Today.Month : f(4) = Today.Day : f(5) = Today.Year Mod 100
-        f(6) = 9 : f(7) = 30 : f(8) = 0 : f(9) = 1 : f(10) = 2
-        Text.Encoding.ASCII.GetBytes(unit.PadRight(6) & name.PadRight(20) & code.PadRight(10, "X"c)).CopyTo(f, 11)
-        form.ip_comm_event_Handler()
-    End Sub
-
-    <Fact>
-    Public Sub Test_Code_sends_the_code_to_the_keypad_and_shows_its_answer()
-        Start()
-        online = True
-        form.Codes_BS.Position = 0
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    answer.Stop()
-                                    KeypadAnswers("A101", "Pat", "1234")
-                                End Sub
-        answer.Start()
-        Dim shown As String = ""
-        OnWindow("MessageBoxForm", Sub(box) shown = Message(box), Sub() form.Test_Code.PerformClick())
-        answer.Dispose()
-        Assert.Equal({"XXXXXX1234", "X1"}, {form.rCode, form.rGate})
-        Assert.True(form.remoteCode)
-        Assert.False(form.code_testing)
-        Assert.Contains("Pat", shown)
-        Assert.Contains("Access Granted", shown)
-        Assert.Contains("Testing Code", LogMessages())
-        Assert.Contains("Testing: Access Granted", LogMessages())
-    End Sub
-
     <Fact>
     Public Sub Open_Once_queues_relay_1_of_the_chosen_keypad()
         Start()

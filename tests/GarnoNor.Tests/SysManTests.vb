@@ -175,6 +175,39 @@ Public Class SysManTests
     End Sub
 
     <Fact>
+    Public Sub Test_Code_shows_the_keypads_answer_for_a_code_held_and_one_not()
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, status, expire, VIP) VALUES ('A101', '1111', 'Pat', 'Current', '', 0)")
+        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET Download_required = 1")
+        StartStandIn()
+        StartProgram()
+        StandInSaid("codes downloaded 1")
+        WaitFor(Function() Not downloading)
+        Dim shown As String = TestCode()
+        Assert.True(shown.StartsWith("Pat") And shown.EndsWith(vbCrLf & "Access Granted"), shown)
+        ' A code SYS-MAN does not hold.
+        Item(form, "TB_code").Text = "9999"
+        Assert.EndsWith(vbCrLf & "Invalid Code", TestCode())
+        Assert.Single(LogRows("Testing: Invalid Code"))
+    End Sub
+
+    ' Clicks Test Code and gives the text of the message box that shows the keypad's answer.
+    Private Function TestCode() As String
+        Dim shown As String = Nothing
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(w) w.GetType().Name = "MessageBoxForm")
+                               If box Is Nothing Then Exit Sub
+                               t.Stop()
+                               shown = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box).ToString()
+                               box.Close()
+                           End Sub
+        t.Start()
+        form.Test_Code.PerformClick()
+        t.Dispose()
+        Return shown
+    End Function
+
+    <Fact>
     Public Sub A_relay_command_from_RelayControls_reaches_SYS_MAN()
         ' The SYS-MAN relay named, as the setup does.
         TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET sm_r1_name = 'Gate'")

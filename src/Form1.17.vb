@@ -388,13 +388,9 @@ Partial Public Class Form1
                                         Case "G"
                                             msglog("", "", "", "", ruser, "", "Codice", "Codice Cmd - Anydesk")
                                             Try
-                                                ' AnyDesk is started only from this fixed path; a
-                                                ' missing file shows a message box instead.
-                                                If File.Exists("C:\kpcgate\AnyDesk.exe") Then
-                                                    System.Diagnostics.Process.Start("C:\kpcgate\AnyDesk.exe")
-                                                Else
-                                                    MsgBox("AnyDesk.exe Not Found in KPCGate Folder.")
-                                                End If
+                                                ' AnyDesk starts from the interface folder as Support
+                                                ' Help starts it; a missing file shows a message box.
+                                                support_btn_Click(Me, Nothing)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
                                             End Try
@@ -433,7 +429,9 @@ Partial Public Class Form1
                             Else
                                 relay_command_byte_array(34) = 13 '0D '1101
                             End If
-                            command_byte = &HCE 'CE '1110
+                            ' F has started the download (&HE9), which the relay command would
+                            ' replace.
+                            If rCode <> "F" Then command_byte = &HCE 'CE '1110
                             ' Gate commands write no reply and remove no response row. The
                             ' connection is released and the tick ends.
                             If Not (sqlDR Is Nothing) Then

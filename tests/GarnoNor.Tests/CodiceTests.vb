@@ -164,6 +164,33 @@ Public Class CodiceTests
         Assert.Equal("", Responses())
     End Sub
 
+    <Fact>
+    Public Sub F_request_downloads_all_as_Setups_DL_All_does()
+        Activate()
+        Dim form As GarnoNor.Form1 = StartMainWindow()
+        Request("code, gate, user", "'F', '1', 'Sam'")
+        Dim sent As Integer = GarnoNor.Module1.command_byte
+        form.downloading_Timer.Enabled = False
+        GarnoNor.Module1.downloading = False
+        Assert.Equal({&HE9, 1}, {sent, form.DL_ALL})
+        Assert.Contains("GarnoNor: DL All Started", Logged())
+    End Sub
+
+    <Fact>
+    Public Sub G_request_starts_AnyDesk_from_the_interface_folder()
+        Dim anydesk As String = Path.Combine(dir, "C", "kpcgate", "AnyDesk.exe")
+        File.WriteAllText(anydesk, "#!/bin/sh" & vbLf & "touch " & anydesk & ".ran" & vbLf)
+        Process.Start("chmod", "+x " & anydesk).WaitForExit()
+        Activate()
+        StartMainWindow()
+        Request("code, gate, user", "'G', '1', 'Sam'")
+        Dim until As Date = Now.AddSeconds(5)
+        Do Until File.Exists(anydesk & ".ran") Or Now > until
+            Threading.Thread.Sleep(50)
+        Loop
+        Assert.True(File.Exists(anydesk & ".ran"))
+    End Sub
+
     ' With codice_enable_all (the new site's setting) a code from Codice that the site holds but
     ' has not enabled for Codice is enabled, and goes to the keypads as a remote code.
     <Fact>

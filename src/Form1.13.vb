@@ -136,19 +136,19 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Opens the manual for the configured SysType through the shell's .pdf association. A missing
-    ''' file, no PDF viewer or a missing Settings row all land in the catch and show the same
-    ''' message.
+    ''' Opens the manual for the configured SysType, in the program's folder, with the machine's
+    ''' opener (OpenDocument). A missing file, no PDF viewer (on Windows) or a missing Settings row
+    ''' all land in the catch and show the same message.
     ''' </summary>
     Private Sub Reports_btn_Click(sender As Object, e As EventArgs) Handles Reports_btn.Click
         Try
 
             If GarnoNorSettingsDataSet.Settings.Rows(0).Item("SysType") = "UFLASH" Then
                 Dim usbman As String = "C:\garnonor\ralriro usb Access Control system manual.pdf"
-                Process.Start(usbman)
+                OpenDocument(MachinePath(usbman))
             Else
                 Dim OSman As String = "C:\garnonor\ralriro ON-SITE Access Control system manual.pdf"
-                Process.Start(OSman)
+                OpenDocument(MachinePath(OSman))
             End If
         Catch ex As Exception
             MsgBox("File not found")

@@ -304,4 +304,19 @@ Module Module1
         If windowsPath.EndsWith("\") Then result &= Path.DirectorySeparatorChar
         Return result
     End Function
+
+    ''' <summary>
+    ''' Opens a document (a manual) with the machine's opener, as Process.Start does through the
+    ''' Windows shell. Mono's Process.Start does not reach the opener here, so elsewhere xdg-open is
+    ''' started with it; a file that is not there throws, as Process.Start does.
+    ''' </summary>
+    Public Sub OpenDocument(ByVal file As String)
+        If Path.DirectorySeparatorChar = "\"c Then
+            Process.Start(file)
+        ElseIf IO.File.Exists(file) Then
+            Process.Start("xdg-open", """" & file & """")
+        Else
+            Throw New FileNotFoundException(file)
+        End If
+    End Sub
 End Module

@@ -303,6 +303,24 @@ Public Class MainWindowJobsTests
         Assert.True(File.Exists(Path.Combine(dir, "support")))
     End Sub
 
+    ' The manual opens with this machine's opener, here a stand-in xdg-open first on the PATH.
+    <Fact>
+    Public Sub User_Manual_opens_the_manual_from_the_program_folder()
+        Dim opener As String = Path.Combine(dir, "xdg-open")
+        File.WriteAllText(opener, "#!/bin/sh" & vbLf & "echo ""$1"" > " & opener & ".txt; mv " & opener & ".txt " & opener & ".ran" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & opener).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        File.WriteAllText(Path.Combine(dir, "ralriro ON-SITE Access Control system manual.pdf"), "")
+        Start()
+        form.Reports_btn.PerformClick()
+        Dim until As Date = Now.AddSeconds(5)
+        Do Until File.Exists(opener & ".ran") Or Now > until
+            Threading.Thread.Sleep(50)
+        Loop
+        Dim opened As String = File.ReadAllText(opener & ".ran").Trim()
+        Assert.True(File.Exists(opened) And opened.EndsWith("ON-SITE Access Control system manual.pdf"), opened)
+    End Sub
+
     <Fact>
     Public Sub QR_without_a_Codice_link_says_so()
         Start()

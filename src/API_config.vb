@@ -62,6 +62,12 @@ Public Class API_config
                     code = u("sAccessCode")
                     name = Trim(u("sFName") & " " & u("sLName"))
                     status = If(u("bGateLocked") = True, "Locked Out", "Valid")
+                    ' As the file import does, a tenant without a code (empty or zero) is skipped.
+                    If Val(code) = 0 Then
+                        msg_flg2 = 0
+                        Form1.msglog("", "", "", unit, name, code, "SiteLink", "Bad Code, Skipped Record")
+                        Continue For
+                    End If
                 End If
                 Try
                     Dim tz As String = Form1.TZ_DataSet.timezones.Select("id = '" & u("iTimeZoneID") & "'")(0)("tzname")

@@ -54,4 +54,15 @@ Public Class ApiSyncTests
         Call New GarnoNor.keypadDataSetTableAdapters.codesTableAdapter().Fill(saved.codes)
         Assert.Single(saved.codes.Select("unit = 'A102' and status = 'Locked Out'"))
     End Sub
+
+    <Fact>
+    Public Sub A_rented_unit_without_a_code_is_skipped()
+        File.AppendAllLines(units, {"C303,true,Ann,Lee,,1,1,false", "C304,true,Bo,Ray,0,1,1,false"})
+        Dim form As GarnoNor.Form1 = GarnoNor.My.MyProject.Forms.Form1
+        form.Show()
+        Application.DoEvents()
+        Assert.Equal(3, Codes(form).Length)
+        Assert.Equal(3, form.KeypadDataSet.changes.Rows.Count)
+        Assert.Equal(2, form.log_DataSet.log.Select("message = 'Bad Code, Skipped Record'").Length)
+    End Sub
 End Class

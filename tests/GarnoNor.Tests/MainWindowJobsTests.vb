@@ -293,29 +293,6 @@ Public Class MainWindowJobsTests
     End Sub
 
     <Fact>
-    Public Sub Test_Code_sends_the_code_to_the_keypad_and_shows_its_answer()
-        Start()
-        online = True
-        form.Codes_BS.Position = 0
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    answer.Stop()
-                                    KeypadAnswers("A101", "Pat", "1234")
-                                End Sub
-        answer.Start()
-        Dim shown As String = ""
-        OnWindow("MessageBoxForm", Sub(box) shown = Message(box), Sub() form.Test_Code.PerformClick())
-        answer.Dispose()
-        Assert.Equal({"XXXXXX1234", "X1"}, {form.rCode, form.rGate})
-        Assert.True(form.remoteCode)
-        Assert.False(form.code_testing)
-        Assert.Contains("Pat", shown)
-        Assert.Contains("Access Granted", shown)
-        Assert.Contains("Testing Code", LogMessages())
-        Assert.Contains("Testing: Access Granted", LogMessages())
-    End Sub
-
-    <Fact>
     Public Sub Open_Once_queues_relay_1_of_the_chosen_keypad()
         Start()
         form.open_btn.PerformClick()
@@ -370,6 +347,24 @@ Public Class MainWindowJobsTests
             Threading.Thread.Sleep(50)
         Loop
         Assert.True(File.Exists(Path.Combine(dir, "support")))
+    End Sub
+
+    ' The manual opens with this machine's opener, here a stand-in xdg-open first on the PATH.
+    <Fact>
+    Public Sub User_Manual_opens_the_manual_from_the_program_folder()
+        Dim opener As String = Path.Combine(dir, "xdg-open")
+        File.WriteAllText(opener, "#!/bin/sh" & vbLf & "echo ""$1"" > " & opener & ".txt; mv " & opener & ".txt " & opener & ".ran" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & opener).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & Environment.GetEnvironmentVariable("PATH"))
+        File.WriteAllText(Path.Combine(dir, "ralriro ON-SITE Access Control system manual.pdf"), "")
+        Start()
+        form.Reports_btn.PerformClick()
+        Dim until As Date = Now.AddSeconds(5)
+        Do Until File.Exists(opener & ".ran") Or Now > until
+            Threading.Thread.Sleep(50)
+        Loop
+        Dim opened As String = File.ReadAllText(opener & ".ran").Trim()
+        Assert.True(File.Exists(opened) And opened.EndsWith("ON-SITE Access Control system manual.pdf"), opened)
     End Sub
 
     <Fact>

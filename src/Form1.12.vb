@@ -1715,7 +1715,9 @@ stat_ok1:
                         End Select
                         '*********************************
 commtimer_skip:
-                        ' The event answered the code for a gate that the poll sent, if any.
+                        ' The event answered the code for a gate that the poll sent, if any; a
+                        ' Codice request's answer goes back to Codice.
+                        If processingRemoteCode And server_running And InStr(entryexit, "Codice ") = 1 Then codice_keypad_answer(Trim(unit), Trim(user_name), code, entryexit, testcode)
                         processingRemoteCode = False
                         ' Every event status, including the error statuses that jump here, puts
                         ' polling on dl_speed.

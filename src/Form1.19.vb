@@ -1600,7 +1600,9 @@ VALOUT:
 
 
                     End Select
-                    ' The event answered the code for a gate that the poll sent, if any.
+                    ' The event answered the code for a gate that the poll sent, if any; a
+                    ' Codice request's answer goes back to Codice.
+                    If processingRemoteCode And server_running And InStr(board_name, "Codice ") = 1 Then codice_keypad_answer(Trim(unit), Trim(name), code, board_name, access_message)
                     processingRemoteCode = False
                     ' After any event, the poll timer restarts at dl_speed.
                     comm_poll_Timer.Enabled = False

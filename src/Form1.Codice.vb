@@ -36,6 +36,30 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' The keypad's answer to a code that a Codice request sent to a gate: a reply row in the
+    ''' site's prefix_response table, as the other requests get theirs.
+    ''' </summary>
+    Public Sub codice_keypad_answer(ByVal unit As String, ByVal name As String, ByVal code As String, ByVal location As String, ByVal message As String)
+        Try
+            Using cn As New MySql.Data.MySqlClient.MySqlConnection(GetConnectionStringForCodice(codicedb))
+                cn.Open()
+                Dim cmd As New MySql.Data.MySqlClient.MySqlCommand("INSERT INTO `" & codiceTable & "_response` (`code`, `name`, `unit`, `location`, `message`, `sysman_index`) VALUES (@code, @name, @unit, @location, @message, NULL);", cn)
+                cmd.Parameters.AddWithValue("@code", code)
+                cmd.Parameters.AddWithValue("@name", name)
+                cmd.Parameters.AddWithValue("@unit", unit)
+                cmd.Parameters.AddWithValue("@location", location)
+                cmd.Parameters.AddWithValue("@message", message)
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            If Not disable_error_msgs Then
+                msg_flg2 = 2
+                msglog("", "", "", "", "", "", "Codice", "Codice Response Error")
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Brings the Codice link back: sqlqueryTimer_Tick calls it while server_running is False and
     ''' on every second failure to open dbCon. If the activation lookup of Form1_Load never got an
     ''' answer (codicedb still empty) it is made again; no activation row, or isactive 0, turns

@@ -198,13 +198,22 @@ Public Class CodiceTests
     ' With codice_enable_all (the new site's setting) a code from Codice that the site holds but
     ' has not enabled for Codice is enabled, and goes to the keypads as a remote code.
     <Fact>
-    Public Sub Code_request_enables_the_code_and_sends_it_as_a_remote_code()
+    Public Sub Code_request_enables_the_code_sends_it_as_a_remote_code_and_answers_the_keypads_answer()
         Activate()
         Dim form As GarnoNor.Form1 = StartMainWindow()
         Request("code, gate, unit", "'5678', '1', 'B202'")
         Assert.True(form.remoteCode)
         Assert.Equal({"XXXXXX5678", "X1"}, {form.rCode, form.rGate})
         Assert.True(form.KeypadDataSet.codes(0)("Codice_enabled"))
+        ' The poll sends it (processingRemoteCode); the keypad's answer goes back to Codice.
+        form.processingRemoteCode = True
+        GarnoNor.Module1.online = True
+        Dim f() As Byte = GarnoNor.Module1.rvc_data_aray
+        Array.Clear(f, 0, f.Length)
+        f(2) = &HEF : f(3) = Today.Month : f(4) = Today.Day : f(5) = Today.Year Mod 100 : f(9) = 1 : f(10) = 2
+        Text.Encoding.ASCII.GetBytes("B202  Lee                 XXXXXX5678").CopyTo(f, 11)
+        form.ip_comm_event_Handler()
+        Assert.Equal("* * * *,Lee,B202,Codice 1 -Entry Keypad,Access Granted" & vbLf, Responses("code, name, unit, location, message"))
     End Sub
 
     ' Standard Codice (codiceii off) takes requests while SYS-MAN is on-line and the ping site

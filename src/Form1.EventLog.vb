@@ -248,10 +248,14 @@ Partial Public Class Form1
 #End Region
 
     ''' <summary>
-    ''' Clicking the site name in the system box opens the Sites dialog.
+    ''' Clicking the site name in the system box opens the Sites dialog, disposed when it closes
+    ''' as Setup is (one left to the finalizer takes the program down). When Sites shut the
+    ''' program down to apply changes, it ends here, as after Setup.
     ''' </summary>
     Private Sub Site_NameLabel_Click(ByVal sender As Object, ByVal e As EventArgs)
         Sites.ShowDialog()
+        Sites.Dispose()
+        If reboot Then Application.Exit()
     End Sub
 
 End Class

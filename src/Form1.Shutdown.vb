@@ -33,7 +33,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The window's own Close is the Exit button (Quit, which the form keeps hidden): quit_Click
     ''' hides the window to the tray, or on a UFLASH system asks and shuts down. Any other close
-    ''' (the tray's Exit, Application.Exit from Setup, Sites or a reboot, Windows shutting down)
+    ''' (the tray's Exit, Application.Exit after Setup's or Sites' shut-down, Windows shutting down)
     ''' ends the program: as quit_Click does, the serial port is closed with RTS dropped and the
     ''' tray icon hidden, and good_shutdown is saved so the next start logs no Abnormal Shutdown.
     ''' Those callers log "Program Shut Down" themselves.

@@ -7,11 +7,14 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Setup opens the setup dialog. It is disposed when it closes, so the next Setup opens it
-    ''' afresh with the saved settings.
+    ''' afresh with the saved settings. When Setup shut the program down to apply changes, it ends
+    ''' here, from the main window's own loop: under Mono, Application.Exit inside a dialog ends
+    ''' neither the dialog's loop nor the program's.
     ''' </summary>
     Private Sub setupBtn_Click(sender As Object, e As EventArgs) Handles setupBtn.Click
         setup_Dialog1.ShowDialog()
         setup_Dialog1.Dispose()
+        If reboot Then Application.Exit()
     End Sub
 
     ''' <summary>

@@ -275,10 +275,8 @@ Partial Public Class setup_Dialog1
             DDNS_provider = Me.GarnoNorSettingsDataSet.Settings.Rows(0)("DDNS_provider")
 
             MsgBox("GarnoNor is Shutting Down To Apply Setup Changes. Please re-start GarnoNor.")
+            ' The main window ends the program once this dialog has closed.
             Form1.reboot = True
-            Form1.quit_Click(Me, e)
-            ' Application.Exit returns to this method, so the lines after it still run.
-            Application.Exit()
 
         End If
 

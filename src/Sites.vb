@@ -232,7 +232,7 @@ Public Class Sites
             comm.Dispose()
             commTimer.Dispose()
             comm_poll_Timer.Dispose()
-            Application.Exit()
+            Form1.reboot = True
         End If
 
 
@@ -280,7 +280,7 @@ Public Class Sites
                     commTimer.Dispose()
                     comm_poll_Timer.Dispose()
                     changedsite = 1
-                    Application.Exit()
+                    Form1.reboot = True
                 End If
             End If
             ' No restart is needed, so DataDirectory returns to its value from before the load.

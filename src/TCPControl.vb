@@ -38,6 +38,8 @@ Public Class TCPControl
                 ServerPort = Val(Microsoft.VisualBasic.Right(Client.Client.LocalEndPoint.ToString, Len(Client.Client.LocalEndPoint.ToString) - InStr(Client.Client.LocalEndPoint.ToString, ":")))
                 ' The event is raised on this thread, not the UI thread.
                 CommThread = New Thread(New ThreadStart(AddressOf Listening))
+                ' A background thread does not keep the process alive once the program exits.
+                CommThread.IsBackground = True
                 CommThread.Start()
             Catch ex As Exception
                 Form1.log_DataSet.status.Rows(0).Item("good_shutdown") = True

@@ -30,8 +30,7 @@ Public Class SetupTests
     Public Sub Dispose() Implements IDisposable.Dispose
         answer.Dispose()
         If Not setup.IsDisposed Then setup.Dispose()
-        ' The shutdown shows the tray icon's balloon after the main window is disposed; the icon
-        ' is disposed again so that no finalizer is left to take it down.
+        ' The tray icon is disposed first, so that no finalizer is left to take it down.
         main.NotifyIcon.Dispose()
         main.Dispose()
         Module1.comm = New IO.Ports.SerialPort

@@ -102,24 +102,27 @@ Partial Public Class Form1
                     End If
                 Next
             End If
-            ' In multi-site mode one copy may run per site, so exclusivity comes from this lock
-            ' file rather than from the process-name test. The file is opened with FileShare.None
-            ' and the handle is kept in isrunning_ptr, so a second copy pointed at the same
-            ' interface directory fails to open it. Any exception here, including a missing
-            ' directory, is treated as "already running" and ends the process with exit code 0.
-            Try
-                If File.Exists(MachinePath(interface_dir & "\isrunning.ralriro")) Then
-                    isrunning_ptr = File.Open(MachinePath(interface_dir & "\isrunning.ralriro"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
-                Else
-                    isrunning_ptr = File.Open(MachinePath(interface_dir & "\isrunning.ralriro"), FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
-                End If
-            Catch ex As Exception
-                Me.Visible = False
-                NotifyIcon.ContextMenuStrip = ContextMenuStripNotifyIcon
-                NotifyIcon.ShowBalloonTip(10000, "KP-Control", "KP-Control Is Running in the Background, Please open it from the System Tray.", ToolTipIcon.Info)
-                System.Environment.Exit(0)
-            End Try
         End If
+        ' One copy may run per site (in multi-site mode, per site folder), so exclusivity comes
+        ' from this lock file, also where the process-name test above finds no other copy (under
+        ' Mono the other copies are listed under mono's name). The file is opened with
+        ' FileShare.None and its first byte locked, and the handle is kept in isrunning_ptr, so a
+        ' second copy pointed at the same interface directory fails to open or lock it (Mono
+        ' enforces only the lock across processes). Any exception here, including a missing
+        ' directory, is treated as "already running" and ends the process with exit code 0.
+        Try
+            If File.Exists(MachinePath(interface_dir & "\isrunning.ralriro")) Then
+                isrunning_ptr = File.Open(MachinePath(interface_dir & "\isrunning.ralriro"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Else
+                isrunning_ptr = File.Open(MachinePath(interface_dir & "\isrunning.ralriro"), FileMode.OpenOrCreate, FileAccess.ReadWrite, FileShare.None)
+            End If
+            isrunning_ptr.Lock(0, 1)
+        Catch ex As Exception
+            Me.Visible = False
+            NotifyIcon.ContextMenuStrip = ContextMenuStripNotifyIcon
+            NotifyIcon.ShowBalloonTip(10000, "KP-Control", "KP-Control Is Running in the Background, Please open it from the System Tray.", ToolTipIcon.Info)
+            System.Environment.Exit(0)
+        End Try
 
         Process.GetCurrentProcess.PriorityClass = ProcessPriorityClass.RealTime
         Me.StatusTableAdapter.Fill(Me.log_DataSet.status)

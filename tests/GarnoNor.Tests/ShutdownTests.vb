@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Reflection
@@ -74,6 +75,31 @@ Public Class ShutdownTests
         Assert.Contains("GarnoNor is Shutting Down To Apply Site Setup Changes. Please re-start GarnoNor.", messages)
     End Sub
 
+    <Fact>
+    Public Sub A_second_start_on_the_same_site_ends_and_leaves_the_first_running()
+        ' The program in the test's folder, its |DataDirectory|, with a SYS-MAN port nothing answers.
+        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET Sysman_Port = '1'")
+        For Each f As String In Directory.GetFiles(TestSite.AppDir).Where(Function(p) p.EndsWith(".dll") Or p.Contains("GarnoNor.exe"))
+            File.Copy(f, Path.Combine(dir, Path.GetFileName(f)))
+        Next
+        Using first As Process = StartProgram()
+            Try
+                Dim deadline As Date = Now.AddSeconds(60)
+                Do Until Count("On-Site Mode Started") = 1 OrElse Now > deadline
+                    Threading.Thread.Sleep(250)
+                Loop
+                Using second As Process = StartProgram()
+                    Assert.True(second.WaitForExit(60000))
+                End Using
+                Assert.False(first.HasExited)
+                Assert.Equal({1, 0}, {Count("On-Site Mode Started"), Count("Abnormal Shutdown")})
+            Finally
+                first.Kill()
+                first.WaitForExit()
+            End Try
+        End Using
+    End Sub
+
     ' Runs the main window in a main loop, as My.Application does; once ready, act does a user's
     ' steps. Returns when the loop ends.
     Private Sub RunMainWindow(ready As Func(Of Boolean), act As Action(Of Form1))
@@ -99,6 +125,21 @@ Public Class ShutdownTests
                               End Sub
         poll.Start()
     End Sub
+
+    ' Starts the program in the test's folder, as the start script starts it.
+    Private Function StartProgram() As Process
+        Return Process.Start(New ProcessStartInfo("sh", "-c 'exec mono GarnoNor.exe >/dev/null 2>&1'") With {.UseShellExecute = False, .WorkingDirectory = dir})
+    End Function
+
+    Private Function Count(message As String) As Integer
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(dir, "kplogdb.mdb"))
+            cn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand("SELECT COUNT(*) FROM log WHERE message = ?", cn)
+                cmd.Parameters.AddWithValue("message", message)
+                Return CInt(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
 
     Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})

@@ -18,7 +18,8 @@ Public Class RelayControls
         command_byte = &HC0&
     End Sub
     Private Sub RelayControls_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.StatusTableAdapter1.Fill(Me.KplogdbDataSet.status)
+        ' The main window's status row itself, so that a save here leaves its copy saveable.
+        Me.KplogdbDataSet = Form1.log_DataSet
         Me.RelaysTableAdapter.Fill(Me.KP_BoardsDataSet.Relays)
         Me.BoardsTableAdapter.Fill(Me.KP_BoardsDataSet.Boards)
         Me.SettingsTableAdapter.Fill(Me.GarnoNorSettingsDataSet.Settings)

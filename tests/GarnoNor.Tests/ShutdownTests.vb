@@ -100,6 +100,24 @@ Public Class ShutdownTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub After_Relay_Controls_the_main_window_still_saves_its_status()
+        TestSite.Execute(dir, "kplogdb.mdb", "UPDATE status SET ac_stat = 1")
+        Dim main As Form1 = GarnoNor.My.MyProject.Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        main.Controls_BTN.PerformClick()
+        Dim relay As RelayControls = GarnoNor.My.MyProject.Forms.RelayControls
+        Raise(relay.BoardsDataGridView, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        relay.KP_BoardsDataSet.Boards.Rows(0)("R1 command") = "Hold Open"
+        relay.Apply_BTN.PerformClick()
+        relay.done.PerformClick()
+        Raise(main.AC_stat, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Dim log As New kplogdbDataSet()
+        Call New kplogdbDataSetTableAdapters.statusTableAdapter().Fill(log.status)
+        Assert.Equal({True, False}, {CBool(log.status.Rows(0)("g1")), CBool(log.status.Rows(0)("ac_stat"))})
+    End Sub
+
     ' Runs the main window in a main loop, as My.Application does; once ready, act does a user's
     ' steps. Returns when the loop ends.
     Private Sub RunMainWindow(ready As Func(Of Boolean), act As Action(Of Form1))

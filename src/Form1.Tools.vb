@@ -30,10 +30,17 @@ Partial Public Class Form1
     ''' the Codice "G" request starts, so that support can reach this computer.
     ''' </summary>
     Private Sub support_btn_Click(sender As Object, e As EventArgs) Handles support_btn.Click
-        If File.Exists(MachinePath("C:\kpcgate\AnyDesk.exe")) Then
-            System.Diagnostics.Process.Start(MachinePath("C:\kpcgate\AnyDesk.exe"))
+        start_kpcgate("AnyDesk.exe")
+    End Sub
+
+    ''' <summary>
+    ''' Starts a program of the interface folder C:\kpcgate (Support Help, Setup's Device Explorer).
+    ''' </summary>
+    Public Sub start_kpcgate(ByVal file_name As String)
+        If File.Exists(MachinePath("C:\kpcgate\" & file_name)) Then
+            System.Diagnostics.Process.Start(MachinePath("C:\kpcgate\" & file_name))
         Else
-            MsgBox("AnyDesk.exe Not Found in KPCGate Folder.")
+            MsgBox(file_name & " Not Found in KPCGate Folder.")
         End If
     End Sub
 

@@ -21,45 +21,51 @@ Partial Public Class SM_IP_config
         Me.SettingsTableAdapter.Update(Me.GarnoNorSettingsDataSet.Settings)
         Me.SettingsTableAdapter.Fill(Me.GarnoNorSettingsDataSet.Settings)
 
-        xip1 = Val(Microsoft.VisualBasic.Left(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"), 3)).ToString
-        xip2 = Val(Mid(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"), 5, 3)).ToString
-        xip3 = Val(Mid(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"), 9, 3)).ToString
-        xip4 = Val(Microsoft.VisualBasic.Right(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"), 3)).ToString
-        sysman_ipPORT = Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_port")
+        set_address(Me.GarnoNorSettingsDataSet.Settings.Rows(0), Mac_TB.Text, e)
+        Me.Close()
+    End Sub
 
-        Dim sendBuff() As Byte = New Byte() {}
-        ' In TCP mode a short-lived UdpClient carries the broadcast. Otherwise the shared
-        ' Form1.myClient is used and left open.
-        If IP_Protocol_Mode = "TCP" Then
-
-            Dim lisn As New System.Net.Sockets.UdpClient
-            ' The payload is "A", the MAC text, "//" and the padded address. It goes to the
-            ' broadcast address so the controller can be reached whatever address it holds now.
-            sendBuff = System.Text.Encoding.ASCII.GetBytes("A" + Mac_TB.Text + "//" + Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"))
-            lisn.EnableBroadcast = Me.Enabled
-            ' Sending to IPAddress.Broadcast needs EnableBroadcast to be True on the socket.
-            Dim ep As New System.Net.IPEndPoint(System.Net.IPAddress.Broadcast, sysman_ipPORT)
-            lisn.Send(sendBuff, sendBuff.Length, ep)
-            lisn.Close()
-            lisn.Dispose()
-
-        Else
-
-            sendBuff = System.Text.Encoding.ASCII.GetBytes("A" + Mac_TB.Text + "//" + Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"))
-            Form1.myClient.EnableBroadcast = Me.Enabled
-            Dim ep As New System.Net.IPEndPoint(System.Net.IPAddress.Broadcast, sysman_ipPORT)
-            Form1.myClient.Send(sendBuff, sendBuff.Length, ep)
-        End If
-
-        ' The controller is about to change address, so the link is marked offline and the status
-        ' label turns salmon.
+    ''' <summary>
+    ''' Sends SYS-MAN the address of a Settings row (sysman_actual_address) on the SYS-MAN port by UDP
+    ''' broadcast: "A", the MAC text, "//" and the padded address, so the controller can be reached
+    ''' whatever address it holds now. Then, as the controller is about to change address, the link
+    ''' is marked offline, the status label turns salmon, the setup is saved (setup_Dialog1's OK) and
+    ''' "Set SYSMAN IP" is logged. Set SYSMAN IP (TCP and UDP) and Setup's Update Address send it.
+    ''' </summary>
+    Public Shared Sub set_address(ByVal row As DataRow, ByVal mac As String, ByVal e As EventArgs)
+        xip1 = Val(Microsoft.VisualBasic.Left(row("sysman_actual_address"), 3)).ToString
+        xip2 = Val(Mid(row("sysman_actual_address"), 5, 3)).ToString
+        xip3 = Val(Mid(row("sysman_actual_address"), 9, 3)).ToString
+        xip4 = Val(Microsoft.VisualBasic.Right(row("sysman_actual_address"), 3)).ToString
+        sysman_ipPORT = row("sysman_port")
+        udp_send(System.Text.Encoding.ASCII.GetBytes("A" + mac + "//" + row("sysman_actual_address")), System.Net.IPAddress.Broadcast)
         online = False
         Form1.StatusLabel2.BackColor = Color.FromArgb(255, 250, 128, 114)
-        setup_Dialog1.OK_Button_Click(Me, e)
-        ' Close does not end this method, so the lines below still run.
-        Me.Close()
+        setup_Dialog1.OK_Button_Click(Form1, e)
         msg_flg2 = 0
         Form1.msglog("", "", "", "", "", "", "User", "Set SYSMAN IP")
+    End Sub
+
+    ''' <summary>
+    ''' Sends a UDP datagram to an address (or the broadcast address) on the SYS-MAN port. In TCP
+    ''' mode a short-lived UdpClient carries it. Otherwise the shared Form1.myClient is used and left
+    ''' open; if it throws, a fresh UdpClient sends it. Sending to IPAddress.Broadcast needs
+    ''' EnableBroadcast to be True on the socket.
+    ''' </summary>
+    Public Shared Sub udp_send(ByVal sendBuff() As Byte, ByVal address As System.Net.IPAddress)
+        Dim ep As New System.Net.IPEndPoint(address, sysman_ipPORT)
+        If IP_Protocol_Mode <> "TCP" Then
+            Try
+                Form1.myClient.EnableBroadcast = True
+                Form1.myClient.Send(sendBuff, sendBuff.Length, ep)
+                Exit Sub
+            Catch ex As Exception
+            End Try
+        End If
+        Dim lisn As New System.Net.Sockets.UdpClient
+        lisn.EnableBroadcast = True
+        lisn.Send(sendBuff, sendBuff.Length, ep)
+        lisn.Close()
     End Sub
     Private Sub SM_IP_config_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
     End Sub
@@ -297,47 +303,8 @@ Partial Public Class SM_IP_config
         Me.SettingsTableAdapter.Update(Me.GarnoNorSettingsDataSet.Settings)
         Me.SettingsTableAdapter.Fill(Me.GarnoNorSettingsDataSet.Settings)
 
-        xip1 = Val(Microsoft.VisualBasic.Left(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"), 3)).ToString
-        xip2 = Val(Mid(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"), 5, 3)).ToString
-        xip3 = Val(Mid(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"), 9, 3)).ToString
-        xip4 = Val(Microsoft.VisualBasic.Right(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"), 3)).ToString
-        sysman_ipPORT = Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_port")
-
-        Dim sendBuff() As Byte = New Byte() {}
-        If IP_Protocol_Mode = "TCP" Then
-
-            Dim lisn As New System.Net.Sockets.UdpClient
-            sendBuff = System.Text.Encoding.ASCII.GetBytes("A" + Mac_TB.Text + "//" + Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"))
-            lisn.EnableBroadcast = Me.Enabled
-            Dim ep As New System.Net.IPEndPoint(System.Net.IPAddress.Broadcast, sysman_ipPORT)
-            lisn.Send(sendBuff, sendBuff.Length, ep)
-            lisn.Close()
-            lisn.Dispose()
-
-        Else
-            ' If the shared client throws, a fresh UdpClient sends the same broadcast.
-            Try
-                sendBuff = System.Text.Encoding.ASCII.GetBytes("A" + Mac_TB.Text + "//" + Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"))
-                Form1.myClient.EnableBroadcast = Me.Enabled
-                Dim ep As New System.Net.IPEndPoint(System.Net.IPAddress.Broadcast, sysman_ipPORT)
-                Form1.myClient.Send(sendBuff, sendBuff.Length, ep)
-            Catch ex As Exception
-                Dim lisn As New System.Net.Sockets.UdpClient
-                sendBuff = System.Text.Encoding.ASCII.GetBytes("A" + Mac_TB.Text + "//" + Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address"))
-                lisn.EnableBroadcast = Me.Enabled
-                Dim ep As New System.Net.IPEndPoint(System.Net.IPAddress.Broadcast, sysman_ipPORT)
-                lisn.Send(sendBuff, sendBuff.Length, ep)
-                lisn.Close()
-                lisn.Dispose()
-            End Try
-        End If
-
-        online = False
-        Form1.StatusLabel2.BackColor = Color.FromArgb(255, 250, 128, 114)
-        setup_Dialog1.OK_Button_Click(Me, e)
+        set_address(Me.GarnoNorSettingsDataSet.Settings.Rows(0), Mac_TB.Text, e)
         Me.Close()
-        msg_flg2 = 0
-        Form1.msglog("", "", "", "", "", "", "User", "Set SYSMAN IP")
     End Sub
 
     Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Actual_SM_Address_1_UDP.KeyPress

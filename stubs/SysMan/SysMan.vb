@@ -2,7 +2,9 @@
 ' is not the controller: it answers the program's commands with the frames the program's receive
 ' handlers read (Form1.12 serial, Form1.19 TCP/UDP), holds what the downloads send (the codes, the
 ' boards, time zones, access zones, the SYS-MAN record, the relay commands), and sends the events
-' it is told to on its standard input. It prints what it takes on its standard output.
+' it is told to on its standard input. It prints what it takes on its standard output. It answers
+' the keypad reset and the AirLink test with an event from each board it holds, and prints the
+' reboots and the addresses it is sent; it goes on answering, as a controller that restarted.
 '
 '   mono SysMan.exe tcp <address> <port>       e.g. tcp 127.0.0.1 16670
 '   mono SysMan.exe udp <address> <port>       e.g. udp 127.0.0.2 16670
@@ -44,15 +46,13 @@ Module SysMan
                             Run(Sub() Serve(c.GetStream()))
                         Loop
                     End Sub)
+                ' The datagrams the program sends beside the TCP link, to the SYS-MAN port of any
+                ' address (the broadcasts of Set SYSMAN IP and the reboots).
+                Dim u As New UdpClient(CInt(args(2)))
+                Run(Sub() ServeUdp(u))
             Case "udp"
                 Dim u As New UdpClient(New IPEndPoint(IPAddress.Parse(args(1)), CInt(args(2))))
-                Run(Sub()
-                        Dim ep As New IPEndPoint(IPAddress.Any, 0)
-                        Do
-                            Dim r() As Byte = Answer(u.Receive(ep))
-                            u.Send(r, r.Length, ep)
-                        Loop
-                    End Sub)
+                Run(Sub() ServeUdp(u))
             Case "serial"
                 Dim p As New IO.Ports.SerialPort(args(1), 19200)
                 p.RtsEnable = True
@@ -109,11 +109,19 @@ Module SysMan
                 Loop While b(1) = &HA0
                 ReadAll(s, b, 2, b(1) - 2)
                 Dim r() As Byte = Answer(b.Take(b(1)).ToArray())
-                s.Write(r, 0, r.Length)
+                If r IsNot Nothing Then s.Write(r, 0, r.Length)
             Loop
         Catch ex As Exception
             Say("link closed")
         End Try
+    End Sub
+
+    Sub ServeUdp(ByVal u As UdpClient)
+        Dim ep As New IPEndPoint(IPAddress.Any, 0)
+        Do
+            Dim r() As Byte = Answer(u.Receive(ep))
+            If r IsNot Nothing Then u.Send(r, r.Length, ep)
+        Loop
     End Sub
 
     Sub ReadAll(ByVal s As Stream, ByVal b() As Byte, ByVal at As Integer, ByVal n As Integer)
@@ -142,9 +150,15 @@ Module SysMan
 
     ''' <summary>
     ''' The answer to one frame from the program: the controller's reply to each command, the
-    ''' next event to a poll, the last frame again to &amp;HD1.
+    ''' next event to a poll, the last frame again to &amp;HD1. A reboot and the datagrams that are
+    ''' no frame get none (Nothing).
     ''' </summary>
     Function Answer(ByVal f() As Byte) As Byte()
+        ' "A" + MAC + "//" + address (Set SYSMAN IP) and "R" + MAC (reboot) come by UDP as text.
+        If f(0) <> &HA0 Then
+            Say(If(f(0) = Asc("R"), "reboot ", "address ") & Ascii(f, 1, f.Length - 1))
+            Return Nothing
+        End If
         Dim p() As Byte = f.Skip(3).Take(f(1) - 5).ToArray()
         Dim reply As Byte = &HC1
         SyncLock events
@@ -204,6 +218,17 @@ Module SysMan
                     Array.Copy(relays, 0, d, 1, 35)
                     last = Frame(&HCD, d)
                     Return last
+                Case &HB0
+                    Say("reboot")
+                    Return Nothing
+                Case &HB2, &HB4
+                    ' Keypad reset and AirLink test: each board held answers with an event on the
+                    ' next polls, "Keypad Reset" (10) or its signal strength (&H80 + 75); &H4C
+                    ' acknowledges the command.
+                    For Each k As String In config.Keys.Where(Function(n) n.StartsWith("board "))
+                        events.Enqueue(EventFrame(If(f(2) = &HB2, 10, &H80 + 75), config(k)(0), Bytes(Space(26) & StrDup(10, "X"c), 36)))
+                    Next
+                    reply = &H4C
                 Case &HD8, &HD9
                     Say("relay " & If(f(2) = &HD8, "on", "off") & " board " & p(0) & " relay " & p(1))
                 Case &HD6

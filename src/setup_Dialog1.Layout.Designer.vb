@@ -715,7 +715,7 @@ Partial Class setup_Dialog1
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(114, 25)
         Me.Button2.TabIndex = 44
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Re-Sync Codes"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'sysman_tools
@@ -845,7 +845,7 @@ Partial Class setup_Dialog1
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(114, 25)
         Me.Button1.TabIndex = 57
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Find SYS-MAN"
         Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
@@ -1044,6 +1044,10 @@ Partial Class setup_Dialog1
         Me.PrintP_time.Document = Me.Print_Time_doc
         Me.PrintP_time.Name = "PrintP_time"
         Me.PrintP_time.Visible = False
+        '
+        'timedelay
+        '
+        Me.timedelay.Interval = 10000
         '
         'setup_Dialog1
         '

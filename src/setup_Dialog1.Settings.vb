@@ -91,10 +91,10 @@ Partial Public Class setup_Dialog1
     End Sub
 
     ''' <summary>
-    ''' The keypad baud rate goes to SYS-MAN with the configuration, so OK starts a configuration
-    ''' download.
+    ''' The keypad baud rate and the download delay go to SYS-MAN with the configuration, so OK
+    ''' starts a configuration download.
     ''' </summary>
-    Private Sub kp_baud_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles kp_baud.DropDown
+    Private Sub kp_baud_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles kp_baud.DropDown, Poll_delayComboBox.DropDown
         config_DL_needed = True
     End Sub
 

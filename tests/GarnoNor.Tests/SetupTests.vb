@@ -13,6 +13,8 @@ Public Class SetupTests
     Private ReadOnly answer As New Timer With {.Interval = 50}
     Private ReadOnly main As Form1
     Private ReadOnly setup As setup_Dialog1
+    ' Set, message boxes that ask are answered Yes.
+    Private answerYes As Boolean
 
     Public Sub New()
         AddHandler answer.Tick, AddressOf AnswerMessageBoxes
@@ -43,7 +45,11 @@ Public Class SetupTests
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
             messages.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-            f.Close()
+            If answerYes Then
+                f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()
+            Else
+                f.Close()
+            End If
         Next
     End Sub
 
@@ -284,5 +290,43 @@ Public Class SetupTests
         Assert.Equal(ChrW(0), Key(setup.Site_NameTextBox, " "c))
         Key(setup, ChrW(27))
         Assert.True(setup.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub A_download_delay_pick_has_OK_send_the_configuration()
+        Raise(setup.Poll_delayComboBox, "DropDown", EventArgs.Empty)
+        Assert.True(setup.config_DL_needed)
+    End Sub
+
+    <Fact>
+    Public Sub Reset_DB_deletes_every_code_and_sends_SYS_MAN_the_empty_list()
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, status, VIP) VALUES ('A101', '1111', 'Pat', 'Current', 0)")
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO changes (unit, code, name, changecode) VALUES ('A101', '1111', 'Pat', 1)")
+        main.CodesTableAdapter.Fill(main.KeypadDataSet.codes)
+        answerYes = True
+        setup.resetDBbtn.PerformClick()
+        Assert.Equal({"Delete all codes?"}, messages)
+        Dim ds As New keypadDataSet()
+        Call New keypadDataSetTableAdapters.codesTableAdapter().Fill(ds.codes)
+        Call New keypadDataSetTableAdapters.changesTableAdapter().Fill(ds.changes)
+        Assert.Equal(0, ds.codes.Count + ds.changes.Count + main.KeypadDataSet.codes.Count)
+        Assert.True(DL_codes_after_DB_clear And Module1.downloading)
+    End Sub
+
+    <Fact>
+    Public Sub Device_Explorer_starts_its_tool_from_the_interface_folder()
+        setup.TB_Device_Explorer_btn.PerformClick()
+        Assert.Equal({"DeviceExplorer.exe Not Found in KPCGate Folder."}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Find_SYSMAN_runs_the_search_for_SYS_MAN_of_the_start()
+        setup.Activate()
+        Key(setup.OK_Button, "T"c)
+        setup.Button1.PerformClick()
+        Module1.comm_poll_Timer.Enabled = False
+        Dim log As New kplogdbDataSet()
+        Call New kplogdbDataSetTableAdapters.logTableAdapter().Fill(log.log)
+        Assert.Single(log.log.Select("message = 'IP Mode Enabled'"))
     End Sub
 End Class

@@ -15,6 +15,7 @@ Public Class SysManTests
     Private ReadOnly port As Integer = FreePort()
     Private standin As Process
     Private form As Form1
+    Private setup As setup_Dialog1
 
     Private Shared Function FreePort() As Integer
         Dim l As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
@@ -39,6 +40,7 @@ Public Class SysManTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If setup IsNot Nothing Then setup.Dispose()
         comm_poll_Timer.Enabled = False
         commTimer.Enabled = False
         If Client IsNot Nothing Then
@@ -84,12 +86,14 @@ Public Class SysManTests
         standin.StandardInput.Flush()
     End Sub
 
-    ' The first line the stand-in printed that starts so, once it has printed it.
-    Private Function StandInSaid(ByVal start As String) As String
+    ' The first line the stand-in printed that starts so (after the first line that starts with
+    ' after, if given), once it has printed it.
+    Private Function StandInSaid(ByVal start As String, Optional ByVal after As String = Nothing) As String
         Dim line As String = Nothing
         WaitFor(Function()
                     SyncLock said
-                        line = said.FirstOrDefault(Function(l) l.StartsWith(start))
+                        Dim lines As IEnumerable(Of String) = If(after Is Nothing, said, said.SkipWhile(Function(l) Not l.StartsWith(after)).Skip(1))
+                        line = lines.FirstOrDefault(Function(l) l.StartsWith(start))
                     End SyncLock
                     Return line IsNot Nothing
                 End Function)
@@ -126,7 +130,7 @@ Public Class SysManTests
     Private Function LogRows(ByVal message As String) As DataRow()
         Dim log As New kplogdbDataSet()
         Call New kplogdbDataSetTableAdapters.logTableAdapter().Fill(log.log)
-        Return log.log.Select("message = '" & message & "'")
+        Return log.log.Select("message = '" & message.Replace("'", "''") & "'")
     End Function
 
     Private Function Logged(ByVal message As String) As Boolean
@@ -217,5 +221,68 @@ Public Class SysManTests
         StartStandIn()
         WaitFor(Function() form.StatusLabel2.Text = "SYS-MAN On-Line")
         Assert.Equal(2, LogRows("SYS-MAN On-Line").Length)
+    End Sub
+
+    ' SYS-MAN and the program started, and Setup opened from the main window as its Setup button
+    ' opens it (here not modally).
+    Private Function OpenSetup() As setup_Dialog1
+        StartStandIn()
+        StartProgram()
+        setup = GarnoNor.My.MyProject.Forms.setup_Dialog1
+        setup.Show()
+        Return setup
+    End Function
+
+    <Fact>
+    Public Sub SYSMAN_Config_sends_SYS_MAN_its_record()
+        OpenSetup().sysman_config.PerformClick()
+        Assert.Equal("configuration downloaded sm", StandInSaid("configuration downloaded"))
+        WaitFor(Function() LogRows("Configuration Downloaded").Length = 1)
+    End Sub
+
+    <Fact>
+    Public Sub Update_Address_sends_SYS_MAN_its_stored_address()
+        OpenSetup().Update_Address_btn.PerformClick()
+        Assert.Equal("address 123.123.123.123.123.123//192.168.001.042", StandInSaid("address"))
+        Assert.Single(LogRows("Set SYSMAN IP"))
+    End Sub
+
+    <Fact>
+    Public Sub Reboots_take_the_link_off_line_until_timedelay_starts_it_again()
+        OpenSetup().timedelay.Interval = 500
+        setup.reboot_bln.PerformClick()
+        Assert.False(online)
+        StandInSaid("reboot")
+        WaitFor(Function() LogRows("SYS-MAN On-Line").Length = 2)
+        setup.UDP_Direct_reboot.PerformClick()
+        StandInSaid("reboot 123.123.123.123.123.123")
+        WaitFor(Function() LogRows("SYS-MAN On-Line").Length = 3)
+        setup.UDP_Broadcast_reboot.PerformClick()
+        StandInSaid("reboot 123.123.123.123.123.123", "reboot 123")
+        WaitFor(Function() LogRows("SYS-MAN On-Line").Length = 4)
+        For Each m As String In {"Reboot SYSMAN 'T'", "SYSMAN Reset Sent 'D'", "Reboot SYSMAN 'B'"}
+            Assert.Single(LogRows(m))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Reboot_Keypads_and_the_AirLink_test_have_each_keypad_answer()
+        ' Setup's DL Config sends SYS-MAN the boards; the clock follows the configuration.
+        OpenSetup().DL_Config_btn.PerformClick()
+        StandInSaid("clock", "configuration downloaded")
+        setup.Reboot_keypads_btn.PerformClick()
+        WaitFor(Function() LogRows("Keypad Reset").Length = 1)
+        setup.RF_KP_btn.PerformClick()
+        Assert.Single(LogRows("AirLink Test Sent"))
+        WaitFor(Function() LogRows("75, Great<70-100>Bad").Length = 1)
+        Assert.Equal("AirLink Test", LogRows("75, Great<70-100>Bad").Single()("name"))
+    End Sub
+
+    <Fact>
+    Public Sub Re_Sync_Codes_has_SYS_MAN_re_sync()
+        OpenSetup()
+        StandInSaid("clock")
+        setup.Button2.PerformClick()
+        WaitFor(Function() LogRows("Re-Sync Codes - Manual").Length = 1)
     End Sub
 End Class

@@ -101,7 +101,13 @@ Partial Public Class Form1
         Codes_BN2.Enabled = False
         tempTZ_btn.Enabled = False
         accounts_btn.Enabled = False
-        newrec = 1
+        ' The navigator adds the new record after this handler. Once it has, the new record (the
+        ' last) is made current, as Mono's AddNew does not move there, and then gets the defaults.
+        BeginInvoke(New MethodInvoker(Sub()
+                                          Codes_BS.MoveLast()
+                                          newrec = 1
+                                          Codes_BS_CurrentChanged(Me, e)
+                                      End Sub))
     End Sub
 
     Private Sub TB_code_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB_code.KeyDown
@@ -494,7 +500,8 @@ rand:
         codesDG.Focus()
     End Sub
 
-    Private Sub DateTimePicker1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.TextChanged
+    ' Mono's DateTimePicker raises no TextChanged; ValueChanged does the same here.
+    Private Sub DateTimePicker1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.TextChanged, DateTimePicker1.ValueChanged
 
         DBchange_delete = 0
         If DBchange_add = 0 Then
@@ -512,7 +519,7 @@ rand:
 
     End Sub
 
-    Private Sub DateTimePicker2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.TextChanged
+    Private Sub DateTimePicker2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker2.TextChanged, DateTimePicker2.ValueChanged
 
         DBchange_delete = 0
         If DBchange_add = 0 Then

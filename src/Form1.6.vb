@@ -55,7 +55,12 @@ Partial Public Class Form1
             End Try
         End If
     End Sub
-    Private Sub DateTimePicker1_CloseUp(sender As System.Object, e As System.EventArgs) Handles DateTimePicker1.CloseUp
+    ''' <summary>
+    ''' Mono raises no CloseUp: a date picked is also taken on ValueChanged, while the picker is the
+    ''' active control (not when the program sets the value at load).
+    ''' </summary>
+    Private Sub DateTimePicker1_CloseUp(sender As System.Object, e As System.EventArgs) Handles DateTimePicker1.CloseUp, DateTimePicker1.ValueChanged
+        If ActiveControl IsNot DateTimePicker1 Then Exit Sub
         ' Multi-edit and both timers are stopped before the selection check, so they are already
         ' off if the Sub exits early.
         MultiEdit.Enabled = False
@@ -82,7 +87,8 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub DateTimePicker2_CloseUp(sender As System.Object, e As System.EventArgs) Handles DateTimePicker2.CloseUp
+    Private Sub DateTimePicker2_CloseUp(sender As System.Object, e As System.EventArgs) Handles DateTimePicker2.CloseUp, DateTimePicker2.ValueChanged
+        If ActiveControl IsNot DateTimePicker2 Then Exit Sub
         MultiEdit.Enabled = False
         minut_timer.Enabled = False
         hour_timer.Enabled = False

@@ -35,7 +35,6 @@ Partial Public Class Form1
             Add_mode.Visible = False
             temp_LB.Enabled = True
 
-            Dim item As String = ""
             Dim rowindex As UShort = 0
 
             Dim Sysid As String
@@ -66,6 +65,9 @@ Partial Public Class Form1
             If ME_active = True Then ' Multi Edit Is in effect
 
                 TB_code.Enabled = True : TB_name.Enabled = True : CB_Vip.Enabled = True : Custom_msg_chkbox.Enabled = True : TrackCB.Enabled = True : Label20.Enabled = True : Label22.Enabled = True
+                ' The edited box gives its value to the record on screen now: left with the focus, it
+                ' would give it under Mono to each record the loop below moves to.
+                TB_name.Select()
 
                 Syscode = TB_code.Text
                 Sysid = TB_name.Text
@@ -89,19 +91,13 @@ Partial Public Class Form1
 
                 For Each row As Object In rows
 
-                    ' DataGridViewRow.ToString gives "DataGridViewRow { Index=N }". The
-                    ' 24-character prefix and the trailing " }" are cut off. For example,
-                    ' "DataGridViewRow { Index=12 }" has length 28, so Mid(item, 25, 2) gives
-                    ' "12".
-                    item = row.ToString
-                    item = Mid(item, 25, Len(item) - 26)
                     ' rowindex is a UShort, so it only holds row indexes from 0 to 65535.
-                    rowindex = Val(item)
+                    rowindex = row.Index
 
                     If sysstatus = "Vacant" Then
 
                         ' Grid columns by index: 0 unit, 1 name, 2 code, 3 status, 4 tz, 5 AZ, 6
-                        ' start, 7 expire, 8 VIP, 9 account. Each write first moves CurrentCell to
+                        ' start, 7 expire, 8 VIP, 10 account. Each write first moves CurrentCell to
                         ' the target cell.
                         codesDG.CurrentCell = codesDG(2, rowindex) : codesDG.CurrentCell.Value = Syscode
                         codesDG.CurrentCell = codesDG(1, rowindex) : codesDG.CurrentCell.Value = Sysid
@@ -166,7 +162,7 @@ Partial Public Class Form1
 
                     If Label19.BackColor = Color.Green Then
 
-                        codesDG.CurrentCell = codesDG(9, rowindex) ' account
+                        codesDG.CurrentCell = codesDG(10, rowindex) ' account
 
                         codesDG.CurrentCell.Value = sysaccount
 
@@ -277,6 +273,9 @@ Partial Public Class Form1
 
                 Next
 
+                ' The boxes are shown the values written to the grid, as Mono does not refresh them
+                ' when a row changes; the boxes' values are written to the record below.
+                Codes_BS.ResetBindings(False)
                 ME_Lable.Visible = False
                 codesDG.MultiSelect = False
                 ' This restores ascending unit order and turns click-sorting back on for all ten
@@ -309,6 +308,7 @@ Partial Public Class Form1
                     AndAlso MsgBox("Do you want to apply these changes to all Unit records for this account?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
                     TB_code.Enabled = True : TB_name.Enabled = True : CB_Vip.Enabled = True
+                    TB_name.Select()
 
                     Syscode = TB_code.Text
                     Sysid = TB_name.Text
@@ -335,11 +335,9 @@ Partial Public Class Form1
 
                     For Each row As Object In rows
 
-                        item = row.ToString
-                        item = Mid(item, 25, Len(item) - 26)
-                        rowindex = Val(item)
+                        rowindex = row.Index
 
-                        codesDG.CurrentCell = codesDG(9, rowindex) '  Account
+                        codesDG.CurrentCell = codesDG(10, rowindex) '  Account
 
                         ' Only rows whose account cell equals the form's account are changed. All
                         ' other rows are skipped without logging.
@@ -410,7 +408,7 @@ Partial Public Class Form1
 
                             If Label19.BackColor = Color.Green Then
 
-                                codesDG.CurrentCell = codesDG(9, rowindex) ' account
+                                codesDG.CurrentCell = codesDG(10, rowindex) ' account
 
                                 codesDG.CurrentCell.Value = sysaccount
 
@@ -511,6 +509,7 @@ Partial Public Class Form1
 
                     Next
 
+                    Codes_BS.ResetBindings(False)
                     ME_Lable.Visible = False
                     codesDG.MultiSelect = False
                     codesDG.Sort(codesDG.Columns(0), System.ComponentModel.ListSortDirection.Ascending)

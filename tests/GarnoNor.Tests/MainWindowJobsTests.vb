@@ -143,6 +143,81 @@ Public Class MainWindowJobsTests
         Assert.Equal({"2 5678 True"}, codes.changes.Cast(Of DataRow).Select(Function(c) c("changecode").ToString & " " & c("code").ToString & " " & c("VIP").ToString).ToArray())
     End Sub
 
+    ' The codes as keypad.mdb holds them, one "unit name code status start expire" line a code;
+    ' the changes queued for SYS-MAN, one "changecode code status" line a change.
+    Private Shared Function Stored() As String()
+        Dim codes As New keypadDataSet()
+        Call New keypadDataSetTableAdapters.codesTableAdapter().Fill(codes.codes)
+        Return codes.codes.Select("", "unit").Select(Function(c) String.Join(" ", c("unit"), c("name"), c("code"), c("status"), c("start"), c("expire"))).ToArray()
+    End Function
+
+    Private Shared Function Queued() As String()
+        Dim codes As New keypadDataSet()
+        Call New keypadDataSetTableAdapters.changesTableAdapter().Fill(codes.changes)
+        Return codes.changes.Select(Function(c) String.Join(" ", c("changecode"), c("code"), c("status"))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Add_stores_each_new_code_with_the_defaults()
+        ' The first code is added to an empty table, beside the placeholder record the save removes.
+        TestSite.Execute(dir, "keypad.mdb", "DELETE FROM codes")
+        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET DefaultTimeZone = '', DefaultAccessZone = '', DefaultStart = '2026-01-01 00:00:00', DefaulrExpire = '2027-01-01 00:00:00'")
+        Start()
+        For Each unit As String In {"D404", "E505"}
+            form.BindingNavigatorAddNewItem.PerformClick()
+            Application.DoEvents()
+            form.unit_TB.Text = unit
+            form.TB_name.Text = "Eve"
+            form.SaveToolStripButton.PerformClick()
+        Next
+        Dim codes() As String = Stored()
+        Assert.Equal({"D404 Eve", "E505 Eve"}, codes.Select(Function(c) c.Substring(0, 8)).ToArray())
+        Assert.All(codes, Sub(c) Assert.Matches("^.{9}\d{6} Valid 01/01/26 01/01/27$", c))
+        Assert.Equal(codes.Select(Function(c) "1 " & c.Substring(9, 6) & " Valid").ToArray(), Queued())
+    End Sub
+
+    <Fact>
+    Public Sub A_picked_start_and_expire_date_are_saved()
+        Start()
+        For row As Integer = 1 To 2
+            form.Codes_BS.Position = row
+            form.DateTimePicker2.Focus()
+            form.DateTimePicker2.Value = New Date(2026, 3, row)
+            form.DateTimePicker1.Focus()
+            form.DateTimePicker1.Value = New Date(2027, 3, row)
+            form.SaveToolStripButton.PerformClick()
+        Next
+        Assert.Equal({"A101 Pat 1234 Valid  ", "B202 Alf 5678 Valid 03/01/26 03/01/27", "C303 Zed 9999 Valid 03/02/26 03/02/27"}, Stored())
+        Assert.Equal({"2 5678 Valid", "2 9999 Valid"}, Queued())
+    End Sub
+
+    <Fact>
+    Public Sub Multi_edit_saves_the_status_to_each_selected_code()
+        Start()
+        form.MultiEdit.PerformClick()
+        form.codesDG.CurrentCell = form.codesDG(0, 2)
+        form.codesDG.Rows(1).Selected = True
+        form.CB_status.Focus()
+        Raise(form.CB_status, "OnDropDown", EventArgs.Empty)
+        form.CB_status.SelectedItem = "Locked Out"
+        form.SaveToolStripButton.PerformClick()
+        Assert.Equal({"A101 Pat 1234 Valid  ", "B202 Alf 5678 Locked Out  ", "C303 Zed 9999 Locked Out  "}, Stored())
+        Assert.Equal({"2 5678 Locked Out", "2 9999 Locked Out"}, Queued().OrderBy(Function(c) c).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub A_change_applied_to_the_account_saves_on_each_of_its_codes()
+        TestSite.Execute(dir, "keypad.mdb", "UPDATE codes SET Account = 'Acme', start = '02/01/26' WHERE unit <> 'C303'")
+        Start()
+        form.codesDG.CurrentCell = form.codesDG(0, 1)
+        form.CB_status.Focus()
+        Raise(form.CB_status, "OnDropDown", EventArgs.Empty)
+        form.CB_status.SelectedItem = "Locked Out"
+        OnWindow("MessageBoxForm", Sub(box) Answer(box, "Yes"), Sub() form.SaveToolStripButton.PerformClick())
+        Assert.Equal({"A101 Pat 1234 Locked Out 02/01/26 ", "B202 Alf 5678 Locked Out 02/01/26 ", "C303 Zed 9999 Valid  "}, Stored())
+        Assert.Equal({"2 1234 Locked Out", "2 5678 Locked Out"}, Queued().OrderBy(Function(c) c).ToArray())
+    End Sub
+
     <Fact>
     Public Sub A_flag_box_begins_an_edit_only_when_clicked()
         TestSite.Execute(dir, "keypad.mdb", "UPDATE codes SET track = 1 WHERE name = 'Zed'")

@@ -9,6 +9,9 @@ Public Class Accounts
     ''' With no accounts, the edit area and Save stay disabled and only Add is offered.
     ''' </summary>
     Private Sub Accounts_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Empty Grace Days is no value, as .NET's binding takes it; Mono's refuses it as a number and
+        ' so keeps the dialog from closing.
+        AddHandler Grace_daysTextBox.DataBindings(0).Parse, Sub(s, v) If v.Value = "" Then v.Value = DBNull.Value
         Me.CodesTableAdapter.Fill(Me.KeypadDataSet.codes)
 
         Me.AccountTableAdapter.Fill(Me.KeypadDataSet.Account)
@@ -72,6 +75,8 @@ Public Class Accounts
     'Save a New Account
     Private Sub AccountBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles AccountBindingNavigatorSaveItem.Click
         Try
+            ' The boxes' values reach the record here, as Mono's EndEdit does not take them.
+            Me.ValidateChildren()
             ' A new account needs a name that no loaded account already has. add_acct is cleared
             ' first, so a failed check ends the add rather than repeating it on the next save.
             If add_acct = 1 Then
@@ -142,9 +147,9 @@ Public Class Accounts
     End Sub
 
     ''' <summary>
-    ''' The navigator has already added the blank row before this runs. Until the add is saved or
-    ''' cancelled, Delete and Done stay disabled, and the name box is shown over the account combo
-    ''' box so a name can be typed.
+    ''' The navigator adds the blank row after this runs; it is then made the current one, as Mono's
+    ''' AddNew leaves the position where it was. Until the add is saved or cancelled, Delete and Done
+    ''' stay disabled, and the name box is shown over the account combo box so a name can be typed.
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         add_acct = 1
@@ -156,6 +161,7 @@ Public Class Accounts
         accountBox.Enabled = True
         Account_nameTextBox.Visible = True
         Account_nameTextBox.Focus()
+        BeginInvoke(New MethodInvoker(AddressOf AccountBindingSource.MoveLast))
     End Sub
 
     Private Sub Late_feeTextBox_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Late_feeTextBox.KeyPress

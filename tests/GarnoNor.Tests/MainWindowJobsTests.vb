@@ -219,6 +219,37 @@ Public Class MainWindowJobsTests
     End Sub
 
     <Fact>
+    Public Sub Accounts_Add_saves_each_new_account()
+        Start()
+        Dim names As New Queue(Of String)({"Beta", "Gamma"})
+        ' One step a tick, so that the dialog handles what each click queued in between. Save runs
+        ' from the dialog's own loop, where a message box it shows is closed on the next tick.
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim a As Accounts = Application.OpenForms.OfType(Of Accounts).FirstOrDefault(Function(w) w.Visible)
+                               Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(w) w.GetType().Name = "MessageBoxForm")
+                               If box IsNot Nothing Then
+                                   box.Close()
+                               ElseIf a Is Nothing Then
+                               ElseIf a.add_acct = 1 Then
+                                   a.Account_nameTextBox.Text = names.Dequeue()
+                                   a.BeginInvoke(New MethodInvoker(AddressOf a.AccountBindingNavigatorSaveItem.PerformClick))
+                               ElseIf names.Count > 0 Then
+                                   a.BindingNavigatorAddNewItem.PerformClick()
+                               Else
+                                   t.Stop()
+                                   a.done.PerformClick()
+                               End If
+                           End Sub
+        t.Start()
+        form.accounts_btn.PerformClick()
+        t.Dispose()
+        Dim accounts As New keypadDataSet()
+        Call New keypadDataSetTableAdapters.AccountTableAdapter().Fill(accounts.Account)
+        Assert.Equal({"-", "Acme", "Beta", "Gamma"}, accounts.Account.Select(Function(r) r("Account_name").ToString).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub A_flag_box_begins_an_edit_only_when_clicked()
         TestSite.Execute(dir, "keypad.mdb", "UPDATE codes SET track = 1 WHERE name = 'Zed'")
         Start()

@@ -316,7 +316,7 @@ Public Class SysManTests
     <Fact>
     Public Sub Update_Address_sends_SYS_MAN_its_stored_address()
         OpenSetup().Update_Address_btn.PerformClick()
-        Assert.Equal("address 123.123.123.123.123.123//192.168.001.042", StandInSaid("address"))
+        Assert.Equal("address 123.123.123.123.123.123//127.000.000.001", StandInSaid("address"))
         Assert.Single(LogRows("Set SYSMAN IP"))
     End Sub
 

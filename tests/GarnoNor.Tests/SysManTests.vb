@@ -208,6 +208,8 @@ Public Class SysManTests
         t.Start()
         form.Test_Code.PerformClick()
         t.Dispose()
+        ' The closed box leaves the open forms before the next one shows.
+        Application.DoEvents()
         Return shown
     End Function
 

@@ -18,14 +18,15 @@ Public Class API_config
     ''' <summary>
     ''' Writes the form's Settings row, then reloads the main window's and setup's copies, since the
     ''' update reads the credentials from the main window and both write their whole row back when
-    ''' they save. API mode takes effect at the next start, where Form1_Load sets it up.
+    ''' they save; setup keeps its settings not saved yet. API mode takes effect at the next start,
+    ''' where Form1_Load sets it up.
     ''' </summary>
     Private Sub save_settings()
-        Me.Validate()
+        ValidateActive(Me)
         Me.SettingsBindingSource.EndEdit()
         Me.SettingsTableAdapter.Update(Me.GarnoNorSettingsDataSet.Settings)
         Form1.SettingsTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.Settings)
-        setup_Dialog1.SettingsTableAdapter.Fill(setup_Dialog1.GarnoNorSettingsDataSet.Settings)
+        setup_Dialog1.RefillSettings()
     End Sub
 
     ''' <summary>

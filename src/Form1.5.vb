@@ -666,7 +666,7 @@ JumpTempTZ:
             Quit.Text = "Exit"
             test_code_grp.Visible = False
             codesDG.Columns.Item("custom_msg").Visible = False
-            codesDG.Columns.Item("Track").Visible = False
+            codesDG.Columns.Item("track").Visible = False
             codesDG.Columns.Item("Codice_enabled").Visible = False
             Codice_E_Search.Visible = False
             Codice_enabled_CB.Visible = False

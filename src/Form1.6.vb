@@ -106,7 +106,7 @@ Partial Public Class Form1
     Private Sub SaveToolStripButton1_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripButton1.Click
         ' Validate and EndEdit push the pending grid edit into the dataset; without them Update
         ' would miss the row being edited.
-        Me.Validate()
+        ValidateActive(Me)
         Me.CodesBS.EndEdit()
         Me.CodesTableAdapter.Update(Me.KeypadDataSet.codes)
     End Sub
@@ -153,6 +153,7 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
+                UsbStandIn(usb_cnt, diskettedr)
 
                 ' With no drive or a cancelled picker, Exit Try also skips the truncation of
                 ' log.rcs below.
@@ -175,8 +176,8 @@ Partial Public Class Form1
                 End Select
             End If
 
-            If File.Exists(mypath & "log.rcs") Then
-                Dim sr As StreamReader = New StreamReader(mypath & "log.rcs")
+            If File.Exists(MachinePath(mypath & "log.rcs")) Then
+                Dim sr As StreamReader = New StreamReader(MachinePath(mypath & "log.rcs"))
                 Try
                     'Continue to read until you reach end of file
                     Do While sr.Peek() <> -1
@@ -291,7 +292,7 @@ Partial Public Class Form1
             End If
             ' The log file is emptied, or created empty, so the same events are not imported again
             ' next time.
-            System.IO.File.Create(mypath & "log.rcs").Close()
+            System.IO.File.Create(MachinePath(mypath & "log.rcs")).Close()
         Catch ex As Exception
             MsgBox("File copy error. " & ex.ToString)
         End Try

@@ -56,6 +56,7 @@ Partial Public Class Form1
                 drive = drv.Name
             End If
         Next
+        UsbStandIn(drvecnt, drive)
 
         ' No drive aborts. One drive is used directly. With more, the picker decides, and
         ' cancelling aborts.
@@ -320,7 +321,7 @@ delqretry:
             ' little-endian Long, then the position steps back 3, so the next write overwrites the
             ' 3 high bytes. Each slot holds the low 40 bits, up to 1099511627775, which covers
             ' 10-digit codes.
-            Dim ba As New BinaryWriter(File.Open(data_Path & "\codes.RCS", System.IO.FileMode.Create))
+            Dim ba As New BinaryWriter(File.Open(MachinePath(data_Path & "\codes.RCS"), System.IO.FileMode.Create))
 
             For x = 0 To KeypadDataSet.codes.Rows.Count - 1
 
@@ -353,7 +354,7 @@ delqretry:
             Dim buf1(1) As Byte
             buf1(0) = 13
             buf1(1) = 10
-            My.Computer.FileSystem.WriteAllBytes(data_Path & "\codes.RCS", buf1, True)
+            My.Computer.FileSystem.WriteAllBytes(MachinePath(data_Path & "\codes.RCS"), buf1, True)
             ' Text records use the same row order as the binary slots. No Fill may run between the
             ' two loops, or the slots and records would no longer line up.
             For x = 0 To KeypadDataSet.codes.Rows.Count - 1
@@ -524,8 +525,8 @@ delqretry:
                 ' bin8, bin6 and bin7 become decimal digit text. bin9 and bin10 are written as the
                 ' characters with those codes.
                 strf = bin8 & Chr(bin9) & Chr(bin10) & bin6 & bin7
-                My.Computer.FileSystem.WriteAllBytes(data_Path & "\codes.RCS", buf, True)
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", strf & ",", True)
+                My.Computer.FileSystem.WriteAllBytes(MachinePath(data_Path & "\codes.RCS"), buf, True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), strf & ",", True)
                 ' end bd code
                 codestr = "          " & Trim(KeypadDataSet.codes.Rows(x).Item("name").ToString) & "          "
                 y = Len(codestr)
@@ -533,32 +534,32 @@ delqretry:
                 y = y - 9
                 If y < 1 Then y = 1
 
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", Mid(codestr, y, 20) & ",", True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), Mid(codestr, y, 20) & ",", True)
 
                 ' Valid, Non Tenant and any unlisted status are all written as 6.
                 Select Case KeypadDataSet.codes.Rows(x).Item("status")
                     Case "Vacant"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "0,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "0,", True)
                     Case "Current"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "1,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "1,", True)
                     Case "Payment Due"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "2,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "2,", True)
                     Case "Locked Out"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "3,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "3,", True)
                     Case "Auto Expire"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "4,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "4,", True)
                     Case "Additional"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "5,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "5,", True)
                     Case "Valid"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "6,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "6,", True)
                     Case "Non Tenant"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "6,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "6,", True)
                     Case "Latch Code"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "7,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "7,", True)
                     Case "Usage"
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "8,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "8,", True)
                     Case Else
-                        My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", "6,", True)
+                        My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), "6,", True)
                 End Select
 
                 ' do times
@@ -602,7 +603,7 @@ delqretry:
                 End If
                 ' Each day group holds its two times with no separator, then a comma. Groups are
                 ' written as Sunday, weekday, then Saturday.
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", barl1 & barl2 & Mid(dtz.Rows(0).Item("tzsun1").ToString, 4, 2) & barl3 & barl4 & Mid(dtz.Rows(0).Item("tzsun2").ToString, 4, 2) & ",", True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), barl1 & barl2 & Mid(dtz.Rows(0).Item("tzsun1").ToString, 4, 2) & barl3 & barl4 & Mid(dtz.Rows(0).Item("tzsun2").ToString, 4, 2) & ",", True)
                 If Mid(dtz.Rows(0).Item("tzweek1").ToString, 7, 1) = "A" Then
                     barl1 = "0"
                     If Mid(dtz.Rows(0).Item("tzweek1").ToString, 1, 2) = "12" Then
@@ -633,7 +634,7 @@ delqretry:
                         barl4 = Mid(dtz.Rows(0).Item("tzweek2").ToString, 1, 2)
                     End If
                 End If
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", barl1 & barl2 & Mid(dtz.Rows(0).Item("tzweek1").ToString, 4, 2) & barl3 & barl4 & Mid(dtz.Rows(0).Item("tzweek2").ToString, 4, 2) & ",", True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), barl1 & barl2 & Mid(dtz.Rows(0).Item("tzweek1").ToString, 4, 2) & barl3 & barl4 & Mid(dtz.Rows(0).Item("tzweek2").ToString, 4, 2) & ",", True)
                 If Mid(dtz.Rows(0).Item("tzsat1").ToString, 7, 1) = "A" Then
                     barl1 = "0"
                     If Mid(dtz.Rows(0).Item("tzsat1").ToString, 1, 2) = "12" Then
@@ -664,7 +665,7 @@ delqretry:
                         barl4 = Mid(dtz.Rows(0).Item("tzsat2").ToString, 1, 2)
                     End If
                 End If
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", barl1 & barl2 & Mid(dtz.Rows(0).Item("tzsat1").ToString, 4, 2) & barl3 & barl4 & Mid(dtz.Rows(0).Item("tzsat2").ToString, 4, 2) & ",", True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), barl1 & barl2 & Mid(dtz.Rows(0).Item("tzsat1").ToString, 4, 2) & barl3 & barl4 & Mid(dtz.Rows(0).Item("tzsat2").ToString, 4, 2) & ",", True)
                 ' The unit is right-aligned in 6 characters, and an empty unit becomes 6 spaces.
                 ' Units longer than 6 match no case and are written unchanged.
                 codestr = KeypadDataSet.codes.Rows(x).Item("unit")
@@ -686,14 +687,14 @@ delqretry:
                     Case 6
                         codestr = codestr
                 End Select
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", codestr & ",", True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), codestr & ",", True)
                 ' Dates stored as MM/dd/yy text are written as yyMMdd. Expire comes before start,
                 ' and start has no trailing comma before the CR LF.
                 stemp = Mid(KeypadDataSet.codes.Rows(x).Item("expire").ToString, 7, 2) & Mid(KeypadDataSet.codes.Rows(x).Item("expire").ToString, 1, 2) & Mid(KeypadDataSet.codes.Rows(x).Item("expire").ToString, 4, 2) & ","
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", stemp, True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), stemp, True)
                 stemp = Mid(KeypadDataSet.codes.Rows(x).Item("start").ToString, 7, 2) & Mid(KeypadDataSet.codes.Rows(x).Item("start").ToString, 1, 2) & Mid(KeypadDataSet.codes.Rows(x).Item("start").ToString, 4, 2)
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", stemp, True)
-                My.Computer.FileSystem.WriteAllText(data_Path & "\codes.RCS", vbCrLf, True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), stemp, True)
+                My.Computer.FileSystem.WriteAllText(MachinePath(data_Path & "\codes.RCS"), vbCrLf, True)
 
             Next
 
@@ -710,28 +711,28 @@ qqq:
             y = 1
             Do
                 Try
-                    My.Computer.FileSystem.DeleteFile(mypath & "\Ry_Bd_" & y & ".rcs")
+                    My.Computer.FileSystem.DeleteFile(MachinePath(mypath & "\Ry_Bd_" & y & ".rcs"))
                 Catch ex As Exception
                 End Try
 
                 y = y + 1
             Loop Until y > 32
             Try
-                My.Computer.FileSystem.DeleteFile(mypath & "\Hol_lst.rcs")
+                My.Computer.FileSystem.DeleteFile(MachinePath(mypath & "\Hol_lst.rcs"))
             Catch ex As Exception
             End Try
             ' Only board files that already exist in data_Path are copied. This method does not
             ' create them.
             For x = 0 To Me.KP_BoardsDataSet.Boards.Rows.Count - 1
-                If System.IO.File.Exists(data_Path & "\Ry_Bd_" & Me.KP_BoardsDataSet.Boards.Rows(x).Item("board").ToString & ".rcs") = True Then
-                    System.IO.File.Copy(data_Path & "\Ry_Bd_" & Me.KP_BoardsDataSet.Boards.Rows(x).Item("board").ToString & ".rcs", mypath & "\Ry_Bd_" & Me.KP_BoardsDataSet.Boards.Rows(x).Item("board").ToString & ".rcs", True)
+                If System.IO.File.Exists(MachinePath(data_Path & "\Ry_Bd_" & Me.KP_BoardsDataSet.Boards.Rows(x).Item("board").ToString & ".rcs")) = True Then
+                    System.IO.File.Copy(MachinePath(data_Path & "\Ry_Bd_" & Me.KP_BoardsDataSet.Boards.Rows(x).Item("board").ToString & ".rcs"), MachinePath(mypath & "\Ry_Bd_" & Me.KP_BoardsDataSet.Boards.Rows(x).Item("board").ToString & ".rcs"), True)
                 End If
             Next
-            If System.IO.File.Exists(data_Path & "\Hol_lst.rcs") = True Then
-                System.IO.File.Copy(data_Path & "\Hol_lst.rcs", mypath & "\Hol_lst.rcs", True)
+            If System.IO.File.Exists(MachinePath(data_Path & "\Hol_lst.rcs")) = True Then
+                System.IO.File.Copy(MachinePath(data_Path & "\Hol_lst.rcs"), MachinePath(mypath & "\Hol_lst.rcs"), True)
             End If
-            If System.IO.File.Exists(data_Path & "\codes.rcs") = True Then
-                System.IO.File.Copy(data_Path & "\codes.rcs", mypath & "\codes.rcs", True)
+            If System.IO.File.Exists(MachinePath(data_Path & "\codes.rcs")) = True Then
+                System.IO.File.Copy(MachinePath(data_Path & "\codes.rcs"), MachinePath(mypath & "\codes.rcs"), True)
             End If
             ' codes_update_flag is True only while viewfile_Click runs.
             codes_update_flag = True
@@ -768,6 +769,7 @@ qqq:
                             drive = drv.Name
                         End If
                     Next
+                    UsbStandIn(drvecnt, drive)
 
                     Select Case drvecnt
                         Case 0

@@ -15,7 +15,7 @@ Public Class Holidays
 
     Private Sub Save_btn_Click(sender As Object, e As EventArgs) Handles Save_btn.Click
         Try
-            Me.Validate()
+            ValidateActive(Me)
             Me.HolidaysBindingSource.EndEdit()
             Me.HolidaysTableAdapter.Update(Me.TZ_DataSet.Holidays)
             ' Form1's copy is reloaded, so RelayControls applies the saved list.

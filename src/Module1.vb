@@ -304,4 +304,30 @@ Module Module1
         If windowsPath.EndsWith("\") Then result &= Path.DirectorySeparatorChar
         Return result
     End Function
+
+    ''' <summary>
+    ''' Where Mono finds no removable drive (on Linux it reports none: no mount type counts as
+    ''' removable), the folder C:\USB, when it is there, stands in for one USB drive.
+    ''' </summary>
+    Public Sub UsbStandIn(ByRef count As Short, ByRef drive As String)
+        If count = 0 And Path.DirectorySeparatorChar = "/"c And Directory.Exists(MachinePath("C:\USB")) Then
+            count = 1
+            drive = "C:\USB\"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' ContainerControl.Validate, which Mono does not implement (it prints "not yet implemented"):
+    ''' the pending edit of the focused control, a bound box or a grid cell, goes into its row.
+    ''' </summary>
+    Public Sub ValidateActive(ByVal form As ContainerControl)
+        Dim c As Control = form.ActiveControl
+        Do While c IsNot Nothing
+            If TypeOf c Is DataGridView Then CType(c, DataGridView).EndEdit()
+            For Each b As Binding In c.DataBindings
+                b.WriteValue()
+            Next
+            c = c.Parent
+        Loop
+    End Sub
 End Module

@@ -1,14 +1,14 @@
 Public Class PB_Config
 
     Private Sub SysManBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.SysManBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.GarnoNorSettingsDataSet)
 
     End Sub
 
     Private Sub SysManBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.SysManBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.GarnoNorSettingsDataSet)
     End Sub

@@ -16,7 +16,7 @@ Partial Public Class SM_IP_config
         ' Validate and EndEdit push pending control edits into the row before Update writes it.
         ' Fill then reloads, so the reads below see the stored values. Rows(0) needs the Settings
         ' table to hold at least one row.
-        Me.Validate()
+        ValidateActive(Me)
         Me.SettingsBindingSource.EndEdit()
         Me.SettingsTableAdapter.Update(Me.GarnoNorSettingsDataSet.Settings)
         Me.SettingsTableAdapter.Fill(Me.GarnoNorSettingsDataSet.Settings)
@@ -116,7 +116,7 @@ Partial Public Class SM_IP_config
             Exit Sub
         End If
         Me.DialogResult = DialogResult.OK
-        Me.Validate()
+        ValidateActive(Me)
         Me.SettingsBindingSource.EndEdit()
         Me.SettingsTableAdapter.Update(Me.GarnoNorSettingsDataSet.Settings)
         Me.SettingsTableAdapter.Fill(Me.GarnoNorSettingsDataSet.Settings)
@@ -292,7 +292,7 @@ Partial Public Class SM_IP_config
         ' octet fields.
         Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_IP") = Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_actual_address")
 
-        Me.Validate()
+        ValidateActive(Me)
         Me.SettingsBindingSource.EndEdit()
         Me.SettingsTableAdapter.Update(Me.GarnoNorSettingsDataSet.Settings)
         Me.SettingsTableAdapter.Fill(Me.GarnoNorSettingsDataSet.Settings)

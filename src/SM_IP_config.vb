@@ -23,7 +23,7 @@ Partial Public Class SM_IP_config
             End If
         Catch ex As Exception
         End Try
-        Me.Validate()
+        ValidateActive(Me)
         Me.SettingsBindingSource.EndEdit()
         ' Nothing is written unless bound data changed. Otherwise the dialog just closes with OK.
         If Me.GarnoNorSettingsDataSet.HasChanges() Then
@@ -52,7 +52,8 @@ Partial Public Class SM_IP_config
             sysman_DDNS = CStr(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("sysman_dns"))
             use_ddns = CBool(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("lan_wan"))
             DDNS_provider = CStr(Me.GarnoNorSettingsDataSet.Settings.Rows(0)("DDNS_provider"))
-            ' setup_Dialog1's OK handler runs only when something changed.
+            ' setup_Dialog1's OK handler runs only when something changed, on the row just stored.
+            setup_Dialog1.RefillSettings()
             setup_Dialog1.OK_Button_Click(Me, e)
         End If
         Me.Close()
@@ -64,7 +65,7 @@ Partial Public Class SM_IP_config
     End Sub
 
     Private Sub SettingsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.SettingsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.GarnoNorSettingsDataSet)
     End Sub

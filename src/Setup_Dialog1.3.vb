@@ -25,17 +25,19 @@ Partial Public Class setup_Dialog1
                 Form1.Label18.Visible = False
             End If
 
-            ' Validate and EndEdit must run before HasChanges. Otherwise edits still pending in
+            ' Validate and EndEdit must run before the check below. Otherwise edits still pending in
             ' the bound controls are not counted.
-            Me.Validate()
+            ValidateActive(Me)
 
             Me.SettingsBindingSource.EndEdit()
 
             Me.SysManBindingSource.EndEdit()
 
             ' This is checked before the adapter updates, because a successful Update accepts the
-            ' changes and HasChanges then returns False.
-            If Me.GarnoNorSettingsDataSet.HasChanges Then
+            ' changes. Mono's bindings write every box back into its row, a stored null as the ""
+            ' or the date (today) that the box shows for it, so only a value that differs counts.
+            Dim changed = Function(r As DataRow) r.RowState = DataRowState.Modified AndAlso r.Table.Columns.Cast(Of DataColumn).Any(Function(c) r(c, DataRowVersion.Original).ToString <> r(c).ToString And Not (IsDBNull(r(c, DataRowVersion.Original)) And r(c).Equals(Today)))
+            If changed(GarnoNorSettingsDataSet.Settings.Rows(0)) Or changed(GarnoNorSettingsDataSet.SysMan.Rows(0)) Then
 
                 changedsite = 1
 

@@ -60,7 +60,7 @@ Public Class Sites
 
         Try
             SitesBindingNavigatorSaveItem.Enabled = False
-            Me.Validate()
+            ValidateActive(Me)
 
             SitesBindingSource.EndEdit()
 
@@ -304,7 +304,7 @@ Public Class Sites
         ' Column 3 is Interface Folder. Column 4 is Shortcuts.
         If e.ColumnIndex = 3 Then
 
-            Me.Validate()
+            ValidateActive(Me)
             SitesBindingSource.EndEdit()
             ' Unsaved edits block the folder pick so the chosen path is not mixed with an unsaved
             ' row.

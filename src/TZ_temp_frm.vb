@@ -1,7 +1,7 @@
 Public Class TZ_temp_frm
 
     Private Sub TempTZBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.TempTZBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.KeypadDataSet)
 

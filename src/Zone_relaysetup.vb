@@ -1,6 +1,6 @@
 Public Class Zone_relaysetup
     Private Sub RelaysBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RelaysBindingNavigatorSaveItem.Click
-        Me.Validate()
+        ValidateActive(Me)
         Me.RelaysBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.KP_BoardsDataSet)
 
@@ -18,7 +18,7 @@ Public Class Zone_relaysetup
     End Sub
 
     Private Sub done_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles done.Click
-        Me.Validate()
+        ValidateActive(Me)
         Me.RelaysBindingSource.EndEdit()
         ' Checked before UpdateAll, which accepts the saved changes and would leave HasChanges
         ' false.

@@ -13,7 +13,7 @@ Public Class count_history
         Me.Close()
     End Sub
     Private Sub Counts_historyBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.Counts_historyBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.ReportDataSet)
 

@@ -93,7 +93,7 @@ Public Class counts_report
     End Sub
 
     Private Sub Lane_countsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.Lane_countsBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.ReportDataSet)
     End Sub

@@ -20,7 +20,7 @@ Partial Public Class kp_Boards_form
                 MsgBox("One of the elevator relays needs to be active, turning on floor 1.")
             End If
 
-            Me.Validate()
+            ValidateActive(Me)
             BoardsBindingSource1.EndEdit()
             KPZonesBindingSource.EndEdit()
             ' This is checked after Validate and both EndEdit calls so that pending grid edits
@@ -151,7 +151,7 @@ Partial Public Class kp_Boards_form
 
         Dim c As Integer
         Try
-            Me.Validate()
+            ValidateActive(Me)
             BoardsBindingSource1.EndEdit()
 
             If KP_BoardsDataSet.HasChanges Then changedsite = 2

@@ -15,13 +15,13 @@ Partial Public Class kp_Boards_form
             ' Validate pushes the value in the focused control into its binding, and EndEdit
             ' commits the current row to the DataTable. Without both steps, UpdateAll would not
             ' see the last edit made before the click.
-            Me.Validate()
+            ValidateActive(Me)
             BoardsBindingSource1.EndEdit()
             ' This pass stores the boards edit. The zones edit is committed only just below, so a
             ' second UpdateAll is needed to send it. Rows already stored in this pass have been
             ' accepted and are not sent again.
             TableAdapterManager1.UpdateAll(KP_BoardsDataSet)
-            Me.Validate()
+            ValidateActive(Me)
             KPZonesBindingSource.EndEdit()
             TableAdapterManager1.UpdateAll(KP_BoardsDataSet)
 
@@ -81,7 +81,7 @@ Partial Public Class kp_Boards_form
                     ' outer Catch. The name here starts "RY_" while the write below uses "Ry_".
                     ' These refer to the same file only because Windows file names ignore case by
                     ' default.
-                    My.Computer.FileSystem.DeleteFile(data_Path & "\RY_Bd_" & c & ".rcs")
+                    My.Computer.FileSystem.DeleteFile(MachinePath(data_Path & "\RY_Bd_" & c & ".rcs"))
                 Catch ex As Exception
 
                 End Try
@@ -96,7 +96,7 @@ Partial Public Class kp_Boards_form
                 ' gives data_Path\Ry_Bd_3.rcs. FileMode.Create truncates any existing file, so
                 ' board numbers outside 1 to 32 are still overwritten. Two rows with the same
                 ' board number leave only the later row's schedule.
-                Dim rcsfile As New StreamWriter(IO.File.Open(data_Path & "\Ry_Bd_" & KP_BoardsDataSet.Boards.Rows(b)("board").ToString & ".rcs", FileMode.Create))
+                Dim rcsfile As New StreamWriter(IO.File.Open(MachinePath(data_Path & "\Ry_Bd_" & KP_BoardsDataSet.Boards.Rows(b)("board").ToString & ".rcs"), FileMode.Create))
 
                 ' Each time value is sliced by position, so it must be fixed width, for example
                 ' "08:30 AM": characters 1-2 are the hour, 4-5 are the minutes, and character 7
@@ -1053,7 +1053,9 @@ Partial Public Class kp_Boards_form
             Next
             ' Disposes the form only after the database writes and all schedule files have
             ' completed. On an exception the form stays open so the operator can correct the data
-            ' and save again.
+            ' and save again. Close ends the dialog first: Mono's ShowDialog does not end on
+            ' Dispose alone, which leaves Setup disabled.
+            Me.Close()
             Me.Dispose()
         Catch ex As Exception
             ' ex.ToString shows the full exception text, including the stack trace. Database

@@ -46,9 +46,10 @@ Partial Public Class kp_Boards_form
     End Sub
 
     ''' <summary>
-    ''' A floor time is a UShort column, 2 bytes in the zone download: above 65535 it becomes 65535.
+    ''' A floor time is a UShort column, 2 bytes in the zone download: above 65535 it becomes 65535,
+    ''' before the binding writes the box into the row (which refuses a larger value).
     ''' </summary>
-    Private Sub FtimeTextBox_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles F1timeTextBox.LostFocus, F2timeTextBox.LostFocus, F3timeTextBox.LostFocus, F4timeTextBox.LostFocus, F5timeTextBox.LostFocus, F6timeTextBox.LostFocus, F7timeTextBox.LostFocus
+    Private Sub FtimeTextBox_Validating(ByVal sender As Object, ByVal e As EventArgs) Handles F1timeTextBox.Validating, F2timeTextBox.Validating, F3timeTextBox.Validating, F4timeTextBox.Validating, F5timeTextBox.Validating, F6timeTextBox.Validating, F7timeTextBox.Validating
         If Val(sender.Text) > 65535 Then
             sender.Text = "65535"
         End If

@@ -167,7 +167,7 @@ Partial Public Class kp_Boards_form
             End If
             ' Validate and EndEdit push the cell being edited into the dataset. Without them, the
             ' last typed value would be left out of HasChanges and the update.
-            Me.Validate()
+            ValidateActive(Me)
             Me.KPZonesBindingSource.EndEdit()
             ' HasChanges is checked before Update, because Update accepts the changes and
             ' HasChanges would then be False.
@@ -304,7 +304,7 @@ Partial Public Class kp_Boards_form
             ' Each row is saved as the user leaves it, except while a new zone is still being
             ' entered.
             If new_tz <> 1 Then
-                Me.Validate()
+                ValidateActive(Me)
                 Me.KPZonesBindingSource.EndEdit()
                 TableAdapterManager1.UpdateAll(Me.KP_BoardsDataSet)
                 new_tz = 0

@@ -17,10 +17,24 @@ Partial Public Class setup_Dialog1
     End Sub
 
     ''' <summary>
+    ''' Takes the Settings row that IP Config or the SiteLink API form has just stored, so that OK
+    ''' saves over it, and keeps the settings changed here and not saved yet.
+    ''' </summary>
+    Public Sub RefillSettings()
+        SettingsBindingSource.EndEdit()
+        Dim r As DataRow = GarnoNorSettingsDataSet.Settings.Rows(0)
+        Dim edits = r.Table.Columns.Cast(Of DataColumn).Where(Function(c) r.RowState = DataRowState.Modified AndAlso Not r(c, DataRowVersion.Original).Equals(r(c))).Select(Function(c) {c.ColumnName, r(c)}).ToList()
+        SettingsTableAdapter.Fill(GarnoNorSettingsDataSet.Settings)
+        For Each edit In edits
+            GarnoNorSettingsDataSet.Settings.Rows(0)(edit(0)) = edit(1)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Saves without the restart that OK makes.
     ''' </summary>
     Private Sub SettingsBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SettingsBindingNavigatorSaveItem.Click
-        Me.Validate()
+        ValidateActive(Me)
         Me.SettingsBindingSource.EndEdit()
         Me.SysManBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.GarnoNorSettingsDataSet)

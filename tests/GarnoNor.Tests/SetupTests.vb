@@ -81,6 +81,13 @@ Public Class SetupTests
         Application.DoEvents()
     End Sub
 
+    ' Types into a grid cell, which stays in edit, as when the user clicks Save next.
+    Private Shared Sub EditCell(cell As DataGridViewCell, text As String)
+        cell.DataGridView.CurrentCell = cell
+        cell.DataGridView.BeginEdit(True)
+        cell.DataGridView.EditingControl.Text = text
+    End Sub
+
     ' Raises a control's event as Windows Forms does, through its On<event> method.
     Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
         c.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
@@ -114,6 +121,11 @@ Public Class SetupTests
 
     <Fact>
     Public Sub OK_with_no_change_closes_setup_and_sends_the_configuration_after_a_baud_rate_pick()
+        setup.Activate()
+        For Each box As Control In {setup.UserpwTextBox, setup.defaultDueDatePicker, setup.DefaultTimeZoneComboBox, setup.OK_Button}
+            box.Focus()
+            Application.DoEvents()
+        Next
         Raise(setup.kp_baud, "DropDown", EventArgs.Empty)
         setup.OK_Button.PerformClick()
         Assert.True(setup.IsDisposed)
@@ -143,25 +155,48 @@ Public Class SetupTests
         Assert.Equal(&HE7, Module1.command_byte)
     End Sub
 
+    ' The toolbars' Save takes no focus: the box just ticked and the cell being edited are saved.
     <Fact>
-    Public Sub Keypad_setup_adds_and_deletes_an_access_zone()
+    Public Sub Keypad_setup_saves_the_box_ticked_and_the_cell_being_edited()
+        TestSite.Execute(dir, "KP_Boards.mdb", "INSERT INTO KPZones (ZoneNum, ZoneName, f1time, f2time, f3time, f4time, f5time, f6time, f7time) VALUES ('1', 'Front', 3, 3, 3, 3, 3, 3, 3)")
         WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
             Sub(kp)
+                kp.CheckBox3.Focus()
+                kp.CheckBox3.Checked = True
+                kp.ToolStripButton13.PerformClick()
+                kp.BoardsDataGridView1.Focus()
+                EditCell(kp.BoardsDataGridView1.Rows(0).Cells("name1"), "Gate")
+                kp.BoardsBindingSource1BindingNavigatorSaveItem.PerformClick()
+                Assert.Equal("Gate", kp.BoardsDataGridView1.Rows(0).Cells("name1").Value)
+                kp.Close()
+            End Sub)
+        Dim ds As New KP_BoardsDataSet()
+        Call New KP_BoardsDataSetTableAdapters.KPZonesTableAdapter().Fill(ds.KPZones)
+        Call New KP_BoardsDataSetTableAdapters.BoardsTableAdapter().Fill(ds.Boards)
+        Assert.Equal({True, "Gate"}, {ds.KPZones.Rows(0)("KP2"), ds.Boards.Rows(0)("Name")})
+    End Sub
+
+    <Fact>
+    Public Sub Keypad_setup_adds_access_zones_and_deletes_the_one_just_added()
+        WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
+            Sub(kp)
+                Dim g As DataGridView = kp.KPZonesDataGridView
+                g.Focus()
                 For Each name As String In {"Front", "Back"}
                     kp.ToolStripButton7.PerformClick()
-                    kp.KPZonesBindingSource.Position = kp.KPZonesBindingSource.Count - 1
-                    Dim zone As DataRowView = kp.KPZonesBindingSource.Current
-                    zone("ZoneName") = name
+                    EditCell(g.Rows(g.Rows.Count - 1).Cells(1), name)
                     kp.ToolStripButton13.PerformClick()
                 Next
-                kp.KPZonesBindingSource.Position = 0
+                g.CurrentCell = g.Rows(1).Cells(1)
                 kp.ToolStripButton8.PerformClick()
                 kp.ToolStripButton13.PerformClick()
+                Assert.Equal("Front", g.Rows.Cast(Of DataGridViewRow).Single().Cells(1).Value)
                 kp.Close()
             End Sub)
         Dim zones As New KP_BoardsDataSet()
         Call New KP_BoardsDataSetTableAdapters.KPZonesTableAdapter().Fill(zones.KPZones)
-        Assert.Equal({"Back"}, zones.KPZones.Rows.Cast(Of DataRow).Select(Function(r) r("ZoneName")).ToArray())
+        Assert.Equal({"Front"}, zones.KPZones.Rows.Cast(Of DataRow).Select(Function(r) r("ZoneName")).ToArray())
+        Assert.DoesNotContain(messages, Function(m) m.StartsWith("Error saving data"))
     End Sub
 
     <Fact>
@@ -183,8 +218,19 @@ Public Class SetupTests
         Assert.Equal("Gate 2", relays.Relays.Rows.Cast(Of DataRow).Single()("Relay_name"))
     End Sub
 
+    ' The SiteLink API form and IP Config save the Settings row that setup holds too; IP Config's OK
+    ' then runs setup's OK, which keeps the changes made in setup.
     <Fact>
-    Public Sub IP_config_saves_the_SYSMAN_port()
+    Public Sub IP_config_and_the_SiteLink_API_save_their_settings_and_setup_its_changes()
+        setup.Activate()
+        Type(setup.ManagementSoftwareComboBox, "SiteLink", setup.API_BTN)
+        WithDialog(Of API_config)(Sub() setup.API_BTN.PerformClick(),
+            Sub(api)
+                api.API_corp_codeTextBox.Focus()
+                api.API_corp_codeTextBox.Text = "acme"
+                api.Save_btn.PerformClick()
+            End Sub)
+        Type(setup.Ping_siteTextBox, "gate.example", setup.IP_config_btn)
         WithDialog(Of SM_IP_config)(Sub() setup.IP_config_btn.PerformClick(),
             Sub(ip)
                 Type(ip.Sysman_PortComboBox, "16671", ip.OK_Button)
@@ -192,7 +238,9 @@ Public Class SetupTests
             End Sub)
         Dim ds As New GarnoNorSettingsDataSet()
         Call New GarnoNorSettingsDataSetTableAdapters.SettingsTableAdapter().Fill(ds.Settings)
-        Assert.Equal("16671", ds.Settings.Rows(0)("Sysman_Port"))
+        Assert.Equal({"16671", "acme", "SiteLink", "gate.example"}, {"Sysman_Port", "API_corp_code", "ManagementSoftware", "ping_site"}.Select(Function(c) ds.Settings.Rows(0)(c)))
+        Assert.Contains(messages, Function(m) m.StartsWith("GarnoNor is Shutting Down"))
+        Assert.DoesNotContain(messages, Function(m) m.StartsWith("Data Error"))
     End Sub
 
     <Fact>
@@ -264,11 +312,16 @@ Public Class SetupTests
             Sub(kp)
                 Assert.Equal(ChrW(0), Key(kp.F1timeTextBox, "a"c))
                 Assert.Equal("5"c, Key(kp.F1timeTextBox, "5"c))
-                kp.F1timeTextBox.Text = "99999"
-                Raise(kp.F1timeTextBox, "LostFocus", EventArgs.Empty)
+                Type(kp.F1timeTextBox, "70000", kp.F2timeTextBox)
                 Assert.Equal("65535", kp.F1timeTextBox.Text)
+                Assert.True(kp.F2timeTextBox.Focused)
+                Type(kp.F2timeTextBox, "250", kp.F1timeTextBox)
+                kp.ToolStripButton13.PerformClick()
                 kp.Close()
             End Sub)
+        Dim zones As New KP_BoardsDataSet()
+        Call New KP_BoardsDataSetTableAdapters.KPZonesTableAdapter().Fill(zones.KPZones)
+        Assert.Equal({65535, 250}, {zones.KPZones.Rows(0)("f1time"), zones.KPZones.Rows(0)("f2time")}.Select(Function(t) CInt(t)))
     End Sub
 
     <Fact>

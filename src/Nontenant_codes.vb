@@ -20,7 +20,7 @@ Public Class Nontenant_codes
 
     Private Sub done_Click(ByVal sender As Object, ByVal e As EventArgs) Handles done.Click
         Try
-            Me.Validate()
+            ValidateActive(Me)
             Me.CodesBindingSource.EndEdit()
             For Each r As DataRow In KeypadDataSet.codes.Rows
                 Select Case r.RowState

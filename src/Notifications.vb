@@ -15,7 +15,7 @@ Public Class Notifications
 
     Private Sub Save_btn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Save_btn.Click
         Try
-            Me.Validate()
+            ValidateActive(Me)
             Me.SMSBindingSource.EndEdit()
             Me.SMSTableAdapter.Update(Me.SMS_SettingsDataSet.SMS)
             Form1.load_sms_settings()

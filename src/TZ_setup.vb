@@ -20,7 +20,7 @@ Public Class TZ_setup
     ''' </summary>
     Private Sub done_Click(ByVal sender As Object, ByVal e As EventArgs) Handles done.Click
         Try
-            Me.Validate()
+            ValidateActive(Me)
             Me.TimezonesBindingSource.EndEdit()
             If TZ_DataSet.HasChanges Then setup_Dialog1.config_DL_needed = True
             ' The old names are read before the save, which makes them the rows' original values.

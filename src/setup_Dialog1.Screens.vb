@@ -28,8 +28,8 @@ Partial Public Class setup_Dialog1
     ''' <summary>
     ''' System Edit: SYS-MAN's own record, the SysMan row's relay times and the SYS-MAN relays'
     ''' names (Settings) and times, on a copy of the rows, saved when the screen is done. As after
-    ''' the anti-passback and SiteLink API screens, this dialog's and the main window's copies are
-    ''' filled again with what was saved; SYS-MAN Config sends it.
+    ''' IP Config and the SiteLink API screen, this dialog takes the rows saved and keeps its own
+    ''' changes; the main window's copies are filled again. SYS-MAN Config sends it.
     ''' </summary>
     Private Sub sys_edit_btn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles sys_edit_btn.Click
         Dim ds As New GarnoNorSettingsDataSet
@@ -38,8 +38,7 @@ Partial Public Class setup_Dialog1
         If Relay_times_frm.ShowDialog(ds.SysMan.Rows(0), ds.Settings.Rows(0)) = DialogResult.OK Then
             SysManTableAdapter.Update(ds.SysMan)
             SettingsTableAdapter.Update(ds.Settings)
-            SysManTableAdapter.Fill(GarnoNorSettingsDataSet.SysMan)
-            SettingsTableAdapter.Fill(GarnoNorSettingsDataSet.Settings)
+            RefillSettings()
             Form1.SysManTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.SysMan)
             Form1.SettingsTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.Settings)
         End If

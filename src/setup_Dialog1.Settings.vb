@@ -17,16 +17,18 @@ Partial Public Class setup_Dialog1
     End Sub
 
     ''' <summary>
-    ''' Takes the Settings row that IP Config or the SiteLink API form has just stored, so that OK
-    ''' saves over it, and keeps the settings changed here and not saved yet.
+    ''' Takes the Settings and SysMan rows that IP Config, the SiteLink API form or System Edit has
+    ''' just stored, so that OK saves over them, and keeps the settings changed here and not saved
+    ''' yet.
     ''' </summary>
     Public Sub RefillSettings()
         SettingsBindingSource.EndEdit()
-        Dim r As DataRow = GarnoNorSettingsDataSet.Settings.Rows(0)
-        Dim edits = r.Table.Columns.Cast(Of DataColumn).Where(Function(c) r.RowState = DataRowState.Modified AndAlso Not r(c, DataRowVersion.Original).Equals(r(c))).Select(Function(c) {c.ColumnName, r(c)}).ToList()
+        SysManBindingSource.EndEdit()
+        Dim edits = {GarnoNorSettingsDataSet.Settings.Rows(0), GarnoNorSettingsDataSet.SysMan.Rows(0)}.SelectMany(Function(r) r.Table.Columns.Cast(Of DataColumn).Where(Function(c) r.RowState = DataRowState.Modified AndAlso Not r(c, DataRowVersion.Original).Equals(r(c))).Select(Function(c) New Object() {c, r(c)})).ToList()
         SettingsTableAdapter.Fill(GarnoNorSettingsDataSet.Settings)
+        SysManTableAdapter.Fill(GarnoNorSettingsDataSet.SysMan)
         For Each edit In edits
-            GarnoNorSettingsDataSet.Settings.Rows(0)(edit(0)) = edit(1)
+            CType(edit(0), DataColumn).Table.Rows(0)(edit(0)) = edit(1)
         Next
     End Sub
 

@@ -45,7 +45,7 @@ Public Class TZ_setup
                 Form1.SettingsTableAdapter.Update(Form1.GarnoNorSettingsDataSet.Settings)
                 Form1.SettingsTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.Settings)
                 ' setup_Dialog1 keeps its own copy of Settings, so it is refilled too.
-                setup_Dialog1.SettingsTableAdapter.Fill(setup_Dialog1.GarnoNorSettingsDataSet.Settings)
+                setup_Dialog1.RefillSettings()
             End If
 
             ' The main window's lists and the setup dialog's default time zone list take the saved

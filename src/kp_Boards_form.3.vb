@@ -58,7 +58,7 @@ Partial Public Class kp_Boards_form
                     Form1.SettingsTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.Settings)
                     ' setup_Dialog1 keeps its own copy of Settings, so it is refilled too.
                     ' Otherwise it would still show the old default zone name.
-                    setup_Dialog1.SettingsTableAdapter.Fill(setup_Dialog1.GarnoNorSettingsDataSet.Settings)
+                    setup_Dialog1.RefillSettings()
                 End If
                 ' Cleared so a later save does not rewrite codes from a stale old name.
                 az_name_changed = 0

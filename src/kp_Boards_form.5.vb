@@ -49,7 +49,7 @@ Partial Public Class kp_Boards_form
                     Form1.SettingsTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.Settings)
                     ' The setup dialog keeps its own Settings table. It is refilled here so it
                     ' shows the new default zone and does not later write the old name back.
-                    setup_Dialog1.SettingsTableAdapter.Fill(setup_Dialog1.GarnoNorSettingsDataSet.Settings)
+                    setup_Dialog1.RefillSettings()
                 End If
                 ' Cleared only when every rename step has succeeded. If an exception is thrown
                 ' first, the flag stays 1 and the next save repeats the rename. The repeat does no

@@ -199,7 +199,7 @@ Partial Public Class kp_Boards_form
                     Form1.GarnoNorSettingsDataSet.Settings.Rows(0).Item("DefaultAccessZone") = new_kpz_name
                     Form1.SettingsTableAdapter.Update(Form1.GarnoNorSettingsDataSet.Settings)
                     Form1.SettingsTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.Settings)
-                    setup_Dialog1.SettingsTableAdapter.Fill(setup_Dialog1.GarnoNorSettingsDataSet.Settings)
+                    setup_Dialog1.RefillSettings()
                 End If
                 az_name_changed = 0
             End If

@@ -17,9 +17,9 @@ Partial Public Class setup_Dialog1
     End Sub
 
     ''' <summary>
-    ''' Takes the Settings and SysMan rows that IP Config, the SiteLink API form or System Edit has
-    ''' just stored, so that OK saves over them, and keeps the settings changed here and not saved
-    ''' yet.
+    ''' Takes the Settings and SysMan rows that a screen opened from here (IP Config, the SiteLink
+    ''' API form, System Edit, Time Zones, Keypad Setup) has just stored, so that OK saves over them,
+    ''' and keeps the settings changed here and not saved yet.
     ''' </summary>
     Public Sub RefillSettings()
         SettingsBindingSource.EndEdit()

@@ -47,11 +47,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The record's flag boxes (VIP, Codice, custom message, track) are bound to Codes_BS, so
-    ''' moving to another record also changes Checked; only a click on the focused box is an edit.
-    ''' VIP has no label of its own: its box turns green, which the multi-edit save reads.
+    ''' moving to another record also changes Checked; only a click (or the space key) on a box is
+    ''' an edit. VIP has no label of its own: its box turns green, which the multi-edit save reads.
     ''' </summary>
-    Private Sub code_flag_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Vip.CheckedChanged, Codice_enabled_CB.CheckedChanged, Custom_msg_chkbox.CheckedChanged, TrackCB.CheckedChanged
-        If Not DirectCast(sender, CheckBox).Focused Then Exit Sub
+    Private Sub code_flag_Click(sender As Object, e As EventArgs) Handles CB_Vip.Click, Codice_enabled_CB.Click, Custom_msg_chkbox.Click, TrackCB.Click
         If sender Is CB_Vip Then
             start_code_edit(CB_Vip)
         Else

@@ -249,16 +249,24 @@ Public Class MainWindowJobsTests
         Assert.Equal({"-", "Acme", "Beta", "Gamma"}, accounts.Account.Select(Function(r) r("Account_name").ToString).ToArray())
     End Sub
 
+    ' A click on a flag box begins an edit, also on the next record after a save, when the box
+    ' clicked has no focus; moving to a record whose flag differs does not.
     <Fact>
     Public Sub A_flag_box_begins_an_edit_only_when_clicked()
         TestSite.Execute(dir, "keypad.mdb", "UPDATE codes SET track = 1 WHERE name = 'Zed'")
         Start()
         form.Codes_BS.Position = 2
         Assert.False(form.SaveToolStripButton.Enabled)
-        form.TrackCB.Focus()
-        form.TrackCB.Checked = False
-        Assert.True(form.SaveToolStripButton.Enabled)
+        form.Codes_BS.Position = 0
+        Raise(form.Codice_enabled_CB, "OnClick", EventArgs.Empty)
+        form.SaveToolStripButton.PerformClick()
+        form.Codes_BS.Position = 1
+        Raise(form.CB_Vip, "OnClick", EventArgs.Empty)
         Assert.True(form.Edit_Mode.Visible)
+        form.SaveToolStripButton.PerformClick()
+        Dim codes As New keypadDataSet()
+        Call New keypadDataSetTableAdapters.codesTableAdapter().Fill(codes.codes)
+        Assert.Equal({"True", "True"}, {codes.codes.Select("name = 'Pat'").Single()("Codice_enabled").ToString, codes.codes.Select("name = 'Alf'").Single()("VIP").ToString})
     End Sub
 
     <Fact>

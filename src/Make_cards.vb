@@ -16,7 +16,8 @@ Public Class Make_cards
         Try
             Dim first As Long = Val(First_TB.Text)
             Dim added As Integer = 0
-            For n As Long = first To first + Val(Count_TB.Text) - 1
+            ' An empty first number adds no cards, as an empty count does.
+            For n As Long = first To first + If(First_TB.Text = "", 0, Val(Count_TB.Text)) - 1
                 If KeypadDataSet.codes.Select("code = '" & n & "'").Length > 0 Then Continue For
                 Dim r As DataRow = KeypadDataSet.codes.NewRow
                 r("unit") = "CARD"

@@ -38,7 +38,7 @@ Partial Public Class kp_Boards_form
 
 
                     ' Only an exact match of the whole stored zone name is replaced.
-                    If prv_kpz_name = Form1.KeypadDataSet.codes.Rows(copy_rwidx)("AccessZone") Then
+                    If prv_kpz_name = Form1.KeypadDataSet.codes.Rows(copy_rwidx)("AccessZone").ToString Then
                         Form1.KeypadDataSet.codes.Rows(copy_rwidx)("AccessZone") = new_kpz_name
                     End If
                 Next
@@ -50,7 +50,7 @@ Partial Public Class kp_Boards_form
                 Form1.CodesTableAdapter.Fill(Form1.KeypadDataSet.codes)
 
                 ' Only row 0 of Settings is checked for the default zone.
-                If prv_kpz_name = Form1.GarnoNorSettingsDataSet.Settings.Rows(0).Item("DefaultAccessZone") Then
+                If prv_kpz_name = Form1.GarnoNorSettingsDataSet.Settings.Rows(0).Item("DefaultAccessZone").ToString Then
                     Form1.GarnoNorSettingsDataSet.Settings.Rows(0).Item("DefaultAccessZone") = new_kpz_name
 
                     Form1.SettingsTableAdapter.Update(Form1.GarnoNorSettingsDataSet.Settings)

@@ -32,7 +32,7 @@ Partial Public Class kp_Boards_form
                 ' Walks every codes row by index. Rows are only changed, never added or removed,
                 ' so the count stays fixed while the loop runs.
                 For b = 0 To Form1.KeypadDataSet.codes.Rows.Count - 1 Step 1
-                    If prv_kpz_name = Form1.KeypadDataSet.codes.Rows(b)("AccessZone") Then
+                    If prv_kpz_name = Form1.KeypadDataSet.codes.Rows(b)("AccessZone").ToString Then
                         Form1.KeypadDataSet.codes.Rows(b)("AccessZone") = new_kpz_name
                     End If
                 Next
@@ -43,7 +43,7 @@ Partial Public Class kp_Boards_form
                 ' Reads only Rows(0). The Settings table must already hold at least one row; if it
                 ' does not, the exception goes to the Catch below, after the codes have already
                 ' been renamed and stored.
-                If prv_kpz_name = Form1.GarnoNorSettingsDataSet.Settings.Rows(0)("DefaultAccessZone") Then
+                If prv_kpz_name = Form1.GarnoNorSettingsDataSet.Settings.Rows(0)("DefaultAccessZone").ToString Then
                     Form1.GarnoNorSettingsDataSet.Settings.Rows(0)("DefaultAccessZone") = new_kpz_name
                     Form1.SettingsTableAdapter.Update(Form1.GarnoNorSettingsDataSet.Settings)
                     Form1.SettingsTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.Settings)

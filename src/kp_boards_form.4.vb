@@ -186,7 +186,7 @@ Partial Public Class kp_Boards_form
             If az_name_changed = 1 Then
                 Dim i As Integer
                 For i = 0 To Form1.KeypadDataSet.codes.Rows.Count - 1
-                    If prv_kpz_name = Form1.KeypadDataSet.codes.Rows(i).Item("AccessZone") Then
+                    If prv_kpz_name = Form1.KeypadDataSet.codes.Rows(i).Item("AccessZone").ToString Then
                         Form1.KeypadDataSet.codes.Rows(i).Item("AccessZone") = new_kpz_name
                     End If
                 Next
@@ -195,7 +195,7 @@ Partial Public Class kp_Boards_form
                 ' The default access zone is held by name too, so it follows the rename.
                 ' setup_Dialog1 keeps its own copy of Settings and is refilled so it shows the new
                 ' name.
-                If prv_kpz_name = Form1.GarnoNorSettingsDataSet.Settings.Rows(0).Item("DefaultAccessZone") Then
+                If prv_kpz_name = Form1.GarnoNorSettingsDataSet.Settings.Rows(0).Item("DefaultAccessZone").ToString Then
                     Form1.GarnoNorSettingsDataSet.Settings.Rows(0).Item("DefaultAccessZone") = new_kpz_name
                     Form1.SettingsTableAdapter.Update(Form1.GarnoNorSettingsDataSet.Settings)
                     Form1.SettingsTableAdapter.Fill(Form1.GarnoNorSettingsDataSet.Settings)
@@ -254,7 +254,7 @@ Partial Public Class kp_Boards_form
         Try
             ' The name before the edit is kept for a later rename. A newly added zone has no
             ' earlier name to carry over, so it is skipped.
-            If new_tz <> 1 Then prv_kpz_name = Me.KP_BoardsDataSet.KPZones.Rows(BindingNavigator1.BindingSource.Position).Item("ZoneName")
+            If new_tz <> 1 Then prv_kpz_name = KPZonesBindingSource(e.RowIndex)("ZoneName")
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -266,8 +266,8 @@ Partial Public Class kp_Boards_form
             ' Renames count only after loading has finished and outside a new-zone entry.
             ' Comparing against prv_kpz_name ignores edits that leave the name unchanged.
             If floaded = 1 And new_tz <> 1 Then
-                If prv_kpz_name <> Me.KP_BoardsDataSet.KPZones.Rows(BindingNavigator1.BindingSource.Position).Item("ZoneName") Then
-                    new_kpz_name = Me.KP_BoardsDataSet.KPZones.Rows(BindingNavigator1.BindingSource.Position).Item("ZoneName")
+                If prv_kpz_name <> KPZonesBindingSource(e.RowIndex)("ZoneName") Then
+                    new_kpz_name = KPZonesBindingSource(e.RowIndex)("ZoneName")
                     az_name_changed = 1
                 End If
             End If

@@ -2249,6 +2249,7 @@ commtimer_skip:
                             ChangesBindingSource.EndEdit()
                             ChangesTableAdapter.Update(KeypadDataSet.changes)
                         End If
+                        sending_update_flg = False
 
                         If KeypadDataSet.changes.Rows.Count > 0 Then
 
@@ -2295,9 +2296,6 @@ commtimer_skip:
                             If Not downloading Then commTimer.Enabled = True
                         End If
                         comm_poll_Timer.Enabled = True
-                        ' This is reached only when no changes remain. The other branch exits
-                        ' above with sending_update_flg still set.
-                        sending_update_flg = False
                         Exit Sub
 
 

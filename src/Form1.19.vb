@@ -2118,6 +2118,7 @@ VALOUT:
                         ChangesBindingSource.EndEdit()
                         ChangesTableAdapter.Update(KeypadDataSet.changes)
                     End If
+                    sending_update_flg = False
 
                     'Before leaving, see if more updates remain
                     If KeypadDataSet.changes.Rows.Count > 0 Then
@@ -2166,8 +2167,6 @@ VALOUT:
                             commTimer.Enabled = True
                         End If
                     End If
-                    ' sending_update_flg is cleared whichever branch ran.
-                    sending_update_flg = False
                     Exit Sub
 
 

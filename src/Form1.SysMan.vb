@@ -100,9 +100,10 @@ Partial Public Class Form1
                     sysman_send(&HCE, d)
                 Case &HC0
                     ' While records are flowing, the controller's answers drive the download and
-                    ' no plain poll is sent. Changes wait while a record is being edited
+                    ' no plain poll is sent; nor while a change sent waits for its answer (&HF5),
+                    ' so that each change goes once. Changes wait while a record is being edited
                     ' (poll_toggle_flg) and outside the delay-updates window.
-                    If downloading And DL_mode = 0 Then Exit Try
+                    If (downloading And DL_mode = 0) Or sending_update_flg Then Exit Try
                     If remoteCode And online And Not downloading Then
                         ' A code for a gate (Test Code, Codice): &HDC, the board, then the code's
                         ' 10 characters as rCode holds them, 'X' filled. The keypad answers it as a

@@ -308,6 +308,23 @@ Public Class SysManTests
         Return setup
     End Function
 
+    ' A queued change goes once and waits for its answer: a run of cards made in Setup on a new
+    ' site (no default access zone) all reach SYS-MAN, each sent once.
+    <Fact>
+    Public Sub Queued_changes_reach_SYS_MAN_once_each()
+        OpenSetup()
+        Dim cards As New Make_cards
+        cards.Show()
+        cards.First_TB.Text = "6001"
+        cards.Count_TB.Text = "16"
+        cards.OK_Button.PerformClick()
+        WaitFor(Function() form.KeypadDataSet.changes.Rows.Count = 0, 60)
+        StandInSaid("holds 6016")
+        SyncLock said
+            Assert.Equal(Enumerable.Range(6001, 16).Select(Function(n) "holds " & n), said.Where(Function(l) l.StartsWith("holds ")).Select(Function(l) l.Substring(0, 10)))
+        End SyncLock
+    End Sub
+
     <Fact>
     Public Sub SYSMAN_Config_sends_SYS_MAN_its_record()
         OpenSetup().sysman_config.PerformClick()

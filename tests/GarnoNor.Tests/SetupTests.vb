@@ -204,6 +204,31 @@ Public Class SetupTests
         Assert.DoesNotContain(messages, Function(m) m.StartsWith("Error saving data"))
     End Sub
 
+    ' A zone renamed in its cell, the edit ended by Enter or by a click on another row, is carried
+    ' into the codes and the default access zone; an empty default stays empty.
+    <Fact>
+    Public Sub Keypad_setup_carries_a_renamed_access_zone_into_the_codes_and_the_default()
+        TestSite.Execute(dir, "KP_Boards.mdb", "INSERT INTO KPZones (ZoneNum, ZoneName) VALUES ('1', 'Front Gate'), ('2', 'Back Gate')")
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, AccessZone) VALUES ('A1', '1111', 'Pat', 'Front Gate')")
+        main.CodesTableAdapter.Fill(main.KeypadDataSet.codes)
+        WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
+            Sub(kp)
+                Dim g As DataGridView = kp.KPZonesDataGridView
+                g.Focus()
+                EditCell(g.Rows(0).Cells(1), "Main Gate")
+                g.GetType().GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {Keys.Enter})
+                kp.ToolStripButton13.PerformClick()
+                Assert.Equal({"Main Gate", ""}, {Table("keypad.mdb", "SELECT AccessZone FROM codes").Single()(0), Table("GarnoNorSettings.mdb", "SELECT DefaultAccessZone FROM Settings").Single()(0).ToString})
+                main.GarnoNorSettingsDataSet.Settings.Rows(0)("DefaultAccessZone") = "Main Gate"
+                main.SettingsTableAdapter.Update(main.GarnoNorSettingsDataSet.Settings)
+                EditCell(g.Rows(0).Cells(1), "Gate 1")
+                g.CurrentCell = g.Rows(1).Cells(1)
+                kp.Btn_Done.PerformClick()
+            End Sub)
+        Assert.Equal({"Gate 1", "Gate 1"}, {Table("keypad.mdb", "SELECT AccessZone FROM codes").Single()(0), Table("GarnoNorSettings.mdb", "SELECT DefaultAccessZone FROM Settings").Single()(0)})
+        Assert.DoesNotContain(messages, Function(m) m.StartsWith("Error saving data"))
+    End Sub
+
     <Fact>
     Public Sub Relay_zones_open_from_the_keypad_setup_and_save_a_new_relay()
         WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
@@ -410,6 +435,12 @@ Public Class SetupTests
     <Fact>
     Public Sub Make_cards_adds_a_run_of_cards_skipping_a_number_held()
         TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name) VALUES ('A1', '1001', 'Pat')")
+        ' An empty first number adds nothing.
+        WithDialog(Of Make_cards)(Sub() setup.make_cards_btn.PerformClick(),
+            Sub(mc)
+                mc.Count_TB.Text = "3"
+                mc.OK_Button.PerformClick()
+            End Sub)
         WithDialog(Of Make_cards)(Sub() setup.make_cards_btn.PerformClick(),
             Sub(mc)
                 mc.First_TB.Text = "1000"

@@ -108,7 +108,7 @@ Public Class TCPControl
                             If count > 5000000 Then GoTo DumpStuff
 
                         End While
-                        Client.Client.Receive(remaining)
+                        Client.Client.Receive(remaining, received_length_byte(0) - 2, flag)
                         ' Rebuilds the whole frame. For a length byte of 10, eight body bytes go
                         ' to positions 2 to 9.
                         rvc_data_aray(0) = &HA0&

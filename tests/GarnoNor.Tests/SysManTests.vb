@@ -274,6 +274,36 @@ Public Class SysManTests
         Assert.Equal({1, 1, 2, 2, 0}, {c("ei1"), c("et1"), c("xi1"), c("xt1"), c("total1")})
     End Sub
 
+    ' Two frames that reach the program in one read (the next already waiting in the socket) are
+    ' each taken. SYS-MAN is here the test, with the stand-in's frames: once the link is on line,
+    ' it answers a poll with two access events in one write.
+    <Fact>
+    Public Sub Frames_that_arrive_together_are_each_taken()
+        Dim standIn As Type = Type.GetType("SysMan.SysMan, SysMan")
+        Dim made = Function(name As String, args() As Object) CType(standIn.GetMethod(name).Invoke(Nothing, args), Byte())
+        Dim listener As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, port)
+        listener.Start()
+        Dim controller As New Thread(Sub()
+                                         Try
+                                             Dim s As System.Net.Sockets.NetworkStream = listener.AcceptTcpClient().GetStream()
+                                             Dim b(255) As Byte
+                                             Dim sent As Boolean = False
+                                             Do While s.Read(b, 0, b.Length) > 0
+                                                 Dim answer() As Byte = made("Frame", {CByte(&HC1), New Byte() {}})
+                                                 If online And Not sent Then answer = made("Access", {"9901", CByte(1)}).Concat(made("Access", {"9902", CByte(1)})).ToArray()
+                                                 sent = online
+                                                 s.Write(answer, 0, answer.Length)
+                                             Loop
+                                         Catch ex As IOException
+                                         End Try
+                                     End Sub)
+        controller.IsBackground = True
+        controller.Start()
+        StartProgram()
+        WaitFor(Function() LogRows("Invalid Code").Length = 2)
+        listener.Stop()
+    End Sub
+
     <Fact>
     Public Sub The_input_1_alarm_and_its_reset_flag_their_own_board()
         AddExitBoard()

@@ -33,6 +33,9 @@ Public Class TZ_setup
             Me.TimezonesTableAdapter.Update(Me.TZ_DataSet.timezones)
 
             Dim s As DataRow = Form1.GarnoNorSettingsDataSet.Settings.Rows(0)
+            ' The main window's pending edit of its current code is ended first, as before Accounts
+            ' opens, so that its row takes the new name and is saved.
+            Form1.Codes_BS.EndEdit()
             For Each n As String() In renamed
                 For Each c As DataRow In Form1.KeypadDataSet.codes.Rows
                     If c.RowState <> DataRowState.Deleted AndAlso c("TZ").ToString = n(0) Then c("TZ") = n(1)

@@ -31,6 +31,7 @@ Partial Public Class kp_Boards_form
             ' A renamed zone is carried into stored codes and the default zone here. This runs
             ' only after the zone tables are saved, so the new name exists when codes point to it.
             If az_name_changed = 1 Then
+                Form1.Codes_BS.EndEdit()
 
                 Dim copy_rwidx As Integer
 

@@ -29,6 +29,7 @@ Partial Public Class kp_Boards_form
             ' onto a zone name that is already saved. It rewrites every code whose AccessZone
             ' equals the old name exactly, then does the same for the default setting.
             If az_name_changed = 1 Then
+                Form1.Codes_BS.EndEdit()
                 ' Walks every codes row by index. Rows are only changed, never added or removed,
                 ' so the count stays fixed while the loop runs.
                 For b = 0 To Form1.KeypadDataSet.codes.Rows.Count - 1 Step 1

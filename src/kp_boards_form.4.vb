@@ -184,6 +184,7 @@ Partial Public Class kp_Boards_form
             ' exactly equals the old name are moved to the new name, so codes do not point at a
             ' zone name that no longer exists.
             If az_name_changed = 1 Then
+                Form1.Codes_BS.EndEdit()
                 Dim i As Integer
                 For i = 0 To Form1.KeypadDataSet.codes.Rows.Count - 1
                     If prv_kpz_name = Form1.KeypadDataSet.codes.Rows(i).Item("AccessZone").ToString Then

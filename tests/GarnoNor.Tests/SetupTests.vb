@@ -204,6 +204,12 @@ Public Class SetupTests
         Assert.DoesNotContain(messages, Function(m) m.StartsWith("Error saving data"))
     End Sub
 
+    ' The main window's current code in edit, as the click on Setup leaves it: the focused box
+    ' bound to it writes its value back.
+    Private Sub CurrentCodeInEdit()
+        main.Codes_BS.Current("unit") = main.Codes_BS.Current("unit")
+    End Sub
+
     ' A zone renamed in its cell, the edit ended by Enter or by a click on another row, is carried
     ' into the codes and the default access zone; an empty default stays empty.
     <Fact>
@@ -211,6 +217,7 @@ Public Class SetupTests
         TestSite.Execute(dir, "KP_Boards.mdb", "INSERT INTO KPZones (ZoneNum, ZoneName) VALUES ('1', 'Front Gate'), ('2', 'Back Gate')")
         TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, AccessZone) VALUES ('A1', '1111', 'Pat', 'Front Gate')")
         main.CodesTableAdapter.Fill(main.KeypadDataSet.codes)
+        CurrentCodeInEdit()
         WithDialog(Of kp_Boards_form)(Sub() setup.KP_Setup_BTN.PerformClick(),
             Sub(kp)
                 Dim g As DataGridView = kp.KPZonesDataGridView
@@ -221,6 +228,7 @@ Public Class SetupTests
                 Assert.Equal({"Main Gate", ""}, {Table("keypad.mdb", "SELECT AccessZone FROM codes").Single()(0), Table("GarnoNorSettings.mdb", "SELECT DefaultAccessZone FROM Settings").Single()(0).ToString})
                 main.GarnoNorSettingsDataSet.Settings.Rows(0)("DefaultAccessZone") = "Main Gate"
                 main.SettingsTableAdapter.Update(main.GarnoNorSettingsDataSet.Settings)
+                CurrentCodeInEdit()
                 EditCell(g.Rows(0).Cells(1), "Gate 1")
                 g.CurrentCell = g.Rows(1).Cells(1)
                 kp.Btn_Done.PerformClick()
@@ -393,6 +401,7 @@ Public Class SetupTests
         TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET DefaultTimeZone = 'Days'")
         main.CodesTableAdapter.Fill(main.KeypadDataSet.codes)
         main.SettingsTableAdapter.Fill(main.GarnoNorSettingsDataSet.Settings)
+        CurrentCodeInEdit()
         WithDialog(Of TZ_setup)(Sub() setup.tz_btn.PerformClick(),
             Sub(tz)
                 tz.TimezonesBindingSource.Position = 1

@@ -59,7 +59,7 @@ Public Class Accounts
                 Me.AccountBindingSource.RemoveCurrent()
             End If
 
-            If KeypadDataSet.Account.Count < 1 Then
+            If Me.AccountBindingSource.Count < 1 Then
                 accountBox.Enabled = False
                 BindingNavigatorDeleteItem.Enabled = False
                 AccountBindingNavigatorSaveItem.Enabled = False
@@ -89,7 +89,7 @@ Public Class Accounts
                         ' The new row is not in the table until EndEdit, so this compares only
                         ' with accounts already loaded. The comparison is case-sensitive.
                         For x As UInteger = 0 To KeypadDataSet.Account.Count - 1
-                            If Account_nameTextBox.Text = KeypadDataSet.Account.Rows(x).Item("account_name") Then
+                            If KeypadDataSet.Account.Rows(x).RowState <> System.Data.DataRowState.Deleted AndAlso Account_nameTextBox.Text = KeypadDataSet.Account.Rows(x).Item("account_name") Then
                                 Me.AccountBindingSource.CancelEdit()
                                 MsgBox("There is a problem with the Account. There is a duplicate Account name.")
                                 ' Exit Try skips the save, but the button states below are still
@@ -194,6 +194,7 @@ Public Class Accounts
     ''' the row being left.
     ''' </summary>
     Private Sub moveprevious_Click(sender As Object, e As System.EventArgs) Handles moveprevious.Click
+        Dim pos As Integer = Me.AccountBindingSource.Position
         Try
             If add_acct = 1 Then
                 add_acct = 0
@@ -203,7 +204,7 @@ Public Class Accounts
                 Else
                     If KeypadDataSet.Account.Count > 0 Then
                         For x As UInteger = 0 To KeypadDataSet.Account.Count - 1
-                            If Account_nameTextBox.Text = KeypadDataSet.Account.Rows(x).Item("account_name") Then
+                            If KeypadDataSet.Account.Rows(x).RowState <> System.Data.DataRowState.Deleted AndAlso Account_nameTextBox.Text = KeypadDataSet.Account.Rows(x).Item("account_name") Then
                                 Me.AccountBindingSource.CancelEdit()
                                 MsgBox("There is a problem with the Account. There is a duplicate Account name.")
                                 Exit Try
@@ -244,11 +245,13 @@ Public Class Accounts
         Account_nameTextBox.Visible = False
         BindingNavigatorAddNewItem.Enabled = True
         done.Enabled = True
-        ' The move happens after the reload, so it starts from the position left by the Fill.
+        ' The position held before the reload is restored first, so the move starts from that record.
+        Me.AccountBindingSource.Position = pos
         Me.AccountBindingSource.MovePrevious()
     End Sub
 
     Private Sub movenext_Click(sender As Object, e As System.EventArgs) Handles movenext.Click
+        Dim pos As Integer = Me.AccountBindingSource.Position
 
         Try
             If add_acct = 1 Then
@@ -259,7 +262,7 @@ Public Class Accounts
                 Else
                     If KeypadDataSet.Account.Count > 0 Then
                         For x As UInteger = 0 To KeypadDataSet.Account.Count - 1
-                            If Account_nameTextBox.Text = KeypadDataSet.Account.Rows(x).Item("account_name") Then
+                            If KeypadDataSet.Account.Rows(x).RowState <> System.Data.DataRowState.Deleted AndAlso Account_nameTextBox.Text = KeypadDataSet.Account.Rows(x).Item("account_name") Then
                                 Me.AccountBindingSource.CancelEdit()
                                 MsgBox("There is a problem with the Account. There is a duplicate Account name.")
                                 Exit Try
@@ -299,7 +302,8 @@ Public Class Accounts
         Account_nameTextBox.Visible = False
         BindingNavigatorAddNewItem.Enabled = True
         done.Enabled = True
-        ' The move happens after the reload, so it starts from the position left by the Fill.
+        ' The position held before the reload is restored first, so the move starts from that record.
+        Me.AccountBindingSource.Position = pos
         Me.AccountBindingSource.MoveNext()
 
     End Sub

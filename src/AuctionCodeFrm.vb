@@ -100,8 +100,8 @@ Public Class AuctionCodeFrm
 
             Name_tb_n.Text = ""
             Code_tb_n.Text = ""
-            TZnameComboBox.SelectedIndex = 0
-            ZonenameComboBox.SelectedIndex = 0
+            TZnameComboBox_n.SelectedIndex = 0
+            ZonenameComboBox_n.SelectedIndex = 0
 
             GroupBox.Enabled = True
 
@@ -406,8 +406,10 @@ AGAIN:
                     changesrow("unit") = "VISIT"
                     ' Uses the code as captured before the edit, not the padded iValue.
                     changesrow("code") = the_prv_code
-                    ' The name is cut to 14 characters and given the expiry as " MM/dd". For
-                    ' example, "Unit 12" expiring April 26 becomes "Unit 12 04/26".
+                    ' An expiry already on the name is taken off, then the name is cut to 14
+                    ' characters and given the expiry as " MM/dd". For example, "Unit 12" or
+                    ' "Unit 12 03/01" expiring April 26 becomes "Unit 12 04/26".
+                    If Name_tb.Text Like "* ##/##" Then Name_tb.Text = Strings.Left(Name_tb.Text, Len(Name_tb.Text) - 6)
                     Name_tb.Text = Strings.Left(Name_tb.Text, 14)
                     Name_tb.Text = Name_tb.Text & " " & Format(changeexpiree, "MM/dd")
                     changesrow("name") = Name_tb.Text
@@ -431,8 +433,6 @@ AGAIN:
                     changesrow2("changecode") = "1"
                     changesrow2("unit") = "VISIT"
                     changesrow2("code") = Code_tb.Text
-                    Name_tb.Text = Strings.Left(Name_tb.Text, 14)
-                    Name_tb.Text = Name_tb.Text & " " & Format(changeexpiree, "MM/dd")
                     changesrow2("name") = Name_tb.Text
                     changesrow2("status") = changettype
                     changesrow2("tz") = changezone
@@ -449,6 +449,7 @@ AGAIN:
                     changesrow("changecode") = "2"
                     changesrow("unit") = "VISIT"
                     changesrow("code") = iValue
+                    If Name_tb.Text Like "* ##/##" Then Name_tb.Text = Strings.Left(Name_tb.Text, Len(Name_tb.Text) - 6)
                     Name_tb.Text = Strings.Left(Name_tb.Text, 14)
                     Name_tb.Text = Name_tb.Text & " " & Format(changeexpiree, "MM/dd")
                     changesrow("name") = Name_tb.Text
@@ -735,7 +736,7 @@ AGAIN:
 
     Private Sub CodesDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CodesDataGridView.CellClick
         If Not Code_tb.Text = "" Then
-            the_prv_code = Code_tb.Text
+            the_prv_code = CType(Codes_BS.Current, DataRowView).Row("code", DataRowVersion.Original).ToString
         End If
     End Sub
 

@@ -312,14 +312,21 @@ Public Class SetupTests
                 v.Name_tb_n.Text = "Auction"
                 v.Code_tb_n.Text = "4321"
                 v.save_add_record_btn.PerformClick()
+                ' A new code typed over it and a click on its row before Update: the old code is
+                ' taken off the keypads and the new one added, with one expiry on the name.
+                v.Code_tb.Text = "4322"
+                v.Code_tb.DataBindings(0).WriteValue()
+                Raise(v.CodesDataGridView, "CellClick", New DataGridViewCellEventArgs(0, 0))
+                v.update_record_btn.PerformClick()
                 v.done_btn.PerformClick()
             End Sub)
         Dim ds As New keypadDataSet()
         Call New keypadDataSetTableAdapters.codesTableAdapter().Fill(ds.codes)
         Call New keypadDataSetTableAdapters.changesTableAdapter().Fill(ds.changes)
-        Assert.Equal("VISIT", ds.codes.Select("code = '4321'").Single()("unit"))
-        Assert.Equal("24 Hours", ds.codes.Select("code = '4321'").Single()("TZ"))
-        Assert.Equal("1", ds.changes.Select("code = '4321'").Single()("changecode"))
+        Dim named As String = "Auction " & Format(Today, "MM/dd")
+        Assert.Equal("VISIT", ds.codes.Select("code = '4322'").Single()("unit"))
+        Assert.Equal("24 Hours", ds.codes.Select("code = '4322'").Single()("TZ"))
+        Assert.Equal({"1 4321 " & named, "0 4321 " & named, "1 4322 " & named}, ds.changes.Rows.Cast(Of DataRow)().Select(Function(c) c("changecode") & " " & c("code") & " " & c("name")))
     End Sub
 
     <Fact>

@@ -286,8 +286,6 @@ rand:
         End Select
 
 
-        Dim dtr As String = Codes_BN.BindingSource.Position
-
 
         mydigslect = KeypadDataSet.codes.Select()           'is the the code the same as another
 
@@ -296,10 +294,11 @@ rand:
             code_db = mydigslect.CopyToDataTable()   ' copy rows to table
             ' Every stored code is compared with the new one, and a match jumps back to rand to
             ' draw again. This repeats until an unused code comes up.
-            For i = 0 To KeypadDataSet.codes.Rows.Count - 1                                    'is the code the same as one in the DB?
-                ' The row at the current binding position is skipped so that the record being
-                ' edited is not counted as its own duplicate.
-                If TB_code.Text = code_db.Rows(i).Item("code") And i <> dtr Then
+            Dim cur_row As DataRowView = TryCast(Codes_BN.BindingSource.Current, DataRowView)
+            For i = 0 To code_db.Rows.Count - 1                                    'is the code the same as one in the DB?
+                ' The current row is skipped so that the record being edited is not counted as
+                ' its own duplicate.
+                If TB_code.Text = code_db.Rows(i).Item("code") And (cur_row Is Nothing OrElse mydigslect(i) IsNot cur_row.Row) Then
                     GoTo rand
                 End If
             Next
@@ -579,7 +578,7 @@ rand:
 
     Private Sub codesDG_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles codesDG.SelectionChanged
 
-        If temp_LB.SelectedIndex > 0 Then
+        If temp_LB.SelectedIndex >= 0 Then
             temp_LB.SetSelected(temp_LB.SelectedIndex,
                         False)
         End If

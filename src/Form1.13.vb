@@ -739,7 +739,7 @@ Partial Public Class Form1
                 search_cnt_label.Visible = True
                 Exit Sub
             Else
-                codesDG.DataSource = ""
+                codesDG.DataSource = Nothing
                 search_cnt_label.Visible = True
                 search_cnt_label.Text = "Found " + (report_code_row.Length).ToString + " Records"
             End If

@@ -114,6 +114,7 @@ Partial Public Class Form1
 
         stream.Close()
         stream.Dispose()
+        Verdana12Font.Dispose()
 
     End Sub
     Private Sub On_Site_btn_Click(sender As Object, e As EventArgs) Handles On_Site_btn.Click
@@ -137,7 +138,7 @@ Partial Public Class Form1
             AccountTableAdapter.Fill(KeypadDataSet.Account)
             CodesTableAdapter.Fill(KeypadDataSet.codes)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -30,7 +30,7 @@ Partial Public Class Form1
                 If intimevalue > minlefttoday Then
                     ' A request past midnight is cut to 5 minutes before it, so the expiry stays
                     ' today. At 23:00, asking for 120 gives 55.
-                    intimevalue = minlefttoday - 5
+                    intimevalue = Math.Max(0, minlefttoday - 5)
                 End If
                 mydate = DateAdd(DateInterval.Minute, intimevalue, mydate)
                 ' Weekday digit, day and month, e.g. Sunday 05 March gives 10503.

@@ -98,6 +98,7 @@ Partial Public Class Form1
                                 msg_flg2 = 2
                                 msglog("", "", "", "", "", "", "Codice", "SQL Query Timer section 3")
                             End If
+                            sqlDR.Close()
                             Exit Sub
                         End Try
                         ' The reader must be closed before the DELETE below runs on the same
@@ -1039,6 +1040,7 @@ Partial Public Class Form1
                                 Try
 
                                     Dim i4 As Integer
+                                    Dim deleted As Boolean = False
                                     For i4 = 0 To KeypadDataSet.codes.Count - 1
                                         ' A row is removed only when both unit and code match,
                                         ' and the first match ends the loop.
@@ -1094,10 +1096,14 @@ Partial Public Class Form1
                                             ' Exit For stops the scan because Fill has just
                                             ' reloaded codes, so i4 would no longer index the
                                             ' same rows.
+                                            deleted = True
                                             Exit For
                                         End If
 
                                     Next
+                                    If Not deleted Then
+                                        Throw New Exception("Code Not Found")
+                                    End If
                                     msg_flg2 = 0
                                     msglog("", "", "", rUnit, rName, rCode, "Codice", "Deleted Record")
                                     'Reply

@@ -139,12 +139,13 @@ Public Class CodiceTests
     End Sub
 
     ' A change that the rules refuse answers with the code's error and changes nothing: a code the
-    ' site holds already, a time zone it does not have, an edit of a code that is not there (any
-    ' more).
+    ' site holds already, a time zone it does not have, an edit or a delete of a code that is not
+    ' there (any more).
     <Theory>
     <InlineData("'5678', 'Add', '1', '', ''", "5678,Lee,B202,Duplicate Code Found")>
     <InlineData("'4321', 'Add', '9', '', ''", "4321,Lee,B202,Tenant Data Error")>
     <InlineData("'4321', 'Edit', '1', '1111', 'B202'", "4321,Lee,B202,Tenant Data Error")>
+    <InlineData("'4321', 'Delete', '1', '', ''", "4321,Lee,B202,Tenant Data Error")>
     Public Sub Refused_change_answers_with_the_error_and_changes_nothing(values As String, answer As String)
         Activate()
         StartMainWindow()

@@ -11,12 +11,13 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' A reboot request calls Application.Exit, but the Sub keeps running after that call, so the
-    ''' checks below still execute.
+    ''' A reboot request calls Application.Exit and then leaves the Sub, so the checks below do not
+    ''' run.
     ''' </summary>
     Public Sub quit_Click(sender As Object, e As System.EventArgs) Handles Quit.Click 'shut down program
         If reboot Then
             Application.Exit()
+            Exit Sub
         End If
         ' Only a UFLASH system really shuts down here; every other system type hides the window
         ' and keeps running in the tray.

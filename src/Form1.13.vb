@@ -45,8 +45,8 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Opening the access-zone list counts as starting an edit. It saves the pre-edit name and code
-    ''' and flags a change unless an add is pending. It also locks the grid, navigator, search,
-    ''' temp-code and account controls, and enables Save and Undo.
+    ''' and flags a change unless an add is pending. It also locks the grid (outside multi-edit),
+    ''' navigator, search, temp-code and account controls, and enables Save and Undo.
     ''' </summary>
     Private Sub AccessZoneComboBox_DropDown(sender As Object, e As EventArgs) Handles AZ_Box.DropDown
         MultiEdit.Enabled = False
@@ -79,7 +79,7 @@ Partial Public Class Form1
         search_btn.Enabled = False
         event_search_btn.Enabled = False
         usb_update_btn.Enabled = False
-        codesDG.Enabled = False
+        codesDG.Enabled = ME_active
 
         BindingNavigatorAddNewItem.Enabled = False
         BindingNavigatorDeleteItem.Enabled = False
@@ -297,7 +297,7 @@ Partial Public Class Form1
         search_btn.Enabled = False
         event_search_btn.Enabled = False
         usb_update_btn.Enabled = False
-        codesDG.Enabled = False
+        codesDG.Enabled = ME_active
 
         BindingNavigatorAddNewItem.Enabled = False
         BindingNavigatorDeleteItem.Enabled = False

@@ -42,7 +42,7 @@ Partial Public Class Form1
         search_btn.Enabled = False
         event_search_btn.Enabled = False
         usb_update_btn.Enabled = False
-        codesDG.Enabled = False
+        codesDG.Enabled = ME_active
         BindingNavigatorAddNewItem.Enabled = False
         BindingNavigatorDeleteItem.Enabled = False
         Panel1.Enabled = False

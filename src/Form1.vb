@@ -261,5 +261,5 @@ Partial Public Class Form1
     ''' it to a pool of at most 100. An open beyond that waits for a free connection and fails once
     ''' the 30 second Connection Timeout runs out.
     ''' </summary>
-    Const MySqlConnectionStringTemplate As String = "server={0};User ID={1};password={2};database={3};SslMode=None;Pooling=True;Max Pool Size=100;Min Pool Size=0;Connection Timeout=30;"
+    Const MySqlConnectionStringTemplate As String = "server={0};User ID={1};password={2};database={3};SslMode=Required;Pooling=True;Max Pool Size=100;Min Pool Size=0;Connection Timeout=30;"
 End Class

@@ -58,7 +58,7 @@ Public Class PB_Config
                 Form1.sm_dl()
             End If
         Catch ex As Exception
-
+            MsgBox("Settings could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 

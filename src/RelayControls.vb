@@ -353,13 +353,13 @@ Public Class RelayControls
                                 Me.BoardsDataGridView.Rows(ii).Cells("Relay2State").Value = "Open Once"
                         End Select
                     Next
-                    ' These two slots use a different label table from Load. Here &H2 and &H5 both
-                    ' show "Timer: Open", and &H9 shows "Holiday".
+                    ' These two slots use a different label table from Load. Here &H5 shows
+                    ' "Timer: Open", and &H9 shows "Holiday".
                     Select Case relay_stat_byte_array(33)
                         Case &HE
                             Me.smr1_stat_label.Text = "Timer: Closed"
                         Case &H2
-                            Me.smr1_stat_label.Text = "Timer: Open"
+                            Me.smr1_stat_label.Text = "Open Once"
                         Case &H3
                             Me.smr1_stat_label.Text = "Held Open"
                         Case &H4
@@ -373,7 +373,7 @@ Public Class RelayControls
                         Case &HE
                             Me.smr2_stat_label.Text = "Timer: Closed"
                         Case &H2
-                            Me.smr2_stat_label.Text = "Timer: Open"
+                            Me.smr2_stat_label.Text = "Open Once"
                         Case &H3
                             Me.smr2_stat_label.Text = "Held Open"
                         Case &H4
@@ -415,6 +415,7 @@ Public Class RelayControls
         Me.Apply_BTN.Enabled = True
     End Sub
     Private Sub RelaysDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles RelaysDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         Do 'wait until cmd pending is free then a message gets added to the que
         Loop Until r_cmd_pending = 0
         ' Column 3 is rOn and column 4 is rOff, in the order Relay_name, state, Column2, rOn,

@@ -300,7 +300,7 @@ Public Class Sites
     End Sub
 
     Private Sub SitesDataGridView_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles SitesDataGridView.CellContentClick
-
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 3 is Interface Folder. Column 4 is Shortcuts.
         If e.ColumnIndex = 3 Then
 

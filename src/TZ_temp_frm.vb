@@ -116,8 +116,9 @@ Public Class TZ_temp_frm
     Private Sub BindingNavigatorDeleteItem_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
 
         Module1.msg_flg2 = 0
-        ' The position text is 1-based, so one is subtracted to get the row index.
-        Form1.msglog("", "", "", Me.KeypadDataSet.TempTZ.Rows(BindingNavigatorPositionItem.Text - 1).Item("unit"), "Exp " + Me.KeypadDataSet.TempTZ.Rows(BindingNavigatorPositionItem.Text - 1).Item("expiretz"), Me.KeypadDataSet.TempTZ.Rows(BindingNavigatorPositionItem.Text - 1).Item("code"), "User", " Temp TZ Deleted   ")
+        ' The binding source's current row is the one shown at the navigator position.
+        Dim drvCurrent As DataRowView = CType(Me.TempTZBindingSource.Current, DataRowView)
+        Form1.msglog("", "", "", drvCurrent("unit"), "Exp " + drvCurrent("expiretz"), drvCurrent("code"), "User", " Temp TZ Deleted   ")
 
     End Sub
 
@@ -156,10 +157,9 @@ Public Class TZ_temp_frm
             End If
         Next
 
-        ' Var indexes this form's TempTZ as well, so both tables must hold the same rows in the
-        ' same order.
-        For Var As Integer = 0 To Form1.KeypadDataSet.TempTZ.Count - 1
-            If Form1.KeypadDataSet.TempTZ.Rows(Var).Item("code") = TB_code.Text Then
+        ' Var indexes this form's TempTZ, which is searched and deleted from.
+        For Var As Integer = 0 To Me.KeypadDataSet.TempTZ.Count - 1
+            If Me.KeypadDataSet.TempTZ.Rows(Var).Item("code") = TB_code.Text Then
 
                 Module1.msg_flg2 = 0
                 Form1.msglog("", "", "", Me.KeypadDataSet.TempTZ.Rows(Var).Item("unit"), "*" & Microsoft.VisualBasic.Left(Me.KeypadDataSet.TempTZ.Rows(Var).Item("name"), 19), Me.KeypadDataSet.TempTZ.Rows(Var).Item("code"), "User", " Temp TZ Deleted   ")

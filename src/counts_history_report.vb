@@ -28,7 +28,7 @@ Public Class counts_history_report
             ' This reads the first cell of the row selected in the count_history grid. With no
             ' selected row this throws, and the catch shows the error box.
             last_reset_string = count_history.Counts_historyDataGridView.Rows(count_history.Counts_historyDataGridView.CurrentRow.Index).Cells(0).EditedFormattedValue.ToString
-            row = Me.ReportDataSet.counts_history.Select("last_reset = '#" & last_reset_string & "#'")
+            row = Me.ReportDataSet.counts_history.Select("last_reset = #" & CDate(last_reset_string).ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#")
             If row.Length > 0 Then
                 For Each dr As DataRow In row
                     Dim new_record As ReportDataSet.counts_history_reportRow = Me.ReportDataSet.counts_history_report.NewRow()

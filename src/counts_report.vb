@@ -6,7 +6,7 @@ Public Class counts_report
     End Sub
 
     ''' <summary>
-    ''' Any error stops the rest silently, leaving both tables only as far as they were refreshed.
+    ''' Any error stops the rest and is shown to the user, leaving both tables only as far as they were refreshed.
     ''' </summary>
     Private Sub counts_report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -89,6 +89,7 @@ Public Class counts_report
 
             Me.ReportViewer1.RefreshReport()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -313,7 +313,7 @@ Partial Public Class kp_Boards_form
         Catch ex As Exception
             MsgBox("Error saving data, check your data and save again.")
             KPZonesBindingSource.CancelEdit()
-            KPZonesTableAdapter.Fill(Form1.KP_BoardsDataSet.KPZones)
+            KPZonesTableAdapter.Fill(Me.KP_BoardsDataSet.KPZones)
         End Try
     End Sub
 

@@ -175,8 +175,9 @@ loop_backtop:
             ' a 49-byte frame that is index 48.
             If rvc_data_aray(Rcv_data_lenght - 1) <> HighBytecs_byte Then
                 ' After three failed checksums the link is reported faulty. Any download is
-                ' stopped and polling falls back to &HC0 at poll_speed. rx_resend_count is cleared
-                ' only by good frames of known commands.
+                ' stopped, the input dropped, and polling falls back to &HC0 at poll_speed with
+                ' the link watched again. rx_resend_count is cleared only by good frames of known
+                ' commands.
                 If rx_resend_count = 3 Then
                     downloading_Timer.Enabled = False
                     downloading = False
@@ -193,6 +194,8 @@ loop_backtop:
                     comm_poll_Timer.Interval = poll_speed
                     comm_poll_Timer.Enabled = True
                     command_byte = &HC0
+                    comm.DiscardInBuffer()
+                    commTimer.Enabled = True
                     Exit Sub
                 End If
 
@@ -398,7 +401,8 @@ loop_backtop:
                         entryexit = rvc_data_aray(10).ToString + " -Not Defined"
                         board_rd = 0
                         ' On a match board_rd is left on that row. The count updates below write
-                        ' to that row's f1, f2, input1 and input2.
+                        ' to that row's f1, f2, input1 and input2. With no match it ends at the
+                        ' row count, and the board is taken as one with counts off.
                         Do Until board_rd > KP_BoardsDataSet.Boards.Count - 1
 
                             If KP_BoardsDataSet.Boards.Rows(board_rd).Item("board") = rvc_data_aray(10).ToString Then
@@ -445,16 +449,12 @@ break:
                                 End If
 
 ' Payment-due (4) and passback (28) grants arrive here too. With "show codes" off the code is
-' replaced before logging. Everything below in this branch uses the replaced value, including the
-' on-site match, the VIP lookup and the stored on-site code.
+' replaced before logging, after the on-site match, the VIP lookup and the stored on-site code,
+' which use each user's own code.
 endfix:
 
                                 '*************************************************************
                                 '*************************************************************
-
-                                If GarnoNorSettingsDataSet.Settings.Rows(0).Item("show codes") = False Then
-                                    code = "* * * *"
-                                End If
 
                                 ' The on-site table is reloaded on every grant, so the count is
                                 ' changed from the saved state, not from an older in-memory copy.
@@ -495,7 +495,8 @@ endfix:
                                     Dim DTRow As keypadDataSet.OnSiteRow
                                     DTRow = On_site.KeypadDataSet.OnSite.NewRow
                                     ' paymentdue_flag is set by case 4 just before it jumps to
-                                    ' endfix. Only this new-row branch reads and clears it.
+                                    ' endfix. Only this new-row branch reads it, and every path
+                                    ' clears it at update_count.
                                     If paymentdue_flag Then
                                         paymentdue_flag = False
                                         DTRow.status = "Payment Due"
@@ -530,12 +531,13 @@ endfix:
 
 update_count:
                                 on_site_update = True
+                                paymentdue_flag = False
 
                                 ' Whether counting is on, the direction and the per-board
                                 ' tallies are those of the board that raised the event. f1 counts
                                 ' every grant. f2 and the site totals change only when
                                 ' "accessadd" is set.
-                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
+                                If board_rd < KP_BoardsDataSet.Boards.Count AndAlso KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
                                     KP_BoardsDataSet.Boards.Rows(board_rd).Item("f1") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("f1") + 1
                                     If KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit") = "Entry" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("accessadd") = True Then
@@ -572,6 +574,9 @@ update_count:
                                     CountsTableAdapter.Update(KP_BoardsDataSet.counts)
                                 End If
 
+                                If GarnoNorSettingsDataSet.Settings.Rows(0).Item("show codes") = False Then
+                                    code = "* * * *"
+                                End If
 
                                 ' In code-test mode the result goes to the simulated keypad
                                 ' display, and the log text gets a "Testing: " prefix.
@@ -1127,7 +1132,7 @@ stat_ok1:
                                 ' With counting on, input 2 is a counter. With counting off, this
                                 ' status is the input 2 alarm reset and status 23 is the alarm.
                                 ' Statuses 24 and 25 do the same for input 1.
-                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
+                                If board_rd < KP_BoardsDataSet.Boards.Count AndAlso KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
                                     KP_BoardsDataSet.Boards.Rows(board_rd).Item("input2") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("input2") + 1
                                     If KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit") = "Entry" Then
                                         If KP_BoardsDataSet.counts.Rows(0).Item("in2add") = True Then
@@ -1210,7 +1215,7 @@ stat_ok1:
                             Case 23
 
                                 Try
-                                    If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = False Then
+                                    If board_rd = KP_BoardsDataSet.Boards.Count OrElse KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = False Then
                                         testcode = input2_alarm
                                         unit = ""
                                         user_name = ""
@@ -1258,7 +1263,7 @@ stat_ok1:
 
                             Case 24
 
-                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
+                                If board_rd < KP_BoardsDataSet.Boards.Count AndAlso KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
 
                                     KP_BoardsDataSet.Boards.Rows(board_rd).Item("input1") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("input1") + 1
 
@@ -1319,7 +1324,7 @@ stat_ok1:
                                 End If
 
                             Case 25
-                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = False Then
+                                If board_rd = KP_BoardsDataSet.Boards.Count OrElse KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = False Then
                                     testcode = input1_alarm
                                     unit = ""
                                     user_name = ""
@@ -1431,7 +1436,7 @@ stat_ok1:
 
 
                             Case 29
-                                If KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
+                                If board_rd < KP_BoardsDataSet.Boards.Count AndAlso KP_BoardsDataSet.Boards.Rows(board_rd).Item("counts") = True Then
 
                                     KP_BoardsDataSet.Boards.Rows(board_rd).Item("input1") = KP_BoardsDataSet.Boards.Rows(board_rd).Item("input1") + 1
                                     If KP_BoardsDataSet.Boards.Rows(board_rd).Item("entryexit") = "Entry" Then

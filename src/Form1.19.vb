@@ -228,7 +228,8 @@ Partial Public Class Form1
                     For tempint = 0 To KP_BoardsDataSet.Boards.Count - 1
                         ' The board column is compared as text with the decimal board number. On a
                         ' match, tempint keeps that row's index, and the count updates later in
-                        ' this event use it.
+                        ' this event use it. With no match it ends at the row count, and the board
+                        ' is taken as one with counts off.
                         If KP_BoardsDataSet.Boards.Rows(tempint)("board") = rvc_data_aray(9).ToString Then
                             board_name = rvc_data_aray(9).ToString + " -" + KP_BoardsDataSet.Boards.Rows(tempint)("Name").ToString
                             gate_status = KP_BoardsDataSet.Boards.Rows(tempint)("EntryExit")
@@ -277,11 +278,6 @@ Partial Public Class Form1
 ' Cases 4 and 28 jump here, so Payment Due and PassBack access share the on-site, count, testing
 ' and log handling of Access Granted. Case 4 has already set paymentdue_flag before jumping.
 L3:
-                            ' Masking happens before the on-site lookup, so OnSite rows store, and
-                            ' are matched on, the displayed form of the code.
-                            If (GarnoNorSettingsDataSet.Settings.Rows(0)("show codes") = False) Then
-                                code = "* * * *"
-                            End If
                             ' The table is refilled before searching, so the match is made against
                             ' the stored on-site rows.
                             On_site.OnSiteTableAdapter.Fill(On_site.KeypadDataSet.OnSite)
@@ -351,13 +347,15 @@ L3:
 
                             End If
 ' Every on-site path reaches this point, including the early GoTo for an existing row.
-' on_site_update is set even when nothing changed.
+' on_site_update is set even when nothing changed, and a payment-due flag not used by a new row
+' is cleared, so it does not reach the next event.
 EXIT1:
                             on_site_update = True
+                            paymentdue_flag = False
                             ' The counts switch, the entry/exit direction and the f1 and f2
                             ' tallies are those of Boards.Rows(tempint), the row found by the
                             ' board lookup.
-                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
+                            If tempint < KP_BoardsDataSet.Boards.Count AndAlso KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
                                 KP_BoardsDataSet.Boards.Rows(tempint)("f1") = KP_BoardsDataSet.Boards.Rows(tempint)("f1") + 1
                                 If KP_BoardsDataSet.Boards.Rows(tempint)("entryexit") = "Entry" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("accessadd") = True Then
@@ -396,6 +394,11 @@ EXIT1:
 
                             End If
 
+                            ' Masking happens after the on-site lookup, so OnSite rows are kept
+                            ' and matched on each user's own code, and only the log shows the mask.
+                            If (GarnoNorSettingsDataSet.Settings.Rows(0)("show codes") = False) Then
+                                code = "* * * *"
+                            End If
                             ' Testing takes priority over remote processing. A test result clears
                             ' processingRemoteCode, while a remote code only prefixes board_name
                             ' with "Codice " (the flag ends with the event). sim_kp_top and sim_kp_bottom
@@ -905,7 +908,7 @@ VALOUT:
                         ' When counts is off, input 2 acts as an alarm input instead of a counter.
                         ' Case 22 is its reset and case 23 its alarm.
                         Case 22
-                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
+                            If tempint < KP_BoardsDataSet.Boards.Count AndAlso KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
                                 KP_BoardsDataSet.Boards.Rows(tempint)("input2") = KP_BoardsDataSet.Boards.Rows(tempint)("input2") + 1
                                 If KP_BoardsDataSet.Boards.Rows(tempint)("entryexit") = "Entry" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("in2add") = True Then
@@ -986,7 +989,7 @@ VALOUT:
                             ' Errors in this case show a message box instead of reaching the outer
                             ' Catch.
                             Try
-                                If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = False Then
+                                If tempint = KP_BoardsDataSet.Boards.Count OrElse KP_BoardsDataSet.Boards.Rows(tempint)("counts") = False Then
                                     access_message = input2_alarm
 
                                     unit = ""
@@ -1022,7 +1025,7 @@ VALOUT:
                                 MsgBox(ex.ToString)
                             End Try
                         Case 24
-                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
+                            If tempint < KP_BoardsDataSet.Boards.Count AndAlso KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
                                 KP_BoardsDataSet.Boards.Rows(tempint)("input1") = KP_BoardsDataSet.Boards.Rows(tempint)("input1") + 1
                                 If KP_BoardsDataSet.Boards.Rows(tempint)("entryexit") = "Entry" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("in1add") = True Then
@@ -1122,7 +1125,7 @@ VALOUT:
                             End If
                         Case 25
 
-                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = False Then
+                            If tempint = KP_BoardsDataSet.Boards.Count OrElse KP_BoardsDataSet.Boards.Rows(tempint)("counts") = False Then
                                 access_message = input1_alarm
 
                                 unit = ""
@@ -1267,7 +1270,7 @@ VALOUT:
                         ' This case counts input 1 like case 24 but has no alarm branch, so it
                         ' does nothing when counts is off.
                         Case 29
-                            If KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
+                            If tempint < KP_BoardsDataSet.Boards.Count AndAlso KP_BoardsDataSet.Boards.Rows(tempint)("counts") = True Then
                                 KP_BoardsDataSet.Boards.Rows(tempint)("input1") = KP_BoardsDataSet.Boards.Rows(tempint)("input1") + 1
                                 If KP_BoardsDataSet.Boards.Rows(tempint)("entryexit") = "Entry" Then
                                     If KP_BoardsDataSet.counts.Rows(0)("in1add") = True Then

@@ -504,7 +504,7 @@ delqretry:
                 Next
                 If KeypadDataSet.codes.Rows(x).Item("vip") = True Then
                     bin8 = "1"
-                    bin5oct = bin5oct And &H80
+                    bin5oct = bin5oct Or &H80
                 Else
                     bin8 = "0"
                 End If
@@ -700,6 +700,8 @@ delqretry:
 
         Catch ex As Exception
             MsgBox("File copy error1. Try again and make sure that you are copying to the USB drive. ")
+            ' A code file left unfinished is not copied to the drive.
+            GoTo jumpout
         End Try
 
 ' Each drive in turn comes back here. codes.RCS is not rebuilt, so every drive gets the same file.

@@ -897,7 +897,7 @@ Partial Public Class Form1
             hour_timer.Enabled = True
 
         Catch ex As Exception
-
+            MsgBox("Error Updating Data. " & ex.Message)
         End Try
 
 

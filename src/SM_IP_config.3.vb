@@ -215,9 +215,9 @@ Partial Public Class SM_IP_config
             Next
 
         Catch ex As Exception
-
+            MsgBox("The configuration was not sent. " & ex.Message)
         End Try
-        ' This runs even when the Catch has swallowed a failed send.
+        ' This runs even when a send failed, after its message.
         online = False
         Form1.StatusLabel2.BackColor = Color.FromArgb(255, 250, 128, 114)
         setup_Dialog1.OK_Button_Click(Me, e)

@@ -102,6 +102,7 @@ Public Class Sites
                 'renaming or copying
                 If ("C:\GarnoNor\Sites\" & Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_code")) <> Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path") Then
                     Dim oldpath As String = Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path")
+                    Dim copied As Boolean = False
                     Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path") = "C:\GarnoNor\Sites\" + Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("site_code").ToString
                     Try
                         For Each foundFile As String In My.Computer.FileSystem.GetFiles(MachinePath(oldpath), FileIO.SearchOption.SearchTopLevelOnly, "*.mdb")
@@ -113,9 +114,13 @@ Public Class Sites
                         Next
 
                         'additional files in dat_files folder are not copied: comm enabled file, log_print.dat file
+                        copied = True
                         My.Computer.FileSystem.DeleteDirectory(MachinePath(oldpath), FileIO.DeleteDirectoryOption.DeleteAllContents)
                     Catch ex As Exception
                         MsgBox("Renaming Site error.")
+                        ' Until every file is copied the data is still in the old folder, and the
+                        ' site keeps pointing there.
+                        If Not copied Then Me.SitesDataSet.Sites.Rows(SitesBindingSource.Position)("Site_path") = oldpath
                     End Try
                     add_new = False
                 End If

@@ -87,6 +87,17 @@ Public Class SitesTests
         Assert.False(Directory.Exists(Path.Combine(dir, "Sites", "001")))
         Assert.Equal("Pat", Scalar("005", "keypad.mdb", "SELECT name FROM codes WHERE code = '1234'"))
         Assert.True(Directory.Exists(Path.Combine(dir, "Sites", "005", "KPCgate")))
+        ' A folder left with the new code's name holds a database of its own, so the copy fails:
+        ' the site stays on the folder that has its data.
+        Run("mkdir Sites/006 && cp db_files/keypad.mdb Sites/006")
+        InSitesDialog(Sub(sites)
+                          EditCell(sites.SitesDataGridView, "Site_code", 0, "006")
+                          sites.SitesBindingNavigatorSaveItem.PerformClick()
+                      End Sub)
+        Assert.Equal({"Renaming Site error."}, messages)
+        Dim saved As New GarnoNor.SitesDataSet()
+        Call New GarnoNor.SitesDataSetTableAdapters.SitesTableAdapter().Fill(saved.Sites)
+        Assert.Equal("C:\GarnoNor\Sites\005", saved.Sites.Rows(0)("Site_path"))
     End Sub
 
     <Fact>

@@ -178,6 +178,28 @@ Public Class SysManTests
         Assert.Single(LogRows("Codes Downloaded 2"))
     End Sub
 
+    ' With codes hidden in the log, each user keeps an on-site row of their own; a payment-due
+    ' access at an exit marks no later entry; a board with no row still logs its access.
+    <Fact>
+    Public Sub Access_events_keep_each_users_on_site_row()
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, status, expire, VIP) VALUES ('A101', '1111', 'Pat', 'Current', '', 0), ('B202', '2222', 'Lee', 'Current', '', 1)")
+        TestSite.Execute(dir, "GarnoNorSettings.mdb", "UPDATE Settings SET Download_required = 1, [show codes] = 0")
+        AddExitBoard()
+        StartStandIn()
+        StartProgram()
+        StandInSaid("codes downloaded 2")
+        Keypad("event 4 2")
+        Keypad("code 1111")
+        Keypad("code 2222")
+        Keypad("code 2222 3")
+        WaitFor(Function() LogRows("Access Granted").Length = 3)
+        Assert.Equal("3 -Not Defined", LogRows("Access Granted").Last()("BOARD_NUM"))
+        Assert.Equal("* * * *", LogRows("Access Granted").Last()("code"))
+        Dim onsite As New keypadDataSet()
+        Call New keypadDataSetTableAdapters.OnSiteTableAdapter().Fill(onsite.OnSite)
+        Assert.Equal({"1111 Pat Current False 1", "2222 Lee Current True 1"}, onsite.OnSite.Select("", "code").Select(Function(r) String.Join(" ", r("code"), Trim(r("UserName")), r("status"), r("VIP"), r("Count"))))
+    End Sub
+
     <Fact>
     Public Sub Test_Code_shows_the_keypads_answer_for_a_code_held_and_one_not()
         TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, status, expire, VIP) VALUES ('A101', '1111', 'Pat', 'Current', '', 0)")

@@ -38,11 +38,27 @@ Public Class UsbModeTests
         Assert.Equal("", File.ReadAllText(Path.Combine(usb, "log.rcs")))
     End Sub
 
+    ' The fifth access byte of a name's record: it stands 15 bytes before the name's end.
+    Private Function AccessByte5(ByVal file_text As String, ByVal name As String) As Integer
+        Return AscW(file_text(file_text.IndexOf(name & "         ,6") - 15))
+    End Function
+
     <Fact>
     Public Sub Update_USB_writes_the_codes_to_the_drive_and_brings_its_log_in()
+        TestSite.Execute(dir, "keypad.mdb", "INSERT INTO codes (unit, code, name, status, TZ, AccessZone, Expire, Start, VIP) VALUES ('A102', '5678', 'Kim', 'Valid', '24 Hours', 'All', '12/31/30', '01/01/26', 1)")
         main.usb_update_btn.PerformClick()
-        Assert.Contains("Pat         ,6,11,11,11,  A101,301231,260101", File.ReadAllText(Path.Combine(usb, "codes.rcs")))
+        Dim written As String = File.ReadAllText(Path.Combine(usb, "codes.rcs"), Text.Encoding.GetEncoding(28591))
+        Assert.Contains("Pat         ,6,11,11,11,  A101,301231,260101", written)
+        ' A VIP code keeps its board 5 access and has the VIP bit besides.
+        Assert.Equal(AccessByte5(written, "Pat") Or &H80, AccessByte5(written, "Kim"))
         AssertLogImported()
+    End Sub
+
+    <Fact>
+    Public Sub A_code_file_that_cannot_be_built_is_not_copied_to_the_drive()
+        TestSite.Execute(dir, "keypad.mdb", "UPDATE codes SET TZ = 'Gone'")
+        main.usb_update_btn.PerformClick()
+        Assert.False(File.Exists(Path.Combine(usb, "codes.rcs")))
     End Sub
 
     <Fact>
